@@ -1,0 +1,6 @@
+Partial Public Class dsMaintenanceHistory
+    Partial Class vwMaintenanceHistoryDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,327 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmEmployeeEdit
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim Appearance2 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim Appearance3 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim Appearance4 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim Appearance39 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim Appearance29 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim Appearance30 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim Appearance31 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim Appearance32 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim Appearance33 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim Appearance36 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim Appearance34 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim UltraExplorerBarGroup1 As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarGroup = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarGroup
+        Dim UltraExplorerBarItem1 As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
+        Dim Appearance37 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim UltraExplorerBarItem2 As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
+        Dim Appearance38 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Me.SplitContainer1 = New System.Windows.Forms.SplitContainer
+        Me.UltraGroupBox1 = New Infragistics.Win.Misc.UltraGroupBox
+        Me.btnGridStart = New Infragistics.Win.Misc.UltraButton
+        Me.btnGridFinalRecord = New Infragistics.Win.Misc.UltraButton
+        Me.txtGridLocation = New Infragistics.Win.UltraWinEditors.UltraTextEditor
+        Me.btnGridNext = New Infragistics.Win.Misc.UltraButton
+        Me.btnGridPrevious = New Infragistics.Win.Misc.UltraButton
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.txtLastName = New Infragistics.Win.UltraWinEditors.UltraTextEditor
+        Me.UltraLabel2 = New Infragistics.Win.Misc.UltraLabel
+        Me.btnSearch = New Infragistics.Win.Misc.UltraButton
+        Me.UltraLabel1 = New Infragistics.Win.Misc.UltraLabel
+        Me.txtFirstName = New Infragistics.Win.UltraWinEditors.UltraTextEditor
+        Me.dg = New Infragistics.Win.UltraWinGrid.UltraGrid
+        Me.UltraExplorerBar1 = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar
+        Me.SplitContainer1.Panel1.SuspendLayout()
+        Me.SplitContainer1.Panel2.SuspendLayout()
+        Me.SplitContainer1.SuspendLayout()
+        CType(Me.UltraGroupBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.UltraGroupBox1.SuspendLayout()
+        CType(Me.txtGridLocation, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox1.SuspendLayout()
+        CType(Me.txtLastName, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtFirstName, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dg, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.UltraExplorerBar1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'SplitContainer1
+        '
+        Me.SplitContainer1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.SplitContainer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SplitContainer1.Location = New System.Drawing.Point(0, 0)
+        Me.SplitContainer1.Name = "SplitContainer1"
+        '
+        'SplitContainer1.Panel1
+        '
+        Me.SplitContainer1.Panel1.Controls.Add(Me.UltraGroupBox1)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.GroupBox1)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.dg)
+        '
+        'SplitContainer1.Panel2
+        '
+        Me.SplitContainer1.Panel2.Controls.Add(Me.UltraExplorerBar1)
+        Me.SplitContainer1.Size = New System.Drawing.Size(1000, 547)
+        Me.SplitContainer1.SplitterDistance = 800
+        Me.SplitContainer1.TabIndex = 16
+        '
+        'UltraGroupBox1
+        '
+        Me.UltraGroupBox1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.UltraGroupBox1.Controls.Add(Me.btnGridStart)
+        Me.UltraGroupBox1.Controls.Add(Me.btnGridFinalRecord)
+        Me.UltraGroupBox1.Controls.Add(Me.txtGridLocation)
+        Me.UltraGroupBox1.Controls.Add(Me.btnGridNext)
+        Me.UltraGroupBox1.Controls.Add(Me.btnGridPrevious)
+        Me.UltraGroupBox1.Location = New System.Drawing.Point(10, 507)
+        Me.UltraGroupBox1.Name = "UltraGroupBox1"
+        Me.UltraGroupBox1.Size = New System.Drawing.Size(238, 33)
+        Me.UltraGroupBox1.TabIndex = 35
+        '
+        'btnGridStart
+        '
+        Me.btnGridStart.Location = New System.Drawing.Point(7, 3)
+        Me.btnGridStart.Name = "btnGridStart"
+        Me.btnGridStart.Size = New System.Drawing.Size(28, 26)
+        Me.btnGridStart.TabIndex = 17
+        Me.btnGridStart.Text = "I<"
+        '
+        'btnGridFinalRecord
+        '
+        Me.btnGridFinalRecord.Location = New System.Drawing.Point(203, 4)
+        Me.btnGridFinalRecord.Name = "btnGridFinalRecord"
+        Me.btnGridFinalRecord.Size = New System.Drawing.Size(25, 26)
+        Me.btnGridFinalRecord.TabIndex = 19
+        Me.btnGridFinalRecord.Text = ">I"
+        '
+        'txtGridLocation
+        '
+        Me.txtGridLocation.Location = New System.Drawing.Point(70, 6)
+        Me.txtGridLocation.Name = "txtGridLocation"
+        Me.txtGridLocation.ReadOnly = True
+        Me.txtGridLocation.Size = New System.Drawing.Size(103, 21)
+        Me.txtGridLocation.TabIndex = 20
+        Me.txtGridLocation.Text = "0 of 0"
+        '
+        'btnGridNext
+        '
+        Me.btnGridNext.Location = New System.Drawing.Point(179, 4)
+        Me.btnGridNext.Name = "btnGridNext"
+        Me.btnGridNext.Size = New System.Drawing.Size(23, 26)
+        Me.btnGridNext.TabIndex = 18
+        Me.btnGridNext.Text = ">"
+        '
+        'btnGridPrevious
+        '
+        Me.btnGridPrevious.Location = New System.Drawing.Point(41, 3)
+        Me.btnGridPrevious.Name = "btnGridPrevious"
+        Me.btnGridPrevious.Size = New System.Drawing.Size(23, 26)
+        Me.btnGridPrevious.TabIndex = 16
+        Me.btnGridPrevious.Text = "<"
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.txtLastName)
+        Me.GroupBox1.Controls.Add(Me.UltraLabel2)
+        Me.GroupBox1.Controls.Add(Me.btnSearch)
+        Me.GroupBox1.Controls.Add(Me.UltraLabel1)
+        Me.GroupBox1.Controls.Add(Me.txtFirstName)
+        Me.GroupBox1.Location = New System.Drawing.Point(10, 10)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(773, 64)
+        Me.GroupBox1.TabIndex = 18
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "Filter"
+        '
+        'txtLastName
+        '
+        Me.txtLastName.Location = New System.Drawing.Point(396, 19)
+        Me.txtLastName.Name = "txtLastName"
+        Me.txtLastName.Size = New System.Drawing.Size(170, 21)
+        Me.txtLastName.TabIndex = 2
+        '
+        'UltraLabel2
+        '
+        Me.UltraLabel2.Location = New System.Drawing.Point(289, 19)
+        Me.UltraLabel2.Name = "UltraLabel2"
+        Me.UltraLabel2.Size = New System.Drawing.Size(101, 23)
+        Me.UltraLabel2.TabIndex = 16
+        Me.UltraLabel2.Text = "Last Name :"
+        '
+        'btnSearch
+        '
+        Me.btnSearch.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnSearch.Location = New System.Drawing.Point(692, 19)
+        Me.btnSearch.Name = "btnSearch"
+        Me.btnSearch.Size = New System.Drawing.Size(75, 36)
+        Me.btnSearch.TabIndex = 3
+        Me.btnSearch.Text = "Search"
+        '
+        'UltraLabel1
+        '
+        Me.UltraLabel1.Location = New System.Drawing.Point(6, 19)
+        Me.UltraLabel1.Name = "UltraLabel1"
+        Me.UltraLabel1.Size = New System.Drawing.Size(101, 23)
+        Me.UltraLabel1.TabIndex = 15
+        Me.UltraLabel1.Text = "First Name :"
+        '
+        'txtFirstName
+        '
+        Me.txtFirstName.Location = New System.Drawing.Point(113, 19)
+        Me.txtFirstName.Name = "txtFirstName"
+        Me.txtFirstName.Size = New System.Drawing.Size(170, 21)
+        Me.txtFirstName.TabIndex = 1
+        '
+        'dg
+        '
+        Me.dg.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Appearance1.BackColor = System.Drawing.SystemColors.Window
+        Appearance1.BorderColor = System.Drawing.SystemColors.InactiveCaption
+        Me.dg.DisplayLayout.Appearance = Appearance1
+        Me.dg.DisplayLayout.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.dg.DisplayLayout.CaptionVisible = Infragistics.Win.DefaultableBoolean.[False]
+        Appearance2.BackColor = System.Drawing.SystemColors.ActiveBorder
+        Appearance2.BackColor2 = System.Drawing.SystemColors.ControlDark
+        Appearance2.BackGradientStyle = Infragistics.Win.GradientStyle.Vertical
+        Appearance2.BorderColor = System.Drawing.SystemColors.Window
+        Me.dg.DisplayLayout.GroupByBox.Appearance = Appearance2
+        Appearance3.ForeColor = System.Drawing.SystemColors.GrayText
+        Me.dg.DisplayLayout.GroupByBox.BandLabelAppearance = Appearance3
+        Me.dg.DisplayLayout.GroupByBox.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Appearance4.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Appearance4.BackColor2 = System.Drawing.SystemColors.Control
+        Appearance4.BackGradientStyle = Infragistics.Win.GradientStyle.Horizontal
+        Appearance4.ForeColor = System.Drawing.SystemColors.GrayText
+        Me.dg.DisplayLayout.GroupByBox.PromptAppearance = Appearance4
+        Me.dg.DisplayLayout.MaxColScrollRegions = 1
+        Me.dg.DisplayLayout.MaxRowScrollRegions = 1
+        Appearance39.BackColor = System.Drawing.SystemColors.Window
+        Appearance39.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.dg.DisplayLayout.Override.ActiveCellAppearance = Appearance39
+        Appearance29.BackColor = System.Drawing.SystemColors.Highlight
+        Appearance29.ForeColor = System.Drawing.SystemColors.HighlightText
+        Me.dg.DisplayLayout.Override.ActiveRowAppearance = Appearance29
+        Me.dg.DisplayLayout.Override.BorderStyleCell = Infragistics.Win.UIElementBorderStyle.Dotted
+        Me.dg.DisplayLayout.Override.BorderStyleRow = Infragistics.Win.UIElementBorderStyle.Dotted
+        Appearance30.BackColor = System.Drawing.SystemColors.Window
+        Me.dg.DisplayLayout.Override.CardAreaAppearance = Appearance30
+        Appearance31.BorderColor = System.Drawing.Color.Silver
+        Appearance31.TextTrimming = Infragistics.Win.TextTrimming.EllipsisCharacter
+        Me.dg.DisplayLayout.Override.CellAppearance = Appearance31
+        Me.dg.DisplayLayout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.EditAndSelectText
+        Me.dg.DisplayLayout.Override.CellPadding = 0
+        Appearance32.BackColor = System.Drawing.SystemColors.Control
+        Appearance32.BackColor2 = System.Drawing.SystemColors.ControlDark
+        Appearance32.BackGradientAlignment = Infragistics.Win.GradientAlignment.Element
+        Appearance32.BackGradientStyle = Infragistics.Win.GradientStyle.Horizontal
+        Appearance32.BorderColor = System.Drawing.SystemColors.Window
+        Me.dg.DisplayLayout.Override.GroupByRowAppearance = Appearance32
+        Appearance33.TextHAlignAsString = "Left"
+        Me.dg.DisplayLayout.Override.HeaderAppearance = Appearance33
+        Me.dg.DisplayLayout.Override.HeaderClickAction = Infragistics.Win.UltraWinGrid.HeaderClickAction.SortMulti
+        Me.dg.DisplayLayout.Override.HeaderStyle = Infragistics.Win.HeaderStyle.WindowsXPCommand
+        Appearance36.BackColor = System.Drawing.SystemColors.Window
+        Appearance36.BorderColor = System.Drawing.Color.Silver
+        Me.dg.DisplayLayout.Override.RowAppearance = Appearance36
+        Me.dg.DisplayLayout.Override.RowSelectors = Infragistics.Win.DefaultableBoolean.[False]
+        Appearance34.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.dg.DisplayLayout.Override.TemplateAddRowAppearance = Appearance34
+        Me.dg.DisplayLayout.ScrollBounds = Infragistics.Win.UltraWinGrid.ScrollBounds.ScrollToFill
+        Me.dg.DisplayLayout.ScrollStyle = Infragistics.Win.UltraWinGrid.ScrollStyle.Immediate
+        Me.dg.DisplayLayout.ViewStyleBand = Infragistics.Win.UltraWinGrid.ViewStyleBand.OutlookGroupBy
+        Me.dg.Location = New System.Drawing.Point(10, 80)
+        Me.dg.Name = "dg"
+        Me.dg.Size = New System.Drawing.Size(773, 424)
+        Me.dg.TabIndex = 0
+        Me.dg.Text = "UltraGrid1"
+        '
+        'UltraExplorerBar1
+        '
+        Me.UltraExplorerBar1.Dock = System.Windows.Forms.DockStyle.Fill
+        UltraExplorerBarItem1.Key = "Select"
+        Appearance37.Image = Global.My.Resources.Resources.Select1
+        UltraExplorerBarItem1.Settings.AppearancesLarge.Appearance = Appearance37
+        UltraExplorerBarItem1.Text = "Select"
+        UltraExplorerBarItem2.Key = "Exit"
+        Appearance38.Image = Global.My.Resources.Resources.SelectLogout
+        UltraExplorerBarItem2.Settings.AppearancesLarge.Appearance = Appearance38
+        UltraExplorerBarItem2.Text = "Exit"
+        UltraExplorerBarGroup1.Items.AddRange(New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem() {UltraExplorerBarItem1, UltraExplorerBarItem2})
+        UltraExplorerBarGroup1.Key = "Employee"
+        UltraExplorerBarGroup1.Text = "Employee"
+        Me.UltraExplorerBar1.Groups.AddRange(New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarGroup() {UltraExplorerBarGroup1})
+        Me.UltraExplorerBar1.GroupSettings.Style = Infragistics.Win.UltraWinExplorerBar.GroupStyle.Popup
+        Me.UltraExplorerBar1.ImageSizeLarge = New System.Drawing.Size(60, 60)
+        Me.UltraExplorerBar1.Location = New System.Drawing.Point(0, 0)
+        Me.UltraExplorerBar1.Name = "UltraExplorerBar1"
+        Me.UltraExplorerBar1.Size = New System.Drawing.Size(192, 543)
+        Me.UltraExplorerBar1.Style = Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarStyle.Listbar
+        Me.UltraExplorerBar1.TabIndex = 1
+        '
+        'frmEmployeeSelect
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1000, 547)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.SplitContainer1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Name = "frmEmployeeSelect"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Employee Select"
+        Me.SplitContainer1.Panel1.ResumeLayout(False)
+        Me.SplitContainer1.Panel2.ResumeLayout(False)
+        Me.SplitContainer1.ResumeLayout(False)
+        CType(Me.UltraGroupBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.UltraGroupBox1.ResumeLayout(False)
+        Me.UltraGroupBox1.PerformLayout()
+        CType(Me.txtGridLocation, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        CType(Me.txtLastName, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFirstName, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dg, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.UltraExplorerBar1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents dg As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents btnSearch As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtFirstName As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtLastName As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraLabel2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraExplorerBar1 As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar
+    Friend WithEvents UltraGroupBox1 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents btnGridStart As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnGridFinalRecord As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents txtGridLocation As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents btnGridNext As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnGridPrevious As Infragistics.Win.Misc.UltraButton
+End Class

@@ -1,0 +1,75 @@
+Public Class frmFileShareEdit
+
+    Private Sub PopulateForm(ByVal strKey As String)
+        Try
+            If String.IsNullOrEmpty(strKey) Then Exit Sub
+            Dim Q As New ValtatiaAsset.xConfigurationsDataSet
+            Dim QTA As New ValtatiaAsset.xConfigurationsDataAdapter
+
+            QTA.Fill(Q, strKey)
+
+            ' Columns are read by position: key, value, PC. If no row matches, the error message
+            ' is shown.
+            txtKey.Text = Q.Tables(0).Rows(0).Item(0)
+            txtKey.Enabled = False
+            txtValue.Text = Q.Tables(0).Rows(0).Item(1)
+            txtPC.Text = Q.Tables(0).Rows(0).Item(2)
+
+        Catch ex As Exception
+            MessageBox.Show("Error Populating Form " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Returns the matched key only when exactly one row matches; otherwise, or on error, returns
+    ''' an empty string.
+    ''' </summary>
+    Private Function ValidateData(ByVal strKey As String) As String
+        Dim Q As New ValtatiaAsset.xConfigurationsDataSet
+        Dim QTA As New ValtatiaAsset.xConfigurationsDataAdapter
+        Try
+            QTA.Fill(Q, strKey)
+            If Q.Tables(0).Rows.Count = 1 Then
+                Return Q.Tables(0).Rows(0).Item(0)
+            Else
+                Return ""
+            End If
+        Catch ex As Exception
+            Return ""
+        End Try
+    End Function
+
+    Private Sub frmFileShareEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PopulateForm(ApplicationVariables.gFileShareKey)
+    End Sub
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnSaveExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveExit.Click
+        Try
+            ' An empty value closes the form without prompting or saving.
+            If String.IsNullOrEmpty(txtValue.Text) = True Then
+                'do nothing
+            Else
+                Dim iSaveChange As Long = MsgBox("Warning : Altering this will erase any previous attachments saved. Continue?", MsgBoxStyle.OkCancel, "FileShare Details")
+                Select Case iSaveChange
+                    ' MsgBox returns 1 for OK and 2 for Cancel; any other result saves nothing.
+                    Case 2 'cancel
+                        'do nothing!
+                    Case 1
+                        clsDatabaseFunctions.ConfigurationUpdate(txtKey.Text, txtValue.Text, txtPC.Text)
+                        System.Configuration.ConfigurationManager.AppSettings("FileShare") = txtValue.Text
+                End Select
+
+            End If
+
+
+        Catch ex As Exception
+            MessageBox.Show("Error Save/Exit " & ex.Message)
+        End Try
+        ' The form closes in every case: empty value, Cancel, saved, or after an error.
+        Me.Close()
+    End Sub
+End Class

@@ -1,0 +1,43 @@
+Public Class frmSalutationEdit
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Me.Close()
+    End Sub
+
+    Private Function ValidateData(ByVal strData) As Boolean
+        Try
+            Dim ds As DataSet
+            ds = SalutationGetDataset(strData)
+            If ds.Tables(0).Rows.Count >= 1 Then
+                Return True
+            Else
+                Return False
+            End If
+        Catch ex As Exception
+            MessageBox.Show("Error Validate Data " & ex.Message)
+        End Try
+    End Function
+
+    Private Sub btnSaveExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSaveExit.Click
+        Try
+            ' Text of only spaces passes this check.
+            If String.IsNullOrEmpty(txtSalutation.Text) Then
+                MsgBox("Salutation is empty.", MsgBoxStyle.OkOnly, "Data Error")
+                Exit Sub
+            End If
+
+            ' A zero gSalutationID means a new salutation is inserted; any other value updates
+            ' that record.
+            If gSalutationID = 0 Then
+                SalutationInsert(txtSalutation.Text)
+            Else
+                SalutationUpdate(gSalutationID, txtSalutation.Text.Trim())
+            End If
+            ' Reached only if the save did not throw, so a failed save leaves the dialog open.
+            Me.Close()
+        Catch ex As Exception
+            MessageBox.Show("Error Save/Exit " & ex.Message)
+        End Try
+    End Sub
+
+End Class
