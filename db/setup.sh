@@ -1,0 +1,26 @@
+#!/usr/bin/env bash
+# Starts MariaDB on 127.0.0.1 when it isn't running, then makes the database CyrofenAssetSystem anew from
+# db/schema.sql and db/seed.sql, and the handheld's stand-in database (stubs/device.sql) where there is one.
+set -e
+here=$(cd "$(dirname "$0")" && pwd)
+if ! mysqladmin ping -h127.0.0.1 --silent 2>/dev/null; then
+  mkdir -p /run/mysqld && chown mysql:mysql /run/mysqld
+  [ -d /var/lib/mysql/mysql ] || mariadb-install-db --user=mysql >/dev/null
+  (mysqld_safe --bind-address=127.0.0.1 --lower-case-table-names=1 >/dev/null 2>&1 &)
+  for i in $(seq 60); do mysqladmin ping -h127.0.0.1 --silent 2>/dev/null && break; sleep 1; done
+fi
+mysql -uroot <<'SQL'
+DROP DATABASE IF EXISTS CyrofenAssetSystem;
+CREATE DATABASE CyrofenAssetSystem CHARACTER SET utf8mb4;
+CREATE USER IF NOT EXISTS 'asset'@'127.0.0.1' IDENTIFIED BY 'asset';
+CREATE USER IF NOT EXISTS 'asset'@'localhost' IDENTIFIED BY 'asset';
+GRANT ALL ON *.* TO 'asset'@'127.0.0.1';
+GRANT ALL ON *.* TO 'asset'@'localhost';
+SQL
+[ -f "$here/schema.sql" ] && mysql -uroot CyrofenAssetSystem < "$here/schema.sql"
+[ -f "$here/seed.sql" ] && mysql -uroot CyrofenAssetSystem < "$here/seed.sql"
+if [ -f "$here/../stubs/device.sql" ]; then
+  mysql -uroot -e "DROP DATABASE IF EXISTS AssetDevice; CREATE DATABASE AssetDevice CHARACTER SET utf8mb4;"
+  mysql -uroot AssetDevice < "$here/../stubs/device.sql"
+fi
+exit 0
