@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
-# Starts MariaDB on 127.0.0.1 when it isn't running, then makes the database CyrofenAssetSystem anew from
-# db/schema.sql and db/seed.sql, and the handheld's stand-in database (stubs/device.sql) where there is one.
+# Starts MariaDB on 127.0.0.1 when it isn't running. With "reset", or when the database CyrofenAssetSystem is
+# missing, makes it anew from db/schema.sql and db/seed.sql, and the handheld's stand-in database (stubs/device.sql).
 set -e
 here=$(cd "$(dirname "$0")" && pwd)
 if ! mysqladmin ping -h127.0.0.1 --silent 2>/dev/null; then
@@ -9,6 +9,7 @@ if ! mysqladmin ping -h127.0.0.1 --silent 2>/dev/null; then
   (mysqld_safe --bind-address=127.0.0.1 --lower-case-table-names=1 >/dev/null 2>&1 &)
   for i in $(seq 60); do mysqladmin ping -h127.0.0.1 --silent 2>/dev/null && break; sleep 1; done
 fi
+if [ "$1" != reset ] && mysql -uroot -e "USE CyrofenAssetSystem" 2>/dev/null; then exit 0; fi
 mysql -uroot <<'SQL'
 DROP DATABASE IF EXISTS CyrofenAssetSystem;
 CREATE DATABASE CyrofenAssetSystem CHARACTER SET utf8mb4;

@@ -6,7 +6,7 @@ Imports ValtatiaFA
 Partial Public Class frmAssetEdit
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents BackgroundWorker1 As BackgroundWorker
+    Private WithEvents BackgroundWorker1 As New BackgroundWorker
 
     Private Sub CallRFiDMonitor()
 
@@ -295,7 +295,7 @@ Partial Public Class frmAssetEdit
     End Sub
 
 
-    Private Sub frmAssetEdit_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmAssetEdit_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' Resets the site and location globals so the next new asset does not start with this
         ' asset's values.
@@ -308,7 +308,7 @@ Partial Public Class frmAssetEdit
     ''' <summary>
     ''' Controls are cleared before the captions, combo lists and maintenance data are loaded.
     ''' </summary>
-    Private Sub frmAssetEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmAssetEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         clearAllControls()
 
         PopulateLabels()

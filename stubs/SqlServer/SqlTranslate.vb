@@ -1,0 +1,42 @@
+' Stand-in for SQL Server's dialect: the program's given SQL is written for SQL Server, and here it runs on MariaDB.
+' clsGeneralMethods.returnSQLDataset and nonquerySQL pass each statement through ToMariaDB, which rewrites only
+' what MariaDB reads differently, outside string literals unless noted:
+'   CONVERT(DATETIME, '...', 102)      -> CAST('...' AS DATETIME)
+'   [bracketed name]                   -> `bracketed name` (trailing blanks dropped, as SQL Server ignores them)
+'   [db].[dbo]. and dbo. prefixes      -> removed
+'   a backslash inside a '...' literal -> doubled (SQL Server reads it as itself, MariaDB as an escape)
+' N'...' literals are left as they are: MariaDB reads them too.
+Imports System.Text
+Imports System.Text.RegularExpressions
+
+Public NotInheritable Class SqlTranslate
+
+    Private Shared ReadOnly rxLiteral As New Regex("'(?:[^']|'')*'")
+    Private Shared ReadOnly rxConvert As New Regex("CONVERT\s*\(\s*DATETIME\s*,\s*(N?'(?:[^']|'')*')\s*,\s*\d+\s*\)", RegexOptions.IgnoreCase)
+    Private Shared ReadOnly rxBracket As New Regex("\[([^\]]*)\]")
+    Private Shared ReadOnly rxDbo As New Regex("(?<![\w`.])(?:(?:`[^`]*`|\w+)\.)?(?:`dbo`|dbo)\.", RegexOptions.IgnoreCase)
+
+    Public Shared Function ToMariaDB(ByVal strSQL As String) As String
+        If strSQL Is Nothing Then Return strSQL
+        ' A CONVERT counts only where an even number of quotes precede it, i.e. outside any literal.
+        strSQL = rxConvert.Replace(strSQL, Function(m As Match)
+                                               If strSQL.Substring(0, m.Index).Split("'"c).Length Mod 2 = 0 Then Return m.Value
+                                               Return "CAST(" & m.Groups(1).Value & " AS DATETIME)"
+                                           End Function)
+        Dim sb As New StringBuilder()
+        Dim pos As Integer = 0
+        For Each m As Match In rxLiteral.Matches(strSQL)
+            sb.Append(Code(strSQL.Substring(pos, m.Index - pos)))
+            sb.Append(m.Value.Replace("\", "\\"))
+            pos = m.Index + m.Length
+        Next
+        sb.Append(Code(strSQL.Substring(pos)))
+        Return sb.ToString()
+    End Function
+
+    Private Shared Function Code(ByVal strPart As String) As String
+        strPart = rxBracket.Replace(strPart, Function(m As Match) "`" & m.Groups(1).Value.TrimEnd() & "`")
+        Return rxDbo.Replace(strPart, "")
+    End Function
+
+End Class

@@ -1,0 +1,75 @@
+Imports System.Reflection
+Imports MySqlConnector
+
+''' <summary>
+''' Test helpers: the database the README's test command made, and the dialogs that the program
+''' opens while a test drives it (answered from a timer on the test's own thread).
+''' </summary>
+Public Module Ui
+
+    Public ReadOnly Property Root As String
+        Get
+            Return IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", ".."))
+        End Get
+    End Property
+
+    ''' <summary>Makes the database anew from db/ (schema and seed rows).</summary>
+    Public Sub ResetDatabase()
+        Dim p As Process = Process.Start(New ProcessStartInfo("bash", """" & IO.Path.Combine(Root, "db", "setup.sh") & """ reset") With {.UseShellExecute = False})
+        p.WaitForExit()
+    End Sub
+
+    Public Function Scalar(ByVal strSql As String, ByVal ParamArray args() As Object) As Object
+        Using conn As New MySqlConnection(System.Configuration.ConfigurationManager.AppSettings("ConnectionString"))
+            conn.Open()
+            Using cmd As New MySqlCommand(strSql, conn)
+                For i As Integer = 0 To args.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, args(i))
+                Next
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>The captions and texts of the message boxes answered so far.</summary>
+    Public Messages As New List(Of String)
+    ''' <summary>The button that answers each message box.</summary>
+    Public MessageAnswer As DialogResult = DialogResult.OK
+
+    Private WithEvents DialogTimer As Timer
+    Private DialogHandler As Func(Of Form, Boolean)
+
+    ''' <summary>
+    ''' Answers each dialog that opens while the test runs: a message box is recorded in Messages
+    ''' and closed with its first button; any other modal form is handed to the handler (which
+    ''' fills and closes it) or closed.
+    ''' </summary>
+    Public Sub AnswerDialogs(Optional ByVal handler As Func(Of Form, Boolean) = Nothing)
+        Messages.Clear()
+        DialogHandler = handler
+        If DialogTimer Is Nothing Then
+            DialogTimer = New Timer With {.Interval = 100}
+        End If
+        DialogTimer.Start()
+    End Sub
+
+    Private Sub DialogTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles DialogTimer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Modal OrElse Not f.Visible Then Continue For
+            If f.GetType.Name = "MessageBoxForm" Then
+                Dim fld As FieldInfo = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Messages.Add(f.Text & ": " & If(fld Is Nothing, "", CStr(fld.GetValue(f))))
+                f.DialogResult = MessageAnswer
+                f.Close()
+            ElseIf DialogHandler Is Nothing OrElse Not DialogHandler(f) Then
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>A control of the form by its field name.</summary>
+    Public Function Ctl(ByVal f As Object, ByVal strName As String) As Object
+        Return f.GetType.GetField(strName, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase).GetValue(f)
+    End Function
+
+End Module
