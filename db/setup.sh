@@ -3,23 +3,25 @@
 # missing, makes it anew from db/schema.sql and db/seed.sql, and the handheld's stand-in database (stubs/device.sql).
 set -e
 here=$(cd "$(dirname "$0")" && pwd)
+db=${ASSET_DB:-CyrofenAssetSystem}
 if ! mysqladmin ping -h127.0.0.1 --silent 2>/dev/null; then
   mkdir -p /run/mysqld && chown mysql:mysql /run/mysqld
   [ -d /var/lib/mysql/mysql ] || mariadb-install-db --user=mysql >/dev/null
   (mysqld_safe --bind-address=127.0.0.1 --lower-case-table-names=1 >/dev/null 2>&1 &)
   for i in $(seq 60); do mysqladmin ping -h127.0.0.1 --silent 2>/dev/null && break; sleep 1; done
 fi
-if [ "$1" != reset ] && mysql -uroot -e "USE CyrofenAssetSystem" 2>/dev/null; then exit 0; fi
-mysql -uroot <<'SQL'
-DROP DATABASE IF EXISTS CyrofenAssetSystem;
-CREATE DATABASE CyrofenAssetSystem CHARACTER SET utf8mb4;
+if [ "$1" != reset ] && mysql -uroot -e "USE $db" 2>/dev/null; then exit 0; fi
+mysql -uroot <<SQL
+DROP DATABASE IF EXISTS $db;
+CREATE DATABASE $db CHARACTER SET utf8mb4;
 CREATE USER IF NOT EXISTS 'asset'@'127.0.0.1' IDENTIFIED BY 'asset';
 CREATE USER IF NOT EXISTS 'asset'@'localhost' IDENTIFIED BY 'asset';
 GRANT ALL ON *.* TO 'asset'@'127.0.0.1';
 GRANT ALL ON *.* TO 'asset'@'localhost';
 SQL
-[ -f "$here/schema.sql" ] && mysql -uroot CyrofenAssetSystem < "$here/schema.sql"
-[ -f "$here/seed.sql" ] && mysql -uroot CyrofenAssetSystem < "$here/seed.sql"
+[ -f "$here/schema.sql" ] && mysql -uroot $db < "$here/schema.sql"
+[ -f "$here/views.sql" ] && mysql -uroot $db < "$here/views.sql"
+[ -f "$here/seed.sql" ] && mysql -uroot $db < "$here/seed.sql"
 if [ -f "$here/../stubs/device.sql" ]; then
   mysql -uroot -e "DROP DATABASE IF EXISTS AssetDevice; CREATE DATABASE AssetDevice CHARACTER SET utf8mb4;"
   mysql -uroot AssetDevice < "$here/../stubs/device.sql"

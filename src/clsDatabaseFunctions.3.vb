@@ -387,6 +387,313 @@ Partial Public Class clsDatabaseFunctions
     End Function
 #End Region
 
+#Region "Users"
+
+    ''' <summary>
+    ''' The users as vwUsers lists them for a user name, its second filter and the active flag;
+    ''' empty texts list all.
+    ''' </summary>
+    Public Shared Function UsersGetDataset(ByVal strUserName As String, ByVal strFilter As String, ByVal boolIsActive As Boolean) As DataSet
+        Dim objDataSet As DataSet
+
+        Try
+            objDataSet = New vwUsersDataSet
+            Dim objDataAdapter As New vwUsersDataAdapter
+            objDataAdapter.Fill(objDataSet, strUserName, strFilter, boolIsActive)
+
+        Catch ex As Exception
+            LogError("UsersGetDataset " & ex.Message)
+        End Try
+
+        Return objDataSet
+    End Function
+
+    ''' <summary>
+    ''' Every privilege: 0 PrivilegeID, 1 PrivilegeLevel, 2 PrivilegeDescription.
+    ''' </summary>
+    Public Shared Function PrivilegeGetDataset() As DataSet
+        Dim objDataSet As DataSet
+
+        Try
+            objDataSet = New xPrivilegeDataSet
+            Dim objDataAdapter As New xPrivilegeDataAdapter
+            objDataAdapter.Fill(objDataSet)
+
+        Catch ex As Exception
+            LogError("PrivilegeGetDataset " & ex.Message)
+        End Try
+
+        Return objDataSet
+    End Function
+
+    Public Shared Function UsersInsert(ByVal strUserName As String, ByVal strPassword As String, ByVal boolIsActive As Boolean, ByVal intPrivilegeID As Long) As Boolean
+        Dim bolReturn As Boolean
+        Dim objTran As New DeklaritTransaction
+        Dim ds As New xUsersDataSet
+        Dim adp As New xUsersDataAdapter
+
+        Try
+            ds.xUsers.AddxUsersRow(strUserName, strPassword, boolIsActive, intPrivilegeID)
+            adp.Update(ds)
+            objTran.Commit()
+            bolReturn = True
+
+        Catch ex As Exception
+            bolReturn = False
+            LogError("UsersInsert " & ex.Message)
+        Finally
+            ds.Dispose()
+            objTran.Dispose()
+        End Try
+
+        Return bolReturn
+    End Function
+
+    ''' <summary>
+    ''' Returns False when the ID has no user.
+    ''' </summary>
+    Public Shared Function UsersUpdate(ByVal intUserID As Long, ByVal strUserName As String, ByVal strPassword As String, ByVal boolIsActive As Boolean, ByVal intPrivilegeID As Long) As Boolean
+        Dim bolReturn As Boolean
+        Dim objTran As New DeklaritTransaction
+        Dim ds As New xUsersDataSet
+        Dim adp As New xUsersDataAdapter
+
+        Try
+            adp.Fill(ds, intUserID)
+            ds.xUsers(0).UserName = strUserName
+            ds.xUsers(0).UserPassword = strPassword
+            ds.xUsers(0).UserIsActive = boolIsActive
+            ds.xUsers(0).PrivilegeID = intPrivilegeID
+            adp.Update(ds)
+            objTran.Commit()
+            bolReturn = True
+
+        Catch ex As Exception
+            bolReturn = False
+            LogError("UsersUpdate " & ex.Message)
+        Finally
+            ds.Dispose()
+            objTran.Dispose()
+        End Try
+
+        Return bolReturn
+    End Function
+
+#End Region
+
+#Region "Mobile - New Location"
+
+    ''' <summary>
+    ''' Stages a location code the handheld created, with the ID of its site (-1 when the site
+    ''' name was not found).
+    ''' </summary>
+    Public Shared Function MobileLocationInsert(ByVal strLocationCode As String, ByVal intSiteID As Long) As Boolean
+        Dim bolReturn As Boolean
+        Dim objTran As New DeklaritTransaction
+        Dim ds As New eaMobileNewLocationDataSet
+        Dim adp As New eaMobileNewLocationDataAdapter
+
+        Try
+            ds.eaMobileNewLocation.AddeaMobileNewLocationRow(strLocationCode, intSiteID)
+            adp.Update(ds)
+            objTran.Commit()
+            bolReturn = True
+
+        Catch ex As Exception
+            bolReturn = False
+            LogError("MobileLocationInsert " & ex.Message)
+        Finally
+            ds.Dispose()
+            objTran.Dispose()
+        End Try
+
+        Return bolReturn
+    End Function
+
+    ''' <summary>
+    ''' Returns False when the ID has no staged row.
+    ''' </summary>
+    Public Shared Function MobileLocationDelete(ByVal intMobileNewLocationID As Long) As Boolean
+        Dim bolReturn As Boolean = True
+        Dim ds As New eaMobileNewLocationDataSet
+        Dim adp As New eaMobileNewLocationDataAdapter
+        Try
+            adp.Fill(ds, intMobileNewLocationID)
+
+            ds.eaMobileNewLocation(0).Delete()
+            adp.Update(ds)
+
+        Catch ex As Exception
+            bolReturn = False
+            LogError("MobileLocationDelete " & ex.Message)
+        End Try
+        Return bolReturn
+    End Function
+
+    ''' <summary>
+    ''' Three columns: 0 MobileNewLocationCode, 1 SiteName (DBNull when the site is unknown),
+    ''' 2 MobileNewLocationID, the key MobileLocationDelete takes.
+    ''' </summary>
+    Public Shared Function LocationMobileGetDataset() As DataSet
+        Dim objDataSet As DataSet
+
+        Try
+            objDataSet = New DataSet
+            FillSelect(objDataSet, "SELECT eaMobileNewLocation.MobileNewLocationCode, eaSite.SiteName, eaMobileNewLocation.MobileNewLocationID" & _
+                       " FROM eaMobileNewLocation LEFT JOIN eaSite ON eaMobileNewLocation.SiteID = eaSite.SiteID")
+
+        Catch ex As Exception
+            LogError("LocationMobileGetDataset " & ex.Message)
+        End Try
+
+        Return objDataSet
+    End Function
+
+#End Region
+
+#Region "Mobile - New Asset Type"
+
+    ''' <summary>
+    ''' Stages an asset type the handheld created; the category is the desktop's AssetCategoryID,
+    ''' which the handheld got from the category export.
+    ''' </summary>
+    Public Shared Function AssetTypeMobileInsert(ByVal strAssetTypeCode As String, ByVal strAssetTypeDescription As String, ByVal intCODuration As Integer, ByVal intCategoryID As Long) As Boolean
+        Dim bolReturn As Boolean
+        Dim objTran As New DeklaritTransaction
+        Dim ds As New eaMobileNewAssetTypeDataSet
+        Dim adp As New eaMobileNewAssetTypeDataAdapter
+
+        Try
+            ds.eaMobileNewAssetType.AddeaMobileNewAssetTypeRow(strAssetTypeCode, strAssetTypeDescription, intCODuration, intCategoryID)
+            adp.Update(ds)
+            objTran.Commit()
+            bolReturn = True
+
+        Catch ex As Exception
+            bolReturn = False
+            LogError("AssetTypeMobileInsert " & ex.Message)
+        Finally
+            ds.Dispose()
+            objTran.Dispose()
+        End Try
+
+        Return bolReturn
+    End Function
+
+    ''' <summary>
+    ''' Returns False when the ID has no staged row.
+    ''' </summary>
+    Public Shared Function MobileAssetTypeDelete(ByVal intMobileNewAssetTypeID As Long) As Boolean
+        Dim bolReturn As Boolean = True
+        Dim ds As New eaMobileNewAssetTypeDataSet
+        Dim adp As New eaMobileNewAssetTypeDataAdapter
+        Try
+            adp.Fill(ds, intMobileNewAssetTypeID)
+
+            ds.eaMobileNewAssetType(0).Delete()
+            adp.Update(ds)
+
+        Catch ex As Exception
+            bolReturn = False
+            LogError("MobileAssetTypeDelete " & ex.Message)
+        End Try
+        Return bolReturn
+    End Function
+
+    ''' <summary>
+    ''' Five columns: 0 code, 1 description, 2 check-out duration, 3 the category's description,
+    ''' 4 MobileNewAssetTypeID, the key MobileAssetTypeDelete takes. Code and description match
+    ''' from their start; empty texts list all.
+    ''' </summary>
+    Public Shared Function AssetTypeMobileGetDataset(ByVal strAssetTypeCode As String, ByVal strAssetTypeDescription As String) As DataSet
+        Dim objDataSet As DataSet
+
+        Try
+            objDataSet = New DataSet
+            FillSelect(objDataSet, "SELECT eaMobileNewAssetType.MobileNewAssetTypeCode, eaMobileNewAssetType.MobileNewAssetTypeDescription, eaMobileNewAssetType.MobileNewAssetTypeCODuration," & _
+                       " eaAssetCategory.AssetCategoryDescription, eaMobileNewAssetType.MobileNewAssetTypeID" & _
+                       " FROM eaMobileNewAssetType LEFT JOIN eaAssetCategory ON eaMobileNewAssetType.AssetCategoryID = eaAssetCategory.AssetCategoryID" & _
+                       " WHERE eaMobileNewAssetType.MobileNewAssetTypeCode LIKE CONCAT(@p0, '%') AND eaMobileNewAssetType.MobileNewAssetTypeDescription LIKE CONCAT(@p1, '%')", _
+                       strAssetTypeCode, strAssetTypeDescription)
+
+        Catch ex As Exception
+            LogError("AssetTypeMobileGetDataset " & ex.Message)
+        End Try
+
+        Return objDataSet
+    End Function
+
+#End Region
+
+#Region "Mobile - Edit Asset"
+
+    ''' <summary>
+    ''' Stages an asset the handheld edited, by its codes as the handheld holds them.
+    ''' </summary>
+    Public Shared Function AssetMobileInsert(ByVal strAssetNo As String, ByVal strAssetTypeCode As String, ByVal strSiteCode As String, ByVal strLocationCode As String, _
+                                             ByVal strDescription As String, ByVal strSerialNo As String, ByVal strDepartmentCode As String) As Boolean
+        Dim bolReturn As Boolean
+        Dim objTran As New DeklaritTransaction
+        Dim ds As New eaMobileEditAssetDataSet
+        Dim adp As New eaMobileEditAssetDataAdapter
+
+        Try
+            ds.eaMobileEditAsset.AddeaMobileEditAssetRow(strAssetNo, strAssetTypeCode, strSiteCode, strLocationCode, strDescription, strSerialNo, strDepartmentCode)
+            adp.Update(ds)
+            objTran.Commit()
+            bolReturn = True
+
+        Catch ex As Exception
+            bolReturn = False
+            LogError("AssetMobileInsert " & ex.Message)
+        Finally
+            ds.Dispose()
+            objTran.Dispose()
+        End Try
+
+        Return bolReturn
+    End Function
+
+    ''' <summary>
+    ''' Returns False when the ID has no staged row.
+    ''' </summary>
+    Public Shared Function MobileAssetDelete(ByVal intMobileEditAssetID As Long) As Boolean
+        Dim bolReturn As Boolean = True
+        Dim ds As New eaMobileEditAssetDataSet
+        Dim adp As New eaMobileEditAssetDataAdapter
+        Try
+            adp.Fill(ds, intMobileEditAssetID)
+
+            ds.eaMobileEditAsset(0).Delete()
+            adp.Update(ds)
+
+        Catch ex As Exception
+            bolReturn = False
+            LogError("MobileAssetDelete " & ex.Message)
+        End Try
+        Return bolReturn
+    End Function
+
+    ''' <summary>
+    ''' The staged assets in eaMobileEditAsset's column order: 0 ID, 1 AssetNo, 2 type code, 3 site,
+    ''' 4 location, 5 description, 6 serial number, 7 department. An empty AssetNo lists all.
+    ''' </summary>
+    Public Shared Function AssetMobileGetDataset(ByVal strAssetNo As String) As DataSet
+        Dim objDataSet As DataSet
+
+        Try
+            objDataSet = New eaMobileEditAssetDataSet
+            FillSelect(objDataSet, "SELECT * FROM eaMobileEditAsset WHERE (@p0 = '' OR MobileEditAssetNo = @p0)", strAssetNo)
+
+        Catch ex As Exception
+            LogError("AssetMobileGetDataset " & ex.Message)
+        End Try
+
+        Return objDataSet
+    End Function
+
+#End Region
+
 #Region "Mobile - Move"
 
     Public Shared Function MobileMoveGetDataset(ByVal strAssetNo As String) As DataSet

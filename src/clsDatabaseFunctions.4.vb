@@ -87,6 +87,163 @@ Partial Public Class clsDatabaseFunctions
     End Function
 #End Region
 
+#Region "Configuration Functions"
+    ''' <summary>
+    ''' The configuration rows whose key starts with strKey ("UserDefined" gives UserDefined1 to
+    ''' UserDefined15): ConfigurationKey, ConfigurationValue, ConfigurationPC.
+    ''' </summary>
+    Public Shared Function ConfigurationGetDataset(ByVal strKey As String) As DataSet
+        Try
+            ConfigurationGetDataset = New xConfigurationsDataSet
+            FillSelect(ConfigurationGetDataset, "SELECT * FROM xConfigurations WHERE ConfigurationKey LIKE CONCAT(@p0, '%')", strKey)
+
+        Catch ex As Exception
+            LogError("ConfigurationGetDataset " & ex.Message)
+        End Try
+
+    End Function
+
+    Public Shared Function ConfigurationInsert(ByVal strKey As String, ByVal strValue As String, ByVal strPC As String) As Boolean
+        Dim trans As New DeklaritTransaction
+        Dim dsConfiguration As New xConfigurationsDataSet
+        Dim daConfiguration As New xConfigurationsDataAdapter
+
+        Try
+            ' The key is the primary key, so an existing key makes the insert fail with False.
+            dsConfiguration.xConfigurations.AddxConfigurationsRow(strKey, strValue, strPC)
+            daConfiguration.Update(dsConfiguration)
+            trans.Commit()
+            ConfigurationInsert = True
+
+        Catch ex As Exception
+            ConfigurationInsert = False
+            LogError("ConfigurationInsert " & ex.Message)
+        Finally
+            dsConfiguration.Dispose()
+            trans.Dispose()
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Sets value and PC of the row with this key. An unknown key returns False.
+    ''' </summary>
+    Public Shared Function ConfigurationUpdate(ByVal strKey As String, ByVal strValue As String, ByVal strPC As String) As Boolean
+        Dim trans As New DeklaritTransaction
+        Dim dsConfiguration As New xConfigurationsDataSet
+        Dim daConfiguration As New xConfigurationsDataAdapter
+
+        Try
+            daConfiguration.Fill(dsConfiguration, strKey)
+            dsConfiguration.xConfigurations(0).ConfigurationValue = strValue
+            dsConfiguration.xConfigurations(0).ConfigurationPC = strPC
+            daConfiguration.Update(dsConfiguration)
+            trans.Commit()
+            ConfigurationUpdate = True
+
+        Catch ex As Exception
+            ConfigurationUpdate = False
+            LogError("ConfigurationUpdate " & ex.Message)
+        Finally
+            dsConfiguration.Dispose()
+            trans.Dispose()
+        End Try
+
+    End Function
+
+    Public Shared Function DefaultInsert(ByVal strKey As String, ByVal strValue As String) As Boolean
+        Dim trans As New DeklaritTransaction
+        Dim dsDefaults As New xDefaultsDataSet
+        Dim daDefaults As New xDefaultsDataAdapter
+
+        Try
+            dsDefaults.xDefaults.AddxDefaultsRow(strKey, strValue)
+            daDefaults.Update(dsDefaults)
+            trans.Commit()
+            DefaultInsert = True
+
+        Catch ex As Exception
+            DefaultInsert = False
+            LogError("DefaultInsert " & ex.Message)
+        Finally
+            dsDefaults.Dispose()
+            trans.Dispose()
+        End Try
+
+    End Function
+
+    Public Shared Function DefaultUpdate(ByVal intDefaultID As Long, ByVal strKey As String, ByVal strValue As String) As Boolean
+        Dim trans As New DeklaritTransaction
+        Dim dsDefaults As New xDefaultsDataSet
+        Dim daDefaults As New xDefaultsDataAdapter
+
+        Try
+            daDefaults.Fill(dsDefaults, intDefaultID)
+            dsDefaults.xDefaults(0).DefaultKey = strKey
+            dsDefaults.xDefaults(0).DefaultValue = strValue
+            daDefaults.Update(dsDefaults)
+            trans.Commit()
+            DefaultUpdate = True
+
+        Catch ex As Exception
+            DefaultUpdate = False
+            LogError("DefaultUpdate " & ex.Message)
+        Finally
+            dsDefaults.Dispose()
+            trans.Dispose()
+        End Try
+
+    End Function
+#End Region
+
+#Region "License Functions"
+    ''' <summary>
+    ''' Licence rows (0 field, 1 value, both encrypted) whose field is strField and whose value
+    ''' contains strValue; an empty argument matches any. The comparison is case-sensitive, as the
+    ''' encrypted texts are.
+    ''' </summary>
+    Public Shared Function LicenseGetDataset(ByVal strField As String, ByVal strValue As String) As DataSet
+        Try
+            LicenseGetDataset = New xLicensesDataSet
+            FillSelect(LicenseGetDataset, "SELECT * FROM xLicenses WHERE (@p0 = '' OR LicenseField = BINARY @p0) AND (@p1 = '' OR INSTR(BINARY LicenseValue, @p1) > 0)", strField, strValue)
+
+        Catch ex As Exception
+            LogError("LicenseGetDataset " & ex.Message)
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Stores strValue under strField: the field's row is updated when there is one, else a row is
+    ''' added, so a renewed key leaves one row per field for CheckNumberOfPCs to find.
+    ''' </summary>
+    Public Shared Function LicenseInsert(ByVal strField As String, ByVal strValue As String) As Boolean
+        Dim trans As New DeklaritTransaction
+        Dim dsLicense As New xLicensesDataSet
+        Dim daLicense As New xLicensesDataAdapter
+
+        Try
+            FillSelect(dsLicense, "SELECT * FROM xLicenses WHERE LicenseField = BINARY @p0", strField)
+            If dsLicense.xLicenses.Rows.Count > 0 Then
+                dsLicense.xLicenses(0).LicenseValue = strValue
+            Else
+                dsLicense.xLicenses.AddxLicensesRow(strField, strValue)
+            End If
+            daLicense.Update(dsLicense)
+            trans.Commit()
+            LicenseInsert = True
+
+        Catch ex As Exception
+            LicenseInsert = False
+            LogError("LicenseInsert " & ex.Message)
+        Finally
+            dsLicense.Dispose()
+            trans.Dispose()
+        End Try
+
+    End Function
+#End Region
+
 #Region "Depreciation Functions"
     ''' <summary>
     ''' Returns the depreciation view rows for one asset. On failure the error is logged and the

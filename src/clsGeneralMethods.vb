@@ -1063,7 +1063,7 @@ Public Class clsGeneralMethods
                 MyAdapter.Update(MyDataSet)
                 MyDataSet.Dispose()
 
-                clsDatabaseFunctions.MobileDisposeDelete(eaDataRow("MobileMaintenanceID"))
+                clsDatabaseFunctions.MobileMaintenanceDelete(eaDataRow("MobileMaintenanceID"))
 
             Next
 
@@ -1548,13 +1548,13 @@ Public Class clsGeneralMethods
         intRowsAffected = 0
 
         Try
-            Using SQLConnection As New SqlConnection(strSQLConnString)
-                Dim command As New SqlCommand(strQuery, SQLConnection)
+            Using SQLConnection As New MySqlConnector.MySqlConnection(strSQLConnString)
+                Dim command As New MySqlConnector.MySqlCommand(SqlTranslate.ToMariaDB(strQuery), SQLConnection)
 
                 command.Connection.Open()
                 intRowsAffected = command.ExecuteNonQuery()
             End Using
-        Catch e As SqlException
+        Catch e As MySqlConnector.MySqlException
             ' Only SqlException is rewrapped, which loses its type and error number. Other
             ' exceptions reach the caller unchanged.
             Throw New Exception(e.Message)
@@ -1569,18 +1569,18 @@ Public Class clsGeneralMethods
 
         Dim strSQLConnString As String
         strSQLConnString = System.Configuration.ConfigurationManager.AppSettings("ConnectionString")
-        Dim sqlConn As SqlConnection
-        Dim sqlDa As SqlDataAdapter
+        Dim sqlConn As MySqlConnector.MySqlConnection
+        Dim sqlDa As MySqlConnector.MySqlDataAdapter
 
         Try
-            sqlConn = New SqlConnection(strSQLConnString)
+            sqlConn = New MySqlConnector.MySqlConnection(strSQLConnString)
             Dim dsReturnDataset As New DataSet
-            sqlDa = New SqlDataAdapter(strQuery, sqlConn)
+            sqlDa = New MySqlConnector.MySqlDataAdapter(SqlTranslate.ToMariaDB(strQuery), sqlConn)
             ' The result table is named strTable.
             sqlDa.Fill(dsReturnDataset, strTable)
             Return dsReturnDataset
 
-        Catch e As SqlException
+        Catch e As MySqlConnector.MySqlException
             Throw New Exception(e.Message)
         Finally
             sqlDa.Dispose()

@@ -3,7 +3,7 @@ Imports System.IO.Ports
 ''' Summary description for clsReadRFiD
 ''' </summary>
 Public Class clsReadRFiD
-    Private WithEvents commPort As New SerialPort()
+    Private WithEvents commPort As New SerialPortStandIn()
 
     Private strSerialPortName As String
 

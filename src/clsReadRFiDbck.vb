@@ -1,7 +1,7 @@
 Imports System.IO.Ports
 
 Public Class clsReadRFiDbck
-    Private WithEvents commPort As New SerialPort()
+    Private WithEvents commPort As New SerialPortStandIn()
 
     Private strSerialPortName As String
 

@@ -3,7 +3,7 @@ Imports System.Threading
 
 Public Class clsScannerSerialPort
 #Region "commPort"
-    Private WithEvents commPort As New System.IO.Ports.SerialPort
+    Private WithEvents commPort As New SerialPortStandIn
 #End Region
 
 #Region "Variblesdeclaration"

@@ -2,7 +2,7 @@ Imports System.IO.Ports
 Imports System.Threading
 
 Public Class clsSerialPort
-    Private WithEvents commPort As New System.IO.Ports.SerialPort
+    Private WithEvents commPort As New SerialPortStandIn
 
     Private strSerialPortName As String
     Private strSerialBaudRate As String

@@ -9,8 +9,9 @@ Public Class frmAssetAttachmentEdit
             If intID = Nothing Then
                 Exit Sub
             End If
-            Dim MyDataset As DataSet = New DataSet
-            MyDataset = clsDatabaseFunctions.ContactAttachmentGetDataset(intID)
+            Dim MyDataset As DataSet = New ValtatiaAsset.eaAssetAttachmentDataSet
+            Dim MyAdapter As New ValtatiaAsset.eaAssetAttachmentDataAdapter
+            MyAdapter.Fill(MyDataset, intID)
             If MyDataset.Tables(0).Rows.Count > 0 Then
                 txtFileName.Text = MyDataset.Tables(0).Rows(0).Item("AssetAttachmentFileName")
                 cmdType.Value = MyDataset.Tables(0).Rows(0).Item("AssetAttachmentTypeID")
@@ -76,7 +77,7 @@ Public Class frmAssetAttachmentEdit
         Try
             ' Types are bound first so the type set in PopulateForm can match a loaded row.
             PopulateAttachmentType()
-            PopulateForm(ApplicationVariables.gAttachmentForeignID)
+            PopulateForm(ApplicationVariables.gAssetAttachmentID)
         Catch ex As Exception
             MessageBox.Show("" & ex.Message)
         End Try

@@ -81,7 +81,7 @@ Partial Public Class frmAssetEdit
                 If CheckDepreciation(gAssetID) = 0 Then
                     clsDatabaseFunctions.DepreciationInsert(txtDepreciationPO.Text, gAssetID, cePurchaseCost.Value, ceSalvageValue.Value, calPurchaseDate.Value, intPeriod, ceCurrentValue.Value)
                 Else
-                    clsDatabaseFunctions.DepreciationUpdate(txtDepreciationPO.Text, gAssetID, cePurchaseCost.Value, ceSalvageValue.Value, calPurchaseDate.Value, intPeriod, ceCurrentValue.Value)
+                    clsDatabaseFunctions.DepreciationUpdate(txtDepreciationPO.Text, CheckDepreciation(gAssetID), cePurchaseCost.Value, ceSalvageValue.Value, calPurchaseDate.Value, intPeriod, ceCurrentValue.Value)
                 End If
 
             End If
@@ -296,7 +296,7 @@ Partial Public Class frmAssetEdit
                 Exit Sub
             End If
 
-            Dim myData As DataSet = clsDatabaseFunctions.TransactionGetDataset(1, gAssetID)
+            Dim myData As DataSet = clsDatabaseFunctions.TransactionGetDataset(clsDatabaseFunctions.getTransactionTypeID(1), gAssetID)
 
             dgMaintenanceHistory.DataSource = myData.Tables(0)
             dgMaintenanceHistory.DataBind()

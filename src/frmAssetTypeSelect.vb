@@ -164,6 +164,7 @@ Public Class frmAssetTypeSelect
                             gAssetTypeID = 0
                             Dim frmTypeEdit As New frmAssetTypeEdit
                             frmTypeEdit.ShowDialog()
+                            gAssetTypeID = 0
                             ' Reloads with empty filters, so the filter boxes are not reapplied
                             ' after adding.
                             PopulateDG("", "", "")

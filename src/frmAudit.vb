@@ -411,10 +411,6 @@ Public Class frmAudit
 
             da.Fill(ds, intAssetID)
 
-            'update asset
-            ds.eaAsset(0).LocationID = CLng(cbLocation.Value)
-            da.Update(ds)
-
             clsDatabaseFunctions.DiscrepancyDeleteByAssetNo(strAssetNo, CLng(cbLocation.Value))
 
             doMovement(intAssetID)

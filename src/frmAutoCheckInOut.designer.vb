@@ -60,6 +60,8 @@ Partial Class frmAutoCheckInOut
         Dim Appearance29 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance30 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance31 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim UltraExplorerBarGroup1 As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarGroup = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarGroup
+        Dim UltraExplorerBarItem1 As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
         Me.UltraGroupBox2 = New Infragistics.Win.Misc.UltraGroupBox
         Me.dg = New Infragistics.Win.UltraWinGrid.UltraGrid
         Me.UltraGroupBox1 = New Infragistics.Win.Misc.UltraGroupBox
@@ -84,6 +86,7 @@ Partial Class frmAutoCheckInOut
         Me.UltraLabel5 = New Infragistics.Win.Misc.UltraLabel
         Me.txtNotes = New Infragistics.Win.UltraWinEditors.UltraTextEditor
         Me.UltraLabel7 = New Infragistics.Win.Misc.UltraLabel
+        Me.UltraExplorerBar1 = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar
         CType(Me.UltraGroupBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UltraGroupBox2.SuspendLayout()
         CType(Me.dg, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -99,6 +102,7 @@ Partial Class frmAutoCheckInOut
         CType(Me.osCheckedOutTo, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.calDateDue, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtNotes, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.UltraExplorerBar1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'UltraGroupBox2
@@ -474,12 +478,28 @@ Partial Class frmAutoCheckInOut
         Me.UltraLabel7.TabIndex = 4
         Me.UltraLabel7.Text = "Notes:"
         '
+        'UltraExplorerBar1
+        '
+        Me.UltraExplorerBar1.Dock = System.Windows.Forms.DockStyle.Right
+        UltraExplorerBarItem1.Key = "Check Out"
+        UltraExplorerBarItem1.Text = "Check Out"
+        UltraExplorerBarGroup1.Items.AddRange(New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem() {UltraExplorerBarItem1})
+        UltraExplorerBarGroup1.Key = "Check Out"
+        UltraExplorerBarGroup1.Text = "Check Out"
+        Me.UltraExplorerBar1.Groups.AddRange(New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarGroup() {UltraExplorerBarGroup1})
+        Me.UltraExplorerBar1.Location = New System.Drawing.Point(1197, 0)
+        Me.UltraExplorerBar1.Name = "UltraExplorerBar1"
+        Me.UltraExplorerBar1.Size = New System.Drawing.Size(144, 661)
+        Me.UltraExplorerBar1.Style = Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarStyle.Listbar
+        Me.UltraExplorerBar1.TabIndex = 41
+        '
         'frmAutoCheckInOut
         '
         Me.AcceptButton = Me.btnSearch
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1197, 661)
+        Me.ClientSize = New System.Drawing.Size(1341, 661)
+        Me.Controls.Add(Me.UltraExplorerBar1)
         Me.Controls.Add(Me.UltraGroupBox2)
         Me.Controls.Add(Me.UltraGroupBox1)
         Me.Controls.Add(Me.gbFilter)
@@ -508,6 +528,7 @@ Partial Class frmAutoCheckInOut
         CType(Me.osCheckedOutTo, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.calDateDue, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtNotes, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.UltraExplorerBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
@@ -535,4 +556,5 @@ Partial Class frmAutoCheckInOut
     Friend WithEvents txtNotes As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents UltraLabel7 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents lblStatus As System.Windows.Forms.Label
+    Friend WithEvents UltraExplorerBar1 As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar
 End Class

@@ -11,6 +11,7 @@ Public Class frmAutoCheckInOut
     ''' Every asset code searched since the last reset, joined with "::".
     ''' </summary>
     Private strSearcAssetNo As String
+    Private boolDisplayStatuse As Boolean
 #End Region
 
 #Region "ScannerMonitor Thread"
@@ -85,7 +86,7 @@ Public Class frmAutoCheckInOut
     ''' Column indexes follow the SELECT order: 0 AssetID and 8 AssetIsDisposed are hidden, 9 is
     ''' AssetIsCheckedOut and 10 is the added Selected flag. Only Selected is left editable.
     ''' </summary>
-    Private Sub dg_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub dg_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles dg.InitializeLayout
         Try
             dg.DisplayLayout.BorderStyle = CType(11, Infragistics.Win.UIElementBorderStyle)
             dg.DisplayLayout.Bands(0).Override.AllowUpdate = Infragistics.Win.DefaultableBoolean.True
@@ -241,7 +242,7 @@ Public Class frmAutoCheckInOut
     ''' <summary>
     ''' Column 0 is the first name that doCheckOut reads. The combo text shows ContactLastName.
     ''' </summary>
-    Private Sub cbCheckedOutTo_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cbCheckedOutTo_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cbCheckedOutTo.InitializeLayout
         cbCheckedOutTo.DisplayLayout.Bands(0).Columns(0).Width = 150
         cbCheckedOutTo.DisplayLayout.Bands(0).Columns(0).Header.Caption = "First Name"
         cbCheckedOutTo.DisplayLayout.Bands(0).Columns(1).Width = 150
@@ -259,7 +260,7 @@ Public Class frmAutoCheckInOut
     ''' reset to 0 after use so a later open cannot reuse it. The customer ID is also cleared before
     ''' its dialog opens.
     ''' </summary>
-    Private Sub btnAssignedTo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAssignedTo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAssignedTo.Click
         If osCheckedOutTo.Value = "Employee" Then
             Dim frmSelect As New frmEmployeeSelect
             frmSelect.ShowDialog()
@@ -280,7 +281,7 @@ Public Class frmAutoCheckInOut
     End Sub
 
 #Region "Grid Navigation"
-    Private Sub btnGridStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnGridStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGridStart.Click
         Try
             ' With one row or none the buttons do nothing. The position text is 1-based, so row
             ' index 0 of 5 shows "1 of 5".
@@ -294,7 +295,7 @@ Public Class frmAutoCheckInOut
         End Try
     End Sub
 
-    Private Sub btnGridPrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnGridPrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGridPrevious.Click
         Try
             If dg.Rows.Count > 1 Then
                 dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.AboveRow)
@@ -305,7 +306,7 @@ Public Class frmAutoCheckInOut
         End Try
     End Sub
 
-    Private Sub btnGridNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnGridNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGridNext.Click
         Try
             If dg.Rows.Count > 1 Then
                 dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.BelowRow)
@@ -316,7 +317,7 @@ Public Class frmAutoCheckInOut
         End Try
     End Sub
 
-    Private Sub btnGridFinalRecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnGridFinalRecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGridFinalRecord.Click
         Try
             If dg.Rows.Count > 1 Then
                 dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.LastRowInGrid)
@@ -335,7 +336,7 @@ Public Class frmAutoCheckInOut
     Private Sub btnAsset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         strSearcAssetNo = ""
         PopulateDG("WelledorAssetSystem", False, False)
     End Sub
@@ -453,7 +454,7 @@ Public Class frmAutoCheckInOut
     ''' <summary>
     ''' The text is cleared so a name from the other list does not stay shown.
     ''' </summary>
-    Private Sub osCheckedOutTo_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub osCheckedOutTo_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles osCheckedOutTo.ValueChanged
         PopulateCheckedOutTo()
         cbCheckedOutTo.Text = ""
 
@@ -464,7 +465,7 @@ Public Class frmAutoCheckInOut
     ''' <summary>
     ''' Validation runs once, then each row marked Selected is checked out by its AssetID in cell 0.
     ''' </summary>
-    Private Sub UltraExplorerBar1_ItemClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinExplorerBar.ItemEventArgs)
+    Private Sub UltraExplorerBar1_ItemClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinExplorerBar.ItemEventArgs) Handles UltraExplorerBar1.ItemClick
         Try
             Select Case e.Item.Text
                 Case "Check Out"
@@ -475,11 +476,11 @@ Public Class frmAutoCheckInOut
                                 lngAssetID = CLng(row.Cells.Item(0).Value)
                                 doCheckOut(lngAssetID)
                                 lblStatus.Visible = True
-                                ClearFields()
 
                             End If
 
                         Next
+                        ClearFields()
                     End If
             End Select
         Catch ex As Exception
@@ -530,7 +531,6 @@ Public Class frmAutoCheckInOut
     ''' </summary>
     Private Sub DataCapture(ByVal strAssetCode As String)
         Try
-            Dim boolDisplayStatuse As Boolean
             If LCase(strAssetCode) = "setup" Then
                 Dim ScaanerSerialPortConfiguration As New frmScannerSerialPortConfiguration
                 ScaanerSerialPortConfiguration.ShowDialog()
@@ -541,11 +541,11 @@ Public Class frmAutoCheckInOut
                     If LCase(strAssetCode) = "check out" Then
                         intMode = 1
                         Me.Text = "Auto Mode : Check Out"
-                        boolDisplayStatuse = True
+                        boolDisplayStatuse = False
                     ElseIf LCase(strAssetCode) = "check in" Then
                         intMode = 2
                         Me.Text = "Auto Mode : Check In"
-                        boolDisplayStatuse = False
+                        boolDisplayStatuse = True
                     Else
                         If intMode = -1 Then
                             MessageBox.Show("Need to select Action")

@@ -43,8 +43,8 @@ Public Class frmCompanySelect
 
    Private Sub PopulateCombo()
       Try
-         Dim ds As New ExistcoAsset.xCompanyTypesDataSet
-         Dim da As New ExistcoAsset.xCompanyTypesDataAdapter
+         Dim ds As New ValtatiaAsset.xCompanyTypesDataSet
+         Dim da As New ValtatiaAsset.xCompanyTypesDataAdapter
 
          da.Fill(ds)
          Me.cmbTypes.DataSource = ds

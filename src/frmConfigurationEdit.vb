@@ -71,7 +71,7 @@ Public Class frmConfigurationEdit
                     intRet = MsgBox("Warning : Altering this will erase any previous attachments saved. Continue?", MsgBoxStyle.OkCancel, "Configuration Details")
                     If intRet = vbOK Then
                         Call clsDatabaseFunctions.ConfigurationUpdate(txtKey.Text, txtValue.Text, txtPC.Text)
-                        ConfigurationManager.AppSettings("FileShare") = txtValue.Text
+                        ValtatiaAssetBusinessFramework.clsAppconfigSettings.WriteSetting("FileShare", txtValue.Text)
                     End If
                 Else
                     intRet = MsgBox("Configuration Key already exist, do you want to update Configuration details?", MsgBoxStyle.OkCancel, "Configuration Details")

@@ -8,8 +8,9 @@ Public Class frmContactAttachmentEdit
             ' An ID of zero means a new attachment, so the fields stay blank.
             If intID = 0 Then Exit Sub
 
-            Dim ds As New DataSet
-            ds = clsDatabaseFunctions.ContactAttachmentGetDataset(intID)
+            Dim ds As New ValtatiaAsset.xContactAttachmentDataSet
+            Dim da As New ValtatiaAsset.xContactAttachmentDataAdapter
+            da.Fill(ds, intID)
 
             If ds.Tables(0).Rows.Count > 0 Then
                 ' A null AttachmentFileName makes CStr throw; the Catch below shows the message
@@ -70,7 +71,7 @@ Public Class frmContactAttachmentEdit
             ' The type list must be bound before PopulateForm sets cmdType.Value, so the loaded
             ' AttachmentTypeID can match a row in the list.
             PopulateAttachmentType()
-            PopulateForm(gAttachmentForeignID)
+            PopulateForm(gContactAttachmentID)
 
         Catch ex As Exception
             MessageBox.Show("" & ex.Message)

@@ -257,6 +257,7 @@ Public Class frmContactEdit
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Try
+            gContactAttachmentID = 0
             Dim frm As New frmContactAttachmentEdit
             frm.ShowDialog()
             PopulateDataGrid(gContactID)

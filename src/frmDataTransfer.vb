@@ -104,7 +104,7 @@ Public Class frmDataTransfer
             Dim DataSet As DataSet = clsDatabaseFunctions.DepartmentGetDataset("")
             Me.cbDeptCode.DataSource = DataSet
             Me.cbDeptCode.ValueMember = "DepartmentID" 'if this is the same as the display member it shows the id instead
-            Me.cbDeptCode.DisplayMember = "DepartmentName" 'displays the ID even though youre setting ID
+            Me.cbDeptCode.DisplayMember = "DepartmentCode" 'displays the ID even though youre setting ID
             Me.cbDeptCode.DataBind()
         Catch ex As Exception
             MessageBox.Show("Error Populating PopulateDepartmentCode :" + ex.Message)

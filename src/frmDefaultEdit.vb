@@ -25,8 +25,8 @@ Public Class frmDefaultEdit
         Catch ex As Exception
             MessageBox.Show("Error Save\Exit " & ex.Message)
         End Try
-        ' Runs even after a failed check or an error, so the dialog then closes without saving.
-        Me.Close()
+        ' A failed check keeps the dialog open; after an error it closes without saving.
+        If ClassID = 0 Then Me.Close()
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click

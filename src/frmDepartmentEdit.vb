@@ -33,6 +33,8 @@ Public Class frmDepartmentEdit
             If ApplicationVariables.gDepartmentID = 0 Then
                 If ValidateDepartmentCode(txtDepartmentCode.Text) Then
                     clsDatabaseFunctions.DepartmentInsert(txtDepartmentCode.Text, txtDepartmentName.Text)
+                Else
+                    Exit Sub
                 End If
             Else
                 clsDatabaseFunctions.DepartmentUpdate(ApplicationVariables.gDepartmentID, txtDepartmentCode.Text, txtDepartmentName.Text)

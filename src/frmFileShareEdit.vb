@@ -60,7 +60,7 @@ Public Class frmFileShareEdit
                         'do nothing!
                     Case 1
                         clsDatabaseFunctions.ConfigurationUpdate(txtKey.Text, txtValue.Text, txtPC.Text)
-                        System.Configuration.ConfigurationManager.AppSettings("FileShare") = txtValue.Text
+                        ValtatiaAssetBusinessFramework.clsAppconfigSettings.WriteSetting("FileShare", txtValue.Text)
                 End Select
 
             End If

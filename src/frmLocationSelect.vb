@@ -80,6 +80,7 @@ Public Class frmLocationSelect
                             ApplicationVariables.gLocationID = 0
                             Dim frm As New frmLocationEdit
                             frm.ShowDialog()
+                            ApplicationVariables.gLocationID = 0
                             PopulateDG("")
 
                         Case "Exit"

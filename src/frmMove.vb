@@ -332,7 +332,7 @@ Public Class frmMove
         End Try
     End Sub
 
-    Private Sub cbDepartment_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cbDepartment_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cbDepartment.InitializeLayout
         Me.cbDepartment.DisplayLayout.Bands(0).Columns(0).Width = 0
         Me.cbDepartment.DisplayLayout.Bands(0).Columns(0).Hidden = True
         Me.cbDepartment.DisplayLayout.Bands(0).Columns(1).Width = 100
@@ -696,7 +696,7 @@ Public Class frmMove
             End Select
             ' The grid is reloaded and the target boxes cleared for any clicked item, not only
             ' Move. The unticked reload drops all ticks.
-            PopulateDG(Me.cbLocation.Text, Me.cbSite.Text, "CyrofenAssetSystem", Me.cbDepartment.Text, "", Me.txtAsset.Text, Me.cbType.Text, False)
+            PopulateDG(Me.cbLocation.Text, Me.cbSite.Text, "", Me.cbDepartment.Text, "", strSearchData, Me.cbType.Text, False)
             Clearfields()
         Catch ex As Exception
             MessageBox.Show("Error Action Bar " & ex.Message)

@@ -65,6 +65,7 @@ Public Class frmRestartScreen
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        trm.Enabled = False
         Me.Close()
     End Sub
 #End Region

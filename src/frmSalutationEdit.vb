@@ -7,7 +7,7 @@ Public Class frmSalutationEdit
     Private Function ValidateData(ByVal strData) As Boolean
         Try
             Dim ds As DataSet
-            ds = SalutationGetDataset(strData)
+            ds = clsDatabaseFunctions.SalutationGetDataset(strData)
             If ds.Tables(0).Rows.Count >= 1 Then
                 Return True
             Else
@@ -29,9 +29,9 @@ Public Class frmSalutationEdit
             ' A zero gSalutationID means a new salutation is inserted; any other value updates
             ' that record.
             If gSalutationID = 0 Then
-                SalutationInsert(txtSalutation.Text)
+                clsDatabaseFunctions.SalutationInsert(txtSalutation.Text)
             Else
-                SalutationUpdate(gSalutationID, txtSalutation.Text.Trim())
+                clsDatabaseFunctions.SalutationUpdate(gSalutationID, txtSalutation.Text.Trim())
             End If
             ' Reached only if the save did not throw, so a failed save leaves the dialog open.
             Me.Close()

@@ -227,45 +227,44 @@ Public Class frmSerialPortConfiguration
 				MessageBox.Show("You have not selected a serial port.", "Serial Port Name", MessageBoxButtons.OK, MessageBoxIcon.Error)
 				Return
 			Else
-                WriteSetting("SerialPortName", cmbPortName.Text)
+                WriteSetting("RFiDPortName", cmbPortName.Text)
 			End If
 
             If String.IsNullOrEmpty(cmbBaudRate.Text) Then
                 MessageBox.Show("You have not selected a serial baud rate.", "Baud Rate", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             Else
-                WriteSetting("SerialBaudRate", cmbBaudRate.Text)
+                WriteSetting("RFiDBaudRate", cmbBaudRate.Text)
             End If
 
             If String.IsNullOrEmpty(cmbDataBits.Text) Then
                 MessageBox.Show("You have not selected a serial data bit.", "Data Bit", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             Else
-                ' The key is spelled "SerialDatabit" and parity uses "Parity" with no "Serial"
-                ' prefix. ReadSettings uses the same spellings, so renaming a key here means
-                ' renaming it there too.
-                WriteSetting("SerialDatabit", cmbDataBits.Text)
+                ' The keys are the RFiD* ones that clsReadRFiD reads. ReadSettings uses the same
+                ' spellings, so renaming a key here means renaming it there too.
+                WriteSetting("RFiDDatabit", cmbDataBits.Text)
             End If
 
             If String.IsNullOrEmpty(cmbStopBits.Text) Then
                 MessageBox.Show("You have not selected a serial stop bit.", "Stop Bit", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             Else
-                WriteSetting("SerialStopBit", cmbStopBits.Text)
+                WriteSetting("RFiDStopBit", cmbStopBits.Text)
             End If
 
             If String.IsNullOrEmpty(cmbHandshake.Text) Then
                 MessageBox.Show("You have not selected a serial handshaking.", "Handshaking", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             Else
-                WriteSetting("SerialHandshake", cmbHandshake.Text)
+                WriteSetting("RFiDHandshake", cmbHandshake.Text)
             End If
 
             If String.IsNullOrEmpty(cmbParity.Text) Then
                 MessageBox.Show("You have not selected a serial parity.", "Parity", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             Else
-                WriteSetting("Parity", cmbParity.Text)
+                WriteSetting("RFiDParity", cmbParity.Text)
             End If
 
             ' The new values are not applied to this running session. Yes ends the whole
@@ -294,22 +293,22 @@ Public Class frmSerialPortConfiguration
             Dim strSerialHandshake As String
             Dim strParity As String
 
-			strSerialPortName = ReadSetting("SerialPortName")
+			strSerialPortName = ReadSetting("RFiDPortName")
 			cmbPortName.Text = strSerialPortName
 
-            strSerialBaudRate = ReadSetting("SerialBaudRate")
+            strSerialBaudRate = ReadSetting("RFiDBaudRate")
             cmbBaudRate.Text = strSerialBaudRate
 
-            strSerialDataBit = ReadSetting("SerialDatabit")
+            strSerialDataBit = ReadSetting("RFiDDatabit")
             cmbDataBits.Text = strSerialDataBit
 
-            strSerialStopBit = ReadSetting("SerialStopBit")
+            strSerialStopBit = ReadSetting("RFiDStopBit")
             cmbStopBits.Text = strSerialStopBit
 
-            strSerialHandshake = ReadSetting("SerialHandshake")
+            strSerialHandshake = ReadSetting("RFiDHandshake")
             cmbHandshake.Text = strSerialHandshake
 
-            strParity = ReadSetting("Parity")
+            strParity = ReadSetting("RFiDParity")
             cmbParity.Text = strParity
 
 		Catch ex As System.Exception

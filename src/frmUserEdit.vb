@@ -42,8 +42,8 @@ Public Class frmUserEdit
             If String.IsNullOrEmpty(strUsername) Then
                 ID = -1
             Else
-                Dim ds As New ExistcoAsset.vwUsersDataSet
-                Dim da As New ExistcoAsset.vwUsersDataAdapter
+                Dim ds As New ValtatiaAsset.vwUsersDataSet
+                Dim da As New ValtatiaAsset.vwUsersDataAdapter
 
                 da.Fill(ds, strUsername, "", True)
                 If ds.Tables(0).Rows.Count = 1 Then
@@ -70,8 +70,8 @@ Public Class frmUserEdit
     Private Sub PopulateForm(ByVal ID As Long)
         Try
             If ID = 0 Then Exit Sub
-            Dim ds As New ExistcoAsset.xUsersDataSet
-            Dim da As New ExistcoAsset.xUsersDataAdapter
+            Dim ds As New ValtatiaAsset.xUsersDataSet
+            Dim da As New ValtatiaAsset.xUsersDataAdapter
             da.Fill(ds, ID)
 
             If ds.Tables(0).Rows.Count = 1 Then

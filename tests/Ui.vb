@@ -69,7 +69,10 @@ Public Module Ui
 
     ''' <summary>A control of the form by its field name.</summary>
     Public Function Ctl(ByVal f As Object, ByVal strName As String) As Object
-        Return f.GetType.GetField(strName, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase).GetValue(f)
+        Const flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase
+        Dim prop As PropertyInfo = f.GetType.GetProperty(strName, flags)
+        If prop IsNot Nothing Then Return prop.GetValue(f, Nothing)
+        Return f.GetType.GetField(strName, flags).GetValue(f)
     End Function
 
 End Module

@@ -8,11 +8,12 @@
 '           Sub New() : MyBase.New("<T>", "<dbTable>", "<ColumnSpec>")
 '               ColumnSpec = "AssetID Long PK, AssetNo String, AssetIsDisposed Boolean, ..." (column order =
 '               table order; types: Long Integer Decimal Double Boolean Date String Bytes; "PK" = AUTO_INCREMENT
-'               primary key; "<dbTable>" = Nothing for a read-only query table)
+'               primary key, "KEY" = primary key the caller supplies; "<dbTable>" = Nothing for a read-only query table)
 '           Default ReadOnly Property Item(i) As <T>Row is inherited; Add<T>Row(...) = Return AddRowValues(a, b, ...)
+'               (values for every column but the AUTO_INCREMENT key, in column order)
 '       Class <T>Row : Inherits EntityRow
 '           Friend Sub New(rb As DataRowBuilder) : MyBase.New(rb)
-'           Property X As Long : Get Return GetValue(Of Long)("X") : Set SetValue("X", value)
+'           Property X As Long : Get Return GetValue(Of Long)("X") : Set Me("X") = value
 '   Public Class <Name>DataAdapter : Inherits TableDataAdapter(Of <Name>DataSet.<T>DataTable)
 '       Fill(ds), Fill(ds, id As Long) and Update(ds) are inherited; other Fill overloads:
 '       Public Overloads Function Fill(ds As DataSet, x As String) As Integer
@@ -22,8 +23,8 @@
 ' Adapters run on the current thread's open DeklaritTransaction (the innermost one) if there is one, otherwise on
 ' a connection of their own (autocommit). Fill appends rows (rows with the same primary key are refreshed).
 ' Update inserts Added rows (writing the new AUTO_INCREMENT id back), updates Modified rows by primary key,
-' deletes Deleted rows, then accepts the changes. A typed getter on DBNull throws StrongTypingException;
-' IsNull("X") / SetNull("X") come from EntityRow.
+' deletes Deleted rows, then accepts the changes. A typed getter on DBNull throws StrongTypingException
+' (check row.IsNull("X") or IsDBNull(Rows(0)("X")) first). Other SQL in the data layer: DataAccess.Run / NewCommand.
 Imports MySqlConnector
 
 Namespace ValtatiaAsset
@@ -148,10 +149,12 @@ Namespace ValtatiaAsset
                 If w(0) = "" Then Continue For
                 Dim c As DataColumn = Columns.Add(w(0), ClrType(w(1)))
                 DbColumns.Add(c)
-                If w.Length > 2 AndAlso w(2) = "PK" Then
-                    c.AutoIncrement = True
-                    c.AutoIncrementSeed = -1
-                    c.AutoIncrementStep = -1
+                If w.Length > 2 Then
+                    If w(2) = "PK" Then
+                        c.AutoIncrement = True
+                        c.AutoIncrementSeed = -1
+                        c.AutoIncrementStep = -1
+                    End If
                     KeyColumn = c
                     PrimaryKey = New DataColumn() {c}
                 End If
@@ -171,12 +174,12 @@ Namespace ValtatiaAsset
             End Select
         End Function
 
-        ' Adds a row with the values for the columns after the key column, in column order.
+        ' Adds a row with the values for the columns other than an AUTO_INCREMENT key, in column order.
         Protected Function AddRowValues(ParamArray values() As Object) As DataRow
             Dim r As DataRow = NewRow()
             Dim i As Integer = 0
             For Each c As DataColumn In DbColumns
-                If c Is KeyColumn Then Continue For
+                If c.AutoIncrement Then Continue For
                 If i >= values.Length Then Exit For
                 r(c) = If(values(i), DBNull.Value)
                 i += 1
@@ -226,18 +229,6 @@ Namespace ValtatiaAsset
             End If
             Return CType(v, T)
         End Function
-
-        Protected Sub SetValue(column As String, value As Object)
-            Me(column) = value
-        End Sub
-
-        Public Shadows Function IsNull(column As String) As Boolean
-            Return MyBase.IsNull(column)
-        End Function
-
-        Public Sub SetNull(column As String)
-            Me(column) = DBNull.Value
-        End Sub
     End Class
 
     ' Adapter for a read-only query: FillSql appends the rows of a SELECT to the dataset's TTable.
@@ -304,7 +295,7 @@ Namespace ValtatiaAsset
                     Dim sql As String
                     Select Case r.RowState
                         Case DataRowState.Added
-                            cols = table.DbColumns.Where(Function(c) c IsNot table.KeyColumn AndAlso Not IsDBNull(r(c))).ToList()
+                            cols = table.DbColumns.Where(Function(c) Not c.AutoIncrement AndAlso Not IsDBNull(r(c))).ToList()
                             sql = "INSERT INTO `" & table.DbTable & "` (" & String.Join(", ", cols.Select(Function(c) "`" & c.ColumnName & "`")) &
                                   ") VALUES (" & String.Join(", ", cols.Select(Function(c, i) "@p" & i)) & ")"
                         Case DataRowState.Modified
@@ -319,7 +310,7 @@ Namespace ValtatiaAsset
                     Using cmd As MySqlCommand = DataAccess.NewCommand(cn, tr, sql, cols.Select(Function(c) r(c)).ToArray())
                         If r.RowState <> DataRowState.Added Then cmd.Parameters.AddWithValue("@k", r(key, DataRowVersion.Original))
                         count += cmd.ExecuteNonQuery()
-                        If r.RowState = DataRowState.Added Then r(key) = cmd.LastInsertedId
+                        If r.RowState = DataRowState.Added AndAlso table.KeyColumn.AutoIncrement Then r(key) = cmd.LastInsertedId
                     End Using
                 Next
                 Return count

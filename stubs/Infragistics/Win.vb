@@ -68,34 +68,11 @@ Namespace Infragistics.Win
     Public Class ValueListItem
         Public Property DataValue As Object
         Public Property DisplayText As String
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal dataValue As Object, ByVal displayText As String)
-            Me.DataValue = dataValue
-            Me.DisplayText = displayText
-        End Sub
-
-        Public Overrides Function ToString() As String
-            Return DisplayText
-        End Function
     End Class
 
     Public Class ValueListItemsCollection
         Inherits List(Of ValueListItem)
         Friend Changed As Action
-
-        Public Overloads Sub Add(ByVal item As ValueListItem)
-            MyBase.Add(item)
-            If Changed IsNot Nothing Then Changed()
-        End Sub
-
-        Public Overloads Function Add(ByVal dataValue As Object, ByVal displayText As String) As ValueListItem
-            Dim item As New ValueListItem(dataValue, displayText)
-            Add(item)
-            Return item
-        End Function
 
         Public Overloads Sub AddRange(ByVal items As ValueListItem())
             MyBase.AddRange(items)
@@ -109,7 +86,6 @@ Namespace Infragistics.Win.Misc
 
     Public Class UltraLabel
         Inherits Label
-        Implements ISupportInitialize
 
         Private _appearance As Infragistics.Win.Appearance
 
@@ -126,23 +102,10 @@ Namespace Infragistics.Win.Misc
                 If TypeOf value.Image Is Image Then Image = CType(value.Image, Image)
             End Set
         End Property
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     Public Class UltraButton
         Inherits Button
-        Implements ISupportInitialize
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     Public Class UltraGroupBox
@@ -150,6 +113,7 @@ Namespace Infragistics.Win.Misc
         Implements ISupportInitialize
 
         Public Property UseAppStyling As Boolean = True
+        Public Property Appearance As Infragistics.Win.Appearance
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

@@ -4,7 +4,9 @@
 '   CONVERT(DATETIME, '...', 102)      -> CAST('...' AS DATETIME)
 '   [bracketed name]                   -> `bracketed name` (trailing blanks dropped, as SQL Server ignores them)
 '   [db].[dbo]. and dbo. prefixes      -> removed
-'   a backslash inside a '...' literal -> doubled (SQL Server reads it as itself, MariaDB as an escape)
+'   Condition (an alias the SQL uses)  -> `Condition`: a reserved word in MariaDB, not in SQL Server
+'   a backslash inside a '...' literal -> doubled (SQL Server reads it as itself, MariaDB as an escape), and
+'                                         doubled again in a LIKE pattern, where MariaDB escapes with it too
 ' N'...' literals are left as they are: MariaDB reads them too.
 Imports System.Text
 Imports System.Text.RegularExpressions
@@ -15,6 +17,8 @@ Public NotInheritable Class SqlTranslate
     Private Shared ReadOnly rxConvert As New Regex("CONVERT\s*\(\s*DATETIME\s*,\s*(N?'(?:[^']|'')*')\s*,\s*\d+\s*\)", RegexOptions.IgnoreCase)
     Private Shared ReadOnly rxBracket As New Regex("\[([^\]]*)\]")
     Private Shared ReadOnly rxDbo As New Regex("(?<![\w`.])(?:(?:`[^`]*`|\w+)\.)?(?:`dbo`|dbo)\.", RegexOptions.IgnoreCase)
+    Private Shared ReadOnly rxLike As New Regex("LIKE\s*N?$", RegexOptions.IgnoreCase)
+    Private Shared ReadOnly rxReserved As New Regex("(?<![`\w])Condition(?![`\w])", RegexOptions.IgnoreCase)
 
     Public Shared Function ToMariaDB(ByVal strSQL As String) As String
         If strSQL Is Nothing Then Return strSQL
@@ -26,8 +30,9 @@ Public NotInheritable Class SqlTranslate
         Dim sb As New StringBuilder()
         Dim pos As Integer = 0
         For Each m As Match In rxLiteral.Matches(strSQL)
-            sb.Append(Code(strSQL.Substring(pos, m.Index - pos)))
-            sb.Append(m.Value.Replace("\", "\\"))
+            Dim strCode As String = Code(strSQL.Substring(pos, m.Index - pos))
+            sb.Append(strCode)
+            sb.Append(m.Value.Replace("\", If(rxLike.IsMatch(strCode), "\\\\", "\\")))
             pos = m.Index + m.Length
         Next
         sb.Append(Code(strSQL.Substring(pos)))
@@ -36,7 +41,8 @@ Public NotInheritable Class SqlTranslate
 
     Private Shared Function Code(ByVal strPart As String) As String
         strPart = rxBracket.Replace(strPart, Function(m As Match) "`" & m.Groups(1).Value.TrimEnd() & "`")
-        Return rxDbo.Replace(strPart, "")
+        strPart = rxDbo.Replace(strPart, "")
+        Return rxReserved.Replace(strPart, "`$&`")
     End Function
 
 End Class
