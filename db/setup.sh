@@ -4,6 +4,7 @@
 set -e
 here=$(cd "$(dirname "$0")" && pwd)
 db=${ASSET_DB:-CyrofenAssetSystem}
+device=${ASSET_DEVICE_DB:-AssetDevice}
 if ! mysqladmin ping -h127.0.0.1 --silent 2>/dev/null; then
   mkdir -p /run/mysqld && chown mysql:mysql /run/mysqld
   [ -d /var/lib/mysql/mysql ] || mariadb-install-db --user=mysql >/dev/null
@@ -23,7 +24,7 @@ SQL
 [ -f "$here/views.sql" ] && mysql -uroot $db < "$here/views.sql"
 [ -f "$here/seed.sql" ] && mysql -uroot $db < "$here/seed.sql"
 if [ -f "$here/../stubs/device.sql" ]; then
-  mysql -uroot -e "DROP DATABASE IF EXISTS AssetDevice; CREATE DATABASE AssetDevice CHARACTER SET utf8mb4;"
-  mysql -uroot AssetDevice < "$here/../stubs/device.sql"
+  mysql -uroot -e "DROP DATABASE IF EXISTS $device; CREATE DATABASE $device CHARACTER SET utf8mb4;"
+  mysql -uroot $device < "$here/../stubs/device.sql"
 fi
 exit 0

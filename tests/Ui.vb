@@ -7,11 +7,10 @@ Imports MySqlConnector
 ''' </summary>
 Public Module Ui
 
-    Public ReadOnly Property Root As String
-        Get
-            Return IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", ".."))
-        End Get
-    End Property
+    ''' <summary>The project's folder, from where this file was compiled.</summary>
+    Public Function Root(<System.Runtime.CompilerServices.CallerFilePath> Optional ByVal strFile As String = "") As String
+        Return IO.Path.GetDirectoryName(IO.Path.GetDirectoryName(strFile))
+    End Function
 
     ''' <summary>Makes the database anew from db/ (schema and seed rows).</summary>
     Public Sub ResetDatabase()
