@@ -20,6 +20,9 @@ Namespace ValtatiaAssetBusinessFramework
             End If
             config.Save(ConfigurationSaveMode.Modified)
             ConfigurationManager.RefreshSection("appSettings")
+            ' Mono's RefreshSection keeps the configuration read at start; dropping it makes the next read see the file.
+            Dim sys As Object = GetType(ConfigurationManager).GetField("configSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)?.GetValue(Nothing)
+            If sys IsNot Nothing Then sys.GetType.GetField("cfg", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(sys, Nothing)
         End Sub
 
     End Class

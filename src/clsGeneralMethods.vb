@@ -16,7 +16,7 @@ Imports ValtatiaAsset
 Public Class clsGeneralMethods
 
     ''' <summary>
-    ''' Reads only the worksheet named sheet1 through the Jet 4.0 OLE DB provider. Returns Nothing
+    ''' Reads only the worksheet named sheet1 through ExcelDataReader. Returns Nothing
     ''' after a message when the file is missing or the read fails, so callers must test for
     ''' Nothing.
     ''' </summary>
@@ -31,24 +31,16 @@ Public Class clsGeneralMethods
         Else
 
             Try
-                Dim myConnection As OleDbConnection
-                Dim myDataAdapter As OleDbDataAdapter
-                Dim SQL = "SELECT * FROM [sheet1$]".ToCharArray
-
-                myConnection = New OleDb.OleDbConnection("provider=Microsoft.Jet.OLEDB.4.0; data source='" & file & " '; Extended Properties=Excel 11.0;")
-                myDataAdapter = New OleDb.OleDbDataAdapter(SQL, myConnection)
-
-                Try
-                    ' Fill opens and closes the connection itself; the Close in Finally covers the
-                    ' failure path.
-                    myDataAdapter.Fill(ds)
-
-                Catch E As Exception
-                    MessageBox.Show(E.Message)
-                    ds = Nothing
-                Finally
-                    myConnection.Close()
-                End Try
+                ' The first row of sheet1 names the columns, as the provider's header row did.
+                Using stream As FileStream = System.IO.File.OpenRead(file), reader As ExcelDataReader.IExcelDataReader = ExcelDataReader.ExcelReaderFactory.CreateReader(stream)
+                    Do While LCase(reader.Name) <> "sheet1" AndAlso reader.NextResult() : Loop
+                    Dim dt As DataTable = ds.Tables.Add()
+                    reader.Read()
+                    For i As Integer = 0 To reader.FieldCount - 1 : dt.Columns.Add(CStr(reader.GetValue(i))) : Next
+                    Do While reader.Read()
+                        dt.Rows.Add(Enumerable.Range(0, reader.FieldCount).Select(Function(i) reader.GetValue(i)).ToArray())
+                    Loop
+                End Using
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
                 ds = Nothing

@@ -182,7 +182,7 @@ Public Class clsLicensing
                     End If
 
                 Case "ExpireDate"
-                    lngDaysRemain = DateDiff(DateInterval.Day, Now, CDate(strValue))
+                    lngDaysRemain = DateDiff(DateInterval.Day, Now, Date.ParseExact(strValue, "d/M/yyyy", Globalization.CultureInfo.InvariantCulture))
 
             End Select
         Next
@@ -280,7 +280,7 @@ Public Class clsLicensing
                 strValue = Security.DESEncryptString("1")
                 clsDatabaseFunctions.LicenseInsert(strField, strValue)
                 strField = Security.DESEncryptString("ExpireDate")
-                strValue = Security.DESEncryptString(Format(CDate(Arrays(1)), "dd/MM/yyyy"))
+                strValue = Security.DESEncryptString(Date.ParseExact(Arrays(1), "d/M/yyyy", Globalization.CultureInfo.InvariantCulture).ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture))
                 clsDatabaseFunctions.LicenseInsert(strField, strValue)
                 Return Register.Trial
             Else
@@ -289,7 +289,7 @@ Public Class clsLicensing
                 strValue = Security.DESEncryptString("0")
                 clsDatabaseFunctions.LicenseInsert(strField, strValue)
                 strField = Security.DESEncryptString("ExpireDate")
-                strValue = Security.DESEncryptString(Format(CDate(Arrays(1)), "dd/MM/yyyy"))
+                strValue = Security.DESEncryptString(Date.ParseExact(Arrays(1), "d/M/yyyy", Globalization.CultureInfo.InvariantCulture).ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture))
                 clsDatabaseFunctions.LicenseInsert(strField, strValue)
                 'number of pcs
                 strField = Security.DESEncryptString("NumberOfPCs")

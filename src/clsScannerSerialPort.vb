@@ -92,6 +92,10 @@ Public Class clsScannerSerialPort
         End If
     End Sub
 
+    Public Sub Close()
+        commPort.Close()
+    End Sub
+
     Public Function MonitorSerialPort() As String
         Dim timeOut As Integer = 500
         Try
@@ -104,7 +108,7 @@ Public Class clsScannerSerialPort
                         Thread.Sleep(100)
                         Exit Do
                     End If
-                Loop
+                Loop While commPort.IsOpen
             Else
                 strSerialData = ""
             End If

@@ -159,6 +159,18 @@ Partial Public Class frmAssetEdit
                 txtUserDefined1.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined1")
                 txtUserDefined2.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined2")
                 txtUserDefined3.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined3")
+                txtUserDefined4.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined4")
+                txtUserDefined5.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined5")
+                txtUserDefined6.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined6")
+                txtUserDefined7.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined7")
+                txtUserDefined8.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined8")
+                txtUserDefined9.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined9")
+                txtUserDefined10.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined10")
+                calUserDefined11.Value = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined11")
+                calUserDefined12.Value = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined12")
+                calUserDefined13.Value = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined13")
+                calUserDefined14.Value = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined14")
+                calUserDefined15.Value = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined15")
 
                 ' Replaces the global asset number and ID with the stored values, so later steps
                 ' work on this record.

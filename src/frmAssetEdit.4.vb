@@ -375,8 +375,6 @@ Partial Public Class frmAssetEdit
 
     Private Sub cbNoOfWeeks_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cbNoOfWeeks.InitializeLayout
         cbNoOfWeeks.DisplayLayout.Bands(0).Columns(0).Width = 50
-        cbNoOfWeeks.DisplayLayout.Bands(0).Columns(1).Width = 0
-        cbNoOfWeeks.DisplayLayout.Bands(0).Columns(1).Hidden = True
     End Sub
 
     ''' <summary>

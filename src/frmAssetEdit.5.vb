@@ -229,8 +229,8 @@ Partial Public Class frmAssetEdit
 
                     txtNextDate.Text = dtmNextDate
 
-                    cbNoOfWeeks.Value = blnUseMonthType
                     SetDayOfWeekFromLong(intDayOfWeek)
+                    cbNoOfWeeks.Value = blnUseMonthType
                 ElseIf ds.Tables(0).Rows(0).Item("MaintenanceOccursTabSelected") = 2 Then
                     'Maint Monthly is selected
                     tcMaintainancePeriod.Tabs("Monthly").Selected = True
@@ -373,7 +373,7 @@ Partial Public Class frmAssetEdit
                     clsDatabaseFunctions.MaintenanceOccursUpdate(gOccursID, txtNextDate.Text, intNoOfDays, cbMonthlyMonth2.Value, intDayOfWeek, 0, False, 2, True)
                 End If
 
-                clsDatabaseFunctions.MaintenanceUpdate(gMaintenanceID, gOccursID, txtInstructions.Text, cbAssignedTo.Value, calNextDate.Value, calWarrantyEnds.Value, calWarrantyBegins.Value, txtProvider.Text, True)
+                clsDatabaseFunctions.MaintenanceUpdate(gMaintenanceID, gOccursID, txtInstructions.Text, cbAssignedTo.Value, calMonthlyStart.Value, calWarrantyEnds.Value, calWarrantyBegins.Value, txtProvider.Text, True)
             End If
         Catch ex As Exception
             MessageBox.Show("Error MaintenanceMonthly " & ex.Message)

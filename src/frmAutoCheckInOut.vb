@@ -12,6 +12,7 @@ Public Class frmAutoCheckInOut
     ''' </summary>
     Private strSearcAssetNo As String
     Private boolDisplayStatuse As Boolean
+    Private scanner As clsScannerSerialPort
 #End Region
 
 #Region "ScannerMonitor Thread"
@@ -29,6 +30,7 @@ Public Class frmAutoCheckInOut
     End Sub
 
     Private Sub StopThread()
+        If scanner IsNot Nothing Then scanner.Close()
         BackgroundWorker1.Dispose()
     End Sub
 
@@ -64,7 +66,7 @@ Public Class frmAutoCheckInOut
             ' The worker is restarted after every completion, including errors and cancels, so the
             ' port is read again until the form closes. If it is still busy, RunWorkerAsync throws
             ' and the error is logged.
-            CallScannerMonitor()
+            If Me.Visible Then CallScannerMonitor()
         Catch ex As Exception
         End Try
 
@@ -76,6 +78,7 @@ Public Class frmAutoCheckInOut
     ''' </summary>
     Public Function WaitForSerialData(ByVal strRFiDData As String, ByVal Worker As System.ComponentModel.BackgroundWorker, ByVal e As System.ComponentModel.DoWorkEventArgs) As String
         Dim c As New clsScannerSerialPort()
+        scanner = c
         Dim strValue = c.MonitorSerialPort()
         Return strValue
     End Function

@@ -52,7 +52,7 @@ Public Class frmContactEdit
         Dim tblData As sAttachmentDataSet = New sAttachmentDataSet
         Dim ta As sAttachmentDataAdapter = New sAttachmentDataAdapter
         Try
-            ta.Fill(tblData)
+            ta.Fill(tblData, intID)
             dgAttachments.DataSource = tblData.Tables(0)
         Catch ex As Exception
             MessageBox.Show("Error Populating grid" & ex.Message)

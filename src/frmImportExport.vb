@@ -266,9 +266,11 @@ Public Class frmImportExport
     End Sub
 
     ''' <summary>
-    ''' This only relabels. txtLocation and the grid keep their content across groups.
+    ''' This relabels, and enables the type for an export only (an import always reads assets).
+    ''' txtLocation and the grid keep their content across groups.
     ''' </summary>
     Private Sub UltraExplorerBar1_SelectedGroupChanged(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinExplorerBar.GroupEventArgs) Handles UltraExplorerBar1.SelectedGroupChanged
+        cmbType.Enabled = (e.Group.Key = "Export")
         Select Case e.Group.Key
             Case "Import"
                 lblFile.Text = "Import File :"

@@ -53,12 +53,11 @@ Public Class frmLocationEdit
          If gLocationID = 0 Then
             If ValidateLocationName(Me.txtName.Text) = True Then
                clsDatabaseFunctions.LocationInsert(Me.txtName.Text, Me.txtDescription.Text, Me.txtNotes.Text, gSiteID, True)
-               ' After an insert gLocationID becomes 1 and on a duplicate name it becomes 2, so it
-               ' no longer holds a location ID. The form closes in both cases.
+               ' After an insert gLocationID becomes 1, so it no longer holds a location ID.
                gLocationID = 1
             Else
                MessageBox.Show("This Location Already Exists")
-               gLocationID = 2
+               Exit Sub
             End If
          Else
             clsDatabaseFunctions.LocationUpdate(gLocationID, Me.txtName.Text, Me.txtDescription.Text, Me.txtNotes.Text, gSiteID, True)

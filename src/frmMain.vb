@@ -40,6 +40,16 @@ Public Class frmMain
             End If
             Dim f As Form = OpenItem(e.Item.Key)
             If f IsNot Nothing Then f.ShowDialog()
+            ' A company chosen (Select) in the company screens opens for editing, with its people.
+            If (TypeOf f Is frmCompanySelect OrElse TypeOf f Is frmCompanyCustomerSelect) AndAlso gCompanyID <> 0 Then
+                Dim frmCo As New frmCompanyEdit
+                frmCo.ShowDialog()
+            End If
+            ' The department picker has no edit item: a department chosen with its Select opens for editing.
+            If e.Item.Key = "Departments" AndAlso gDepartmentID <> 0 Then
+                Dim frmEdit As New frmDepartmentEdit
+                frmEdit.ShowDialog()
+            End If
         Catch ex As Exception
             LogError("Error frmMain " & ex.Message)
             MsgBox(ex.Message, MsgBoxStyle.Critical, e.Item.Text)
@@ -67,17 +77,21 @@ Public Class frmMain
             Case "Assets Report"
                 gLocationName = "" : gSiteName = ""
                 Return Report("rptAssets")
-            Case "Asset Types Report" : Return Report("rptAssetType")
+            Case "Asset Types Report"
+                gSupplierString = "Supplier"
+                Return Report("rptAssetType")
             Case "Check Outs By Company"
                 gCompanyString = ""
                 Return Report("rptCheckOutCompany")
             Case "Check Outs By Employee"
-                gEmployeeString = ""
+                gEmployeeString = "" : gEmployeeID = 0
                 Return Report("rptCheckOutEmployee")
             Case "Customers"
                 gCompanyString = ""
                 Return Report("rptCustomers")
-            Case "Employees" : Return Report("rptEmployee")
+            Case "Employees"
+                gDeptCode = ""
+                Return Report("rptEmployee")
             Case "Audit Report"
                 gAssetID = 0 : gLocationName = "" : gSiteName = "" : gAuditReportFilter = "All"
                 gAuditFrom = Today.AddYears(-1) : gAuditTo = Today.AddDays(1)
@@ -88,8 +102,12 @@ Public Class frmMain
             Case "RFID Reader" : Return New frmRFIDReaderView
             Case "RFID Port Settings" : Return New frmSerialPortConfiguration
             Case "Maintenance Entry" : Return New frmMaintenanceEntry
-            Case "Companies" : Return New frmCompanySelect
-            Case "Customers Companies" : Return New frmCompanyCustomerSelect
+            Case "Companies"
+                gCompanyID = 0
+                Return New frmCompanySelect
+            Case "Customers Companies"
+                gCompanyID = 0
+                Return New frmCompanyCustomerSelect
             Case "Employees Edit"
                 gEmployeeID = 0
                 Return New frmEmployeeEdit
@@ -108,7 +126,9 @@ Public Class frmMain
             Case "Sites" : Return New frmSiteView
             Case "Locations" : Return New frmLocationView
             Case "Conditions" : Return New frmConditionView
-            Case "Departments" : Return New frmDepartmentSelect
+            Case "Departments"
+                gDepartmentID = 0
+                Return New frmDepartmentSelect
             Case "Asset Categories"
                 gCategoryID = 0
                 Return New frmCategoryEdit

@@ -49,7 +49,7 @@ Partial Class frmRFIDReaderView
         Me.btnSearch = New Infragistics.Win.Misc.UltraButton()
         Me.SplitContainer1 = New System.Windows.Forms.SplitContainer()
         Me.UltraExplorerBar1 = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar()
-        Me.SerialPort1 = New System.IO.Ports.SerialPort(Me.components)
+        Me.SerialPort1 = New SerialPortStandIn(Me.components)
         CType(Me.dg, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtCategoryDescription, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SplitContainer1.Panel1.SuspendLayout()
@@ -224,5 +224,5 @@ Partial Class frmRFIDReaderView
     Friend WithEvents txtCategoryDescription As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
     Friend WithEvents UltraExplorerBar1 As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar
-    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents SerialPort1 As SerialPortStandIn
 End Class

@@ -110,7 +110,7 @@ Partial Public Class frmRFIDReaderView
                     SerialPort1.ReadTimeout = 5000
 
                     ' set com port; change if needed.
-                    SerialPort1.PortName = "COM15"
+                    SerialPort1.PortName = clsAppconfigSettings.ReadSetting("RFiDPortName")
 
                     'enter the relevant Baud rate 
                     SerialPort1.BaudRate = "9600"

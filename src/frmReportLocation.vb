@@ -47,6 +47,7 @@ Public Class frmReportLocation
                     ' is open. Empty text means all locations, and clearing it afterwards stops
                     ' the next report from reusing it.
                     gSiteName = cbSite.Text
+                    gRptFileName = "\Reports\rptLocation.rpt"
                     Dim myScreen As New frmReportsViewer
                     myScreen.ShowDialog()
                     gSiteName = ""

@@ -76,6 +76,7 @@ Public Class frmReportMaintenance
                     ' When no asset is chosen, Value is Nothing and CLng gives 0, the value that
                     ' stands for all assets.
                     gAssetID = CLng(cbAsset.Value)
+                    gRptFileName = "\Reports\rptMaintenanceByAsset.rpt"
                     Dim frmView As New frmReportsViewer
                     frmView.ShowDialog()
             End Select

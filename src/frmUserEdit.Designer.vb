@@ -181,7 +181,6 @@ Partial Class frmUserEdit
         Me.btnPrivilege.Size = New System.Drawing.Size(44, 23)
         Me.btnPrivilege.TabIndex = 4
         Me.btnPrivilege.Text = "..."
-        Me.btnPrivilege.Visible = False
         '
         'frmUserEdit
         '

@@ -117,6 +117,9 @@ Public Class frmUserEdit
                             clsDatabaseFunctions.UsersUpdate(id, txtUserName.Text, txtUserPassword.Text, Me.chkIsActive.Checked, CLng(Me.cmbUserPrivilege.Value))
                     End Select
                 End If
+            Else
+                MsgBox("Password is empty.", MsgBoxStyle.OkOnly, "Data Error")
+                Exit Sub
             End If
         Catch ex As Exception
             MessageBox.Show("Error on Save/Exit " & ex.Message)

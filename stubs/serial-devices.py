@@ -4,7 +4,7 @@
 # in app.config (RFiDPortName /tmp/ttyRFID, ScannerPortName /tmp/ttyScanner), this script plays the device on
 # the other end (the same path + ".dev"):
 #   reader:  answers each poll "@ru" CR with "ru" + the tag + CR (the program keeps the reply from its third
-#            character on);
+#            character on), 0.2 s after the poll, as a reader takes to read the tag;
 #   scanner: sends each code read from --codes FILE or, without it, from stdin (one a line) followed by CR;
 #            codes sent while the program has the port closed wait in the pty and arrive together at its next open.
 # Usage: serial-devices.py [--tag TAG] [--codes FILE [--delay SECONDS]] [--rfid PATH] [--scanner PATH]
@@ -42,6 +42,7 @@ def reader(fd):
             return
         while b"@ru\r" in buf:
             buf = buf[buf.index(b"@ru\r") + 4:]
+            time.sleep(0.2)
             os.write(fd, b"ru" + args.tag.encode() + b"\r")
 
 

@@ -74,4 +74,19 @@ Public Module Ui
         Return f.GetType.GetField(strName, flags).GetValue(f)
     End Function
 
+    ''' <summary>
+    ''' Clicks the explorer-bar item with this text as a user does: its group's header, then the item.
+    ''' </summary>
+    Public Sub ClickItem(ByVal bar As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar, ByVal strText As String)
+        For Each g As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarGroup In bar.Groups
+            For Each it As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem In g.Items
+                If it.Text <> strText Then Continue For
+                bar.Controls.OfType(Of Button).First(Function(b) b.Tag Is g).PerformClick()
+                bar.Controls.OfType(Of Button).First(Function(b) b.Tag Is it).PerformClick()
+                Return
+            Next
+        Next
+        Throw New ArgumentException("No item " & strText)
+    End Sub
+
 End Module

@@ -150,8 +150,8 @@ Namespace ValtatiaAsset
     Public Class sAttachmentDataAdapter
         Inherits QueryDataAdapter(Of xContactAttachmentDataSet.xAttachmentDataTable)
 
-        Public Function Fill(ds As DataSet) As Integer
-            Return FillSql(ds, "SELECT AttachmentID, AttachmentFileName, AttachmentForeignID, AttachmentTypeID FROM xAttachment")
+        Public Function Fill(ds As DataSet, ForeignID As Long) As Integer
+            Return FillSql(ds, "SELECT AttachmentID, AttachmentFileName, AttachmentForeignID, AttachmentTypeID FROM xAttachment WHERE AttachmentForeignID = @p0", ForeignID)
         End Function
     End Class
 

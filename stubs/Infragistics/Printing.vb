@@ -2,7 +2,8 @@
 ' UltraGridPrintDocument and UltraWinGrid.ExcelExport): UltraGridPrintDocument is a PrintDocument
 ' that prints the shown columns and the rows of its Grid as a table, page after page;
 ' UltraPrintPreviewDialog and UltraPrintPreviewControl are the plain print preview dialog and
-' control; the Excel exporter is only a component the designer places.
+' control (the dialog draws a grid document's pages itself: Mono's preview prints only when a
+' printer is installed); the Excel exporter is only a component the designer places.
 Imports System.ComponentModel
 Imports System.Drawing.Printing
 
@@ -18,6 +19,21 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Sub New(ByVal container As IContainer)
             container.Add(Me)
         End Sub
+
+        ''' <summary>The pages drawn on images, without Print (which Mono refuses when no printer is installed).</summary>
+        Friend Function PreviewPages() As List(Of Image)
+            Dim pages As New List(Of Image)
+            OnBeginPrint(New PrintEventArgs())
+            Do
+                Dim b As New Bitmap(850, 1100)
+                Dim e As New PrintPageEventArgs(Graphics.FromImage(b), New Rectangle(75, 75, 700, 950), New Rectangle(0, 0, 850, 1100), Nothing)
+                e.Graphics.Clear(Color.White)
+                OnPrintPage(e)
+                e.Graphics.Dispose()
+                pages.Add(b)
+                If Not e.HasMorePages Then Return pages
+            Loop
+        End Function
 
         Protected Overrides Sub OnBeginPrint(ByVal e As PrintEventArgs)
             _next = 0
@@ -98,6 +114,23 @@ Namespace Infragistics.Win.Printing
         Public Sub New(ByVal container As IContainer)
             PreviewSettings = New PreviewSettings(Me)
             container.Add(Me)
+        End Sub
+
+        ''' <summary>Kept here rather than in the base preview, which would print it.</summary>
+        Public Shadows Property Document As PrintDocument
+
+        ''' <summary>After Load (where callers set the title), shows the pages of a grid document.</summary>
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            MyBase.OnLoad(e)
+            Dim doc As UltraWinGrid.UltraGridPrintDocument = TryCast(Document, UltraWinGrid.UltraGridPrintDocument)
+            If doc Is Nothing Then Return
+            Dim panel As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .BackColor = SystemColors.AppWorkspace}
+            For Each page As Image In doc.PreviewPages()
+                panel.Controls.Add(New PictureBox With {.Image = page, .SizeMode = PictureBoxSizeMode.Zoom, .Size = New Size(425, 550)})
+            Next
+            PrintPreviewControl.Visible = False
+            Controls.Add(panel)
+            panel.BringToFront()
         End Sub
     End Class
 

@@ -1,4 +1,5 @@
-' Stand-in for System.IO.Ports.SerialPort on Mono, for clsReadRFiD, clsScannerSerialPort and clsSerialPort.
+' Stand-in for System.IO.Ports.SerialPort on Mono, for clsReadRFiD, clsScannerSerialPort, clsSerialPort and
+' frmRFIDReaderView.
 ' Mono's own SerialPort cannot serve them here: its Open fails on a pseudo-terminal ("Inappropriate ioctl for
 ' device": it sets the DTR line, which a pty lacks) and it never raises DataReceived. This one opens the port
 ' path as a file, sets it raw with stty (reads wait at most 0.1 s, so Close ends the reader), reads on a
@@ -23,6 +24,13 @@ Public Class SerialPortStandIn
     Private mStream As IO.FileStream
     Private mReader As Threading.Thread
     Private ReadOnly mReceived As New Text.StringBuilder
+
+    Public Sub New()
+    End Sub
+
+    ''' <summary>The designer's form (frmRFIDReaderView) passes its components; the port is not one of them.</summary>
+    Public Sub New(ByVal container As ComponentModel.IContainer)
+    End Sub
 
     Public ReadOnly Property IsOpen As Boolean
         Get
@@ -94,6 +102,12 @@ Public Class SerialPortStandIn
             Return s
         End SyncLock
     End Function
+
+    Public Sub DiscardInBuffer()
+        SyncLock mReceived
+            mReceived.Clear()
+        End SyncLock
+    End Sub
 
     Public Sub Close()
         Dim stream As IO.FileStream = mStream
