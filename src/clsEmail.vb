@@ -26,11 +26,34 @@ Public Class clsEmail
 
 #Region " Constructor "
 
+    ''' <summary>
+    ''' ConnectionString holds the message as Key=Value pairs (From, To, CC, BCC, Subject, Body, Server, User,
+    ''' Password, the password as DESEncryptString gives it); strAttachments is a ';'-separated list of files.
+    ''' </summary>
     Public Sub New(ByVal ConnectionString As String, ByVal strAttachments As String)
 
         MyBase.New()
 
+        Dim builder As New System.Data.Common.DbConnectionStringBuilder
+        builder.ConnectionString = ConnectionString
+        strAddressFrom = Part(builder, "From")
+        strAddressTo = Part(builder, "To")
+        strCC = Part(builder, "CC")
+        strBCC = Part(builder, "BCC")
+        strSubject = Part(builder, "Subject")
+        strBody = Part(builder, "Body")
+        strServer = Part(builder, "Server")
+        strUser = Part(builder, "User")
+        strPassword = Part(builder, "Password")
+        blnAttachment = Not String.IsNullOrEmpty(strAttachments)
+        If blnAttachment Then arrAttachments = strAttachments.Split(";"c)
+
     End Sub
+
+    Private Shared Function Part(ByVal builder As System.Data.Common.DbConnectionStringBuilder, ByVal strKey As String) As String
+        If builder.ContainsKey(strKey) Then Return CStr(builder(strKey))
+        Return ""
+    End Function
 
 #End Region
 

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>The serial devices (stubs/serial-devices.py on socat ptys) and waiting for the screens that use them.</summary>
 Friend Module Devices
 
@@ -22,7 +20,7 @@ Friend Module Devices
         p.WaitForExit()
     End Sub
 
-    Friend Function WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal intSeconds As Integer = 10) As Boolean
+    Friend Function WaitUntil(ByVal condition As Func(Of Boolean), Optional ByVal intSeconds As Integer = 10) As Boolean
         Dim deadline As Date = Now.AddSeconds(intSeconds)
         Do Until condition()
             If Now > deadline Then Return False
@@ -32,7 +30,7 @@ Friend Module Devices
         Return True
     End Function
 
-    Friend Function Bar(ByVal f As Form) As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar
+    Friend Function ExplorerBarOf(ByVal f As Form) As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar
         Return CType(Ctl(f, "UltraExplorerBar1"), Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar)
     End Function
 
@@ -53,20 +51,22 @@ Public Class RfidTagReadTests
         mdlStartUp.intRFiDCodeLength = 10
         AnswerDialogs()
         Try
-            For Each pair In {New frmAssetSelect, New frmAssetView, New frmAssetEdit, New frmCheckOut, New frmCheckIn, New frmMove,
-                              New frmDispose, New frmAudit, New frmMaintenanceEntry}.Select(Function(x) Tuple.Create(CType(x, Form), If(TypeOf x Is frmAssetEdit, "txtAssetNo", If(TypeOf x Is frmAudit, "txtEnteredTag", "txtAsset"))))
-                Dim f As Form = pair.Item1
-                Dim box As Control = CType(Ctl(f, pair.Item2), Control)
+            Dim screens As New Dictionary(Of Form, String) From {{New frmAssetSelect, "txtAsset"}, {New frmAssetView, "txtAsset"},
+                {New frmAssetEdit, "txtAssetNo"}, {New frmCheckOut, "txtAsset"}, {New frmCheckIn, "txtAsset"}, {New frmMove, "txtAsset"},
+                {New frmDispose, "txtAsset"}, {New frmAudit, "txtEnteredTag"}, {New frmMaintenanceEntry, "txtAsset"}}
+            For Each screen As KeyValuePair(Of Form, String) In screens
+                Dim f As Form = screen.Key
+                Dim box As Control = CType(Ctl(f, screen.Value), Control)
                 Dim btn As Button = CType(Ctl(f, "btnReadTag"), Button)
                 Dim worker As ComponentModel.BackgroundWorker = CType(Ctl(f, "BackgroundWorker1"), ComponentModel.BackgroundWorker)
                 f.Show()
-                Assert.True(WaitFor(Function() btn.Text = "Read Tag"), f.Name & " load read")
+                Assert.True(WaitUntil(Function() btn.Text = "Read Tag"), f.Name & " load read")
                 box.Text = ""
                 btn.PerformClick()
-                Assert.True(WaitFor(Function() box.Text = strTag), f.Name & ": " & box.Text)
+                Assert.True(WaitUntil(Function() box.Text = strTag), f.Name & ": " & box.Text)
                 btn.PerformClick()
                 f.Close()
-                Assert.True(WaitFor(Function() Not worker.IsBusy), f.Name & " still reading")
+                Assert.True(WaitUntil(Function() Not worker.IsBusy), f.Name & " still reading")
             Next
         Finally
             mdlStartUp.blnRFiDIsEnable = False
@@ -87,11 +87,11 @@ Public Class RfidReaderScreenTests
             Dim f As Form = New frmMain().OpenItem("RFID Reader")
             f.Show()
             AnswerDialogs()
-            ClickItem(Bar(f), "Connect")
-            ClickItem(Bar(f), "Send Data")
-            Assert.True(WaitFor(Function() Messages.Count > 0))
+            ClickItem(ExplorerBarOf(f), "Connect")
+            ClickItem(ExplorerBarOf(f), "Send Data")
+            Assert.True(WaitUntil(Function() Messages.Count > 0))
             Assert.Equal(": ru" & strTag & vbCr, Messages(0))
-            ClickItem(Bar(f), "Close Port")
+            ClickItem(ExplorerBarOf(f), "Close Port")
             Assert.False(CType(Ctl(f, "SerialPort1"), SerialPortStandIn).IsOpen)
             f.Close()
         Finally
@@ -100,6 +100,7 @@ Public Class RfidReaderScreenTests
     End Sub
 
 End Class
+
 ''' <summary>RFID port settings: what Save writes is what the reader opens next.</summary>
 Public Class RfidPortSettingsTests
 
@@ -154,42 +155,122 @@ Public Class ScannerKioskTests
                "INSERT INTO eaAsset (AssetNo, LocationID, SiteID, DepartmentID, ConditionID, AssetTypeID) VALUES (@p0, @l, @s, @d, 1, LAST_INSERT_ID()), (@p1, @l, @s, @d, 1, LAST_INSERT_ID())", strA, strB)
         Dim p As Process = StartDevices(NewTag())
         Dim opened As New List(Of String)
+        Dim f As Form = New frmMain().OpenItem("Scanner Check In/Out")
         Try
-            Dim f As Form = New frmMain().OpenItem("Scanner Check In/Out")
             AnswerDialogs(Function(d)
                               opened.Add(d.Name)
                               Return False
                           End Function)
             f.Show()
+            ' A code is sent once the kiosk's read has the port open (a code waiting at the open is cleared by it).
             Dim scan = Sub(strCode As String)
+                           Assert.True(WaitUntil(Function() Ctl(f, "scanner") IsNot Nothing AndAlso Ctl(Ctl(f, "scanner"), "commPort").IsOpen))
+                           Threading.Thread.Sleep(100)
                            p.StandardInput.WriteLine(strCode)
                            p.StandardInput.Flush()
                        End Sub
             Dim listed = Function(strNo As String) CType(Ctl(f, "dg").DataSource, DataTable).Select("AssetNo = '" & strNo & "'").Length = 1
 
             scan(strA)
-            Assert.True(WaitFor(Function() Messages.Contains(": Need to select Action")))
+            Assert.True(WaitUntil(Function() Messages.Contains(": Need to select Action")), "no mode")
             scan("setup")
-            Assert.True(WaitFor(Function() opened.Contains("frmScannerSerialPortConfiguration")))
+            Assert.True(WaitUntil(Function() opened.Contains("frmScannerSerialPortConfiguration")), "setup")
             scan("check out")
-            Assert.True(WaitFor(Function() f.Text = "Auto Mode : Check Out"))
+            Assert.True(WaitUntil(Function() f.Text = "Auto Mode : Check Out"), "check out")
             scan(strA)
-            Assert.True(WaitFor(Function() listed(strA)))
+            Assert.True(WaitUntil(Function() listed(strA)), "first asset")
             scan(strB)
-            Assert.True(WaitFor(Function() listed(strB)))
+            Assert.True(WaitUntil(Function() listed(strB)), "second asset")
             CType(Ctl(f, "cbCheckedOutTo"), Object).Value = 1L
             CType(Ctl(f, "calDateDue"), Object).Value = Today.AddDays(7)
-            ClickItem(Bar(f), "Check Out")
+            ClickItem(ExplorerBarOf(f), "Check Out")
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM eaAsset a JOIN eaTransaction t ON t.AssetID = a.AssetID AND t.TransactionTypeID = 3 AND t.TransactionIsCurrent = 1 WHERE a.AssetIsCheckedOut = 1 AND a.AssetNo IN (@p0, @p1)", strA, strB)))
 
             scan("check in")
-            Assert.True(WaitFor(Function() f.Text = "Auto Mode : Check In"))
+            Assert.True(WaitUntil(Function() f.Text = "Auto Mode : Check In"), "check in")
             scan(strA)
-            Assert.True(WaitFor(Function() listed(strA)))
-            f.Close()
+            Assert.True(WaitUntil(Function() listed(strA)), "checked-out asset")
         Finally
+            f.Close()
             StopDevices(p)
         End Try
+        Dim worker As ComponentModel.BackgroundWorker = CType(Ctl(f, "BackgroundWorker1"), ComponentModel.BackgroundWorker)
+        Assert.True(WaitUntil(Function() Not worker.IsBusy), "still reading")
+    End Sub
+
+End Class
+
+''' <summary>The restart screen.</summary>
+Public Class RestartScreenTests
+
+    <Fact>
+    Public Sub CancelClosesWithNoRestart()
+        Dim f As Form = New frmMain().OpenItem("Restart")
+        f.Show()
+        Dim trm As Timer = CType(Ctl(f, "trm"), Timer)
+        Assert.True(trm.Enabled)
+        CType(Ctl(f, "btnCancel"), Button).PerformClick()
+        Assert.False(f.Visible)
+        Assert.False(trm.Enabled)
+    End Sub
+
+End Class
+
+''' <summary>Database backup through the SQLDMO stand-in.</summary>
+Public Class DatabaseBackupTests
+
+    <Fact>
+    Public Sub BackupWritesTheDumpAndRefusesAWrongLogin()
+        Dim cs As New Common.DbConnectionStringBuilder With {.ConnectionString = Configuration.ConfigurationManager.AppSettings("ConnectionString")}
+        Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid.ToString("N") & ".bak")
+        Dim management As New clsDatabaseManagement
+        Try
+            Assert.True(management.SQLDB_Backup(cs("Server"), cs("Database"), cs("User ID"), cs("Password"), strFile, cs("Database"), "test"))
+            Assert.Contains("CREATE TABLE `eaasset`", IO.File.ReadAllText(strFile), StringComparison.OrdinalIgnoreCase)
+            Assert.False(management.SQLDB_Backup(cs("Server"), cs("Database"), cs("User ID"), "wrong", strFile & "2", cs("Database"), "test"))
+            Assert.False(IO.File.Exists(strFile & "2"))
+        Finally
+            IO.File.Delete(strFile)
+        End Try
+    End Sub
+
+End Class
+
+''' <summary>E-mail through clsEmail.</summary>
+Public Class EmailTests
+
+    <Fact>
+    Public Sub SendEmailAnswersTheServiceCheck()
+        ' The check for the Windows SMTP service (smtpsvc) comes first, outside any Try: Mono has no service list.
+        Dim mail As New clsEmail("From=asset@localhost;To=someone@localhost;Subject=Test;Body=Hello;Server=127.0.0.1", IO.Path.GetTempFileName())
+        Assert.Throws(Of NotImplementedException)(Function() mail.SendEmail())
+    End Sub
+
+End Class
+
+''' <summary>The error log: the database row and Log.txt.</summary>
+Public Class ErrorLogTests
+
+    <Fact>
+    Public Sub LogErrorAndExceptionHandler()
+        Dim strText As String = "error " & Guid.NewGuid.ToString("N")
+        ApplicationVariables.gUserID = 1
+        mdlLogging.LogError(strText)
+        Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM xErrorLogging WHERE ErrorLoggingDescription = @p0 AND UserID = 1", strText)))
+        mdlLogging.ExceptionHandler(strText)
+        Assert.Contains(strText, IO.File.ReadAllText(IO.Path.Combine(Application.StartupPath, "Log.txt")))
+    End Sub
+
+End Class
+
+''' <summary>The network scan.</summary>
+Public Class NetworkScanTests
+
+    <Fact>
+    Public Sub LocalhostLoopbackAddressesAnswer()
+        Dim ds As DataSet = clsNetwork.GetIPAddresses("localhost")
+        Dim addresses = ds.Tables(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("IP Address"))).ToList()
+        Assert.Contains("127.0.0.1", addresses)
     End Sub
 
 End Class
