@@ -346,3 +346,27 @@ Public Class UserTests
     End Sub
 
 End Class
+
+Public Class PrivilegeTests
+
+    <Fact>
+    Public Sub PrivilegeAddedFromUserEditAppearsInCombo()
+        Dim strName As String = "P" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim f As Form = New frmMain().OpenItem("Users")
+        f.Show()
+        ApplicationVariables.gPrivilegeID = 0
+        AnswerDialogs(Function(d As Form)
+                          If Not TypeOf d Is frmPrivilegeEdit Then Return False
+                          Ctl(d, "txtDescription").Text = strName
+                          Ctl(d, "osLevel").Value = 3
+                          CType(Ctl(d, "btnSaveExit"), Button).PerformClick()
+                          Return True
+                      End Function)
+        CType(Ctl(f, "btnPrivilege"), Button).PerformClick()
+        Assert.Equal(3, CInt(Scalar("SELECT PrivilegeLevel FROM xPrivilege WHERE PrivilegeDescription = @p0", strName)))
+        Dim ds As DataSet = Ctl(f, "cmbUserPrivilege").DataSource
+        Assert.Contains(ds.Tables(0).Rows.Cast(Of DataRow), Function(r) CStr(r("PrivilegeDescription")) = strName)
+        f.Close()
+    End Sub
+
+End Class
