@@ -172,9 +172,9 @@ Public Class frmDataManipulation
                 gAssetTypeID = 0
             End If
             gCategoryID = 0
-            gAssetTypeCode = 0
-            gAssetTypeDescription = 0
-            gCODuration = 0
+            gAssetTypeCode = ""
+            gAssetTypeDescription = ""
+            gCODuration = ""
             populateAssetTypes()
         Catch ex As Exception
             MessageBox.Show("Error: dgNewLocation_DoubleClickRow - " & ex.Message)
