@@ -5,10 +5,6 @@ Imports Infragistics.Win.UltraWinExplorerBar
 Friend NotInheritable Class ContactUi
 
     ''' <summary>A name no other test uses.</summary>
-    Public Shared Function Unique(ByVal strPrefix As String) As String
-        Return strPrefix & Guid.NewGuid.ToString("N").Substring(0, 8)
-    End Function
-
     ''' <summary>Clicks the explorer-bar item (Ui.ClickItem), as the user does.</summary>
     Public Shared Sub ClickItem(ByVal f As Form, ByVal strItem As String)
         Ui.ClickItem(Ctl(f, "UltraExplorerBar1"), strItem)
@@ -78,7 +74,7 @@ Public Class CompanyTests
 
     <Fact>
     Public Sub CompanySelectAddsFiltersAndSelects()
-        Dim strCode As String = ContactUi.Unique("CO")
+        Dim strCode As String = Unique("CO")
         Dim f As Form = New frmMain().OpenItem("Companies")
         f.Show()
         AnswerDialogs(ContactUi.Dialogs(New Dictionary(Of Type, Action(Of Form)) From {
@@ -108,9 +104,9 @@ Public Class CompanyTests
 
     <Fact>
     Public Sub MainWindowOpensTheChosenCustomerCompany()
-        Dim strCode As String = ContactUi.Unique("CU")
+        Dim strCode As String = Unique("CU")
         Dim lngID As Long = ContactUi.NewCompany(strCode, "Customer")
-        ContactUi.NewCompany(ContactUi.Unique("SU"), "Supplier")
+        ContactUi.NewCompany(Unique("SU"), "Supplier")
         Dim main As New frmMain
         main.Show()
         Dim strShown As String = Nothing
@@ -141,7 +137,7 @@ End Class
 Public Class ContactTests
 
     Private Shared Function Picture() As String
-        Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), ContactUi.Unique("pic") & ".png")
+        Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), Unique("pic") & ".png")
         Using bmp As New System.Drawing.Bitmap(8, 8)
             bmp.Save(strFile, System.Drawing.Imaging.ImageFormat.Png)
         End Using
@@ -158,9 +154,9 @@ Public Class ContactTests
 
     <Fact>
     Public Sub AddPersonWithPictureToInternalCompany()
-        Dim strCode As String = ContactUi.Unique("P")
-        Dim lngCompany As Long = ContactUi.NewCompany(ContactUi.Unique("IN"), "Internal")
-        Dim lngDept As Long = CLng(Scalar("INSERT INTO xDepartment (DepartmentCode, DepartmentName) VALUES (@p0, @p0); SELECT LAST_INSERT_ID()", ContactUi.Unique("D")))
+        Dim strCode As String = Unique("P")
+        Dim lngCompany As Long = ContactUi.NewCompany(Unique("IN"), "Internal")
+        Dim lngDept As Long = CLng(Scalar("INSERT INTO xDepartment (DepartmentCode, DepartmentName) VALUES (@p0, @p0); SELECT LAST_INSERT_ID()", Unique("D")))
         Dim strPicture As String = Picture()
         Dim f As Form = OpenCompany(lngCompany)
         AnswerDialogs(ContactUi.Dialogs(New Dictionary(Of Type, Action(Of Form)) From {
@@ -188,11 +184,11 @@ Public Class ContactTests
 
     <Fact>
     Public Sub EditPersonThenAddOneWithoutPicture()
-        Dim lngCompany As Long = ContactUi.NewCompany(ContactUi.Unique("CU"), "Customer")
-        Dim strCode As String = ContactUi.Unique("P")
+        Dim lngCompany As Long = ContactUi.NewCompany(Unique("CU"), "Customer")
+        Dim strCode As String = Unique("P")
         Dim lngID As Long = ContactUi.NewContact(lngCompany, strCode, False)
         Scalar("UPDATE xContacts SET ContactPicture = @p0, ContactEmail = 'old@example.com' WHERE ContactID = @p1", IO.File.ReadAllBytes(Picture()), lngID)
-        Dim strNew As String = ContactUi.Unique("P")
+        Dim strNew As String = Unique("P")
         Dim strLoaded As String = Nothing
         Dim f As Form = OpenCompany(lngCompany)
         AnswerDialogs(ContactUi.Dialogs(New Dictionary(Of Type, Action(Of Form)) From {
@@ -221,9 +217,9 @@ Public Class ContactTests
 
     <Fact>
     Public Sub DuplicateCodeRefused()
-        Dim strCode As String = ContactUi.Unique("P")
-        ContactUi.NewContact(ContactUi.NewCompany(ContactUi.Unique("CU"), "Customer"), strCode, False)
-        gCompanyID = ContactUi.NewCompany(ContactUi.Unique("CU"), "Customer")
+        Dim strCode As String = Unique("P")
+        ContactUi.NewContact(ContactUi.NewCompany(Unique("CU"), "Customer"), strCode, False)
+        gCompanyID = ContactUi.NewCompany(Unique("CU"), "Customer")
         gContactID = 0
         Dim c As New frmContactEdit
         c.Show()
@@ -245,12 +241,12 @@ Public Class ContactAttachmentTests
 
     <Fact>
     Public Sub AddUpdateCopyOutAndDeleteAttachment()
-        Dim lngCompany As Long = ContactUi.NewCompany(ContactUi.Unique("CU"), "Customer")
-        Dim lngOther As Long = ContactUi.NewContact(lngCompany, ContactUi.Unique("P"), False)
+        Dim lngCompany As Long = ContactUi.NewCompany(Unique("CU"), "Customer")
+        Dim lngOther As Long = ContactUi.NewContact(lngCompany, Unique("P"), False)
         Scalar("INSERT INTO xAttachment (AttachmentFileName, AttachmentForeignID, AttachmentTypeID) VALUES ('/tmp/other.txt', @p0, 1)", lngOther)
-        Dim lngType1 As Long = CLng(Scalar("INSERT INTO xAttachmentType (AttachmentTypeDescription) VALUES (@p0); SELECT LAST_INSERT_ID()", ContactUi.Unique("T")))
-        Dim lngType2 As Long = CLng(Scalar("INSERT INTO xAttachmentType (AttachmentTypeDescription) VALUES (@p0); SELECT LAST_INSERT_ID()", ContactUi.Unique("T")))
-        Dim strDir As String = IO.Path.Combine(IO.Path.GetTempPath(), ContactUi.Unique("att"))
+        Dim lngType1 As Long = CLng(Scalar("INSERT INTO xAttachmentType (AttachmentTypeDescription) VALUES (@p0); SELECT LAST_INSERT_ID()", Unique("T")))
+        Dim lngType2 As Long = CLng(Scalar("INSERT INTO xAttachmentType (AttachmentTypeDescription) VALUES (@p0); SELECT LAST_INSERT_ID()", Unique("T")))
+        Dim strDir As String = IO.Path.Combine(IO.Path.GetTempPath(), Unique("att"))
         IO.Directory.CreateDirectory(strDir)
         Dim strFile As String = IO.Path.Combine(strDir, "cv.txt")
         IO.File.WriteAllText(strFile, "cv")
@@ -258,7 +254,7 @@ Public Class ContactAttachmentTests
 
         ' Opened as frmCompanyEdit's Contacts/Edit opens it.
         gCompanyID = lngCompany
-        gContactID = ContactUi.NewContact(lngCompany, ContactUi.Unique("P"), False)
+        gContactID = ContactUi.NewContact(lngCompany, Unique("P"), False)
         gContactPicture = Nothing
         Dim c As New frmContactEdit
         c.Show()
@@ -306,8 +302,8 @@ Public Class PickerTests
 
     <Fact>
     Public Sub EmployeePickersHandBackTheEmployee()
-        Dim lngCompany As Long = ContactUi.NewCompany(ContactUi.Unique("IN"), "Internal")
-        Dim strName As String = ContactUi.Unique("E")
+        Dim lngCompany As Long = ContactUi.NewCompany(Unique("IN"), "Internal")
+        Dim strName As String = Unique("E")
         Dim lngEmployee As Long = ContactUi.NewContact(lngCompany, strName, True)
         ContactUi.NewContact(lngCompany, strName & "x", False)
         ' frmEmployeeSelect as check-out and maintenance open it; frmEmployeeEdit from the main window.
@@ -325,9 +321,9 @@ Public Class PickerTests
 
     <Fact>
     Public Sub CustomerSelectHandsBackTheCustomerContact()
-        Dim strCompany As String = ContactUi.Unique("CU")
-        Dim lngContact As Long = ContactUi.NewContact(ContactUi.NewCompany(strCompany, "Customer"), ContactUi.Unique("P"), False)
-        ContactUi.NewContact(ContactUi.NewCompany(strCompany & "S", "Supplier"), ContactUi.Unique("P"), False)
+        Dim strCompany As String = Unique("CU")
+        Dim lngContact As Long = ContactUi.NewContact(ContactUi.NewCompany(strCompany, "Customer"), Unique("P"), False)
+        ContactUi.NewContact(ContactUi.NewCompany(strCompany & "S", "Supplier"), Unique("P"), False)
         Dim f As New frmCustomerSelect
         f.Show()
         Ctl(f, "txtName").Text = strCompany
@@ -342,7 +338,7 @@ Public Class PickerTests
 
     <Fact>
     Public Sub SupplierAddPresetsTheTypeAndSelectHandsItBack()
-        Dim strCode As String = ContactUi.Unique("SU")
+        Dim strCode As String = Unique("SU")
         Dim strType As String = Nothing
         Dim f As New frmSupplierSelect
         f.Show()
@@ -365,7 +361,7 @@ Public Class PickerTests
 
     <Fact>
     Public Sub ManufacturerSelectHandsBackTheManufacturer()
-        Dim strCode As String = ContactUi.Unique("MA")
+        Dim strCode As String = Unique("MA")
         Dim lngID As Long = ContactUi.NewCompany(strCode, "Manufacturer")
         ContactUi.NewCompany(strCode & "S", "Supplier")
         Dim f As New frmManufacturerSelect

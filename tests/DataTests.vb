@@ -3,10 +3,6 @@ Imports ValtatiaAsset
 ''' <summary>The data layer and clsDatabaseFunctions as the screens call them.</summary>
 Public Class DataTests
 
-    Private Shared Function Unique(ByVal strPrefix As String) As String
-        Return strPrefix & Guid.NewGuid.ToString("N").Substring(0, 8)
-    End Function
-
     <Fact>
     Public Sub SavedOnCommitUndoneWithout()
         Dim strName As String = Unique("T")

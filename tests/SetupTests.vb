@@ -4,10 +4,6 @@ Imports Infragistics.Win.UltraWinGrid
 ''' <summary>Setup and administration screens, each opened as the main window opens it.</summary>
 Public MustInherit Class SetupTest
 
-    Protected Shared Function Unique(ByVal strPrefix As String) As String
-        Return strPrefix & Guid.NewGuid.ToString("N").Substring(0, 10)
-    End Function
-
     ''' <summary>The screen of a main-window item, shown.</summary>
     Protected Shared Function Open(ByVal strKey As String) As Form
         Dim f As Form = New frmMain().OpenItem(strKey)

@@ -12,6 +12,11 @@ Public Module Ui
         Return IO.Path.GetDirectoryName(IO.Path.GetDirectoryName(strFile))
     End Function
 
+    ''' <summary>A name no other test uses.</summary>
+    Public Function Unique(ByVal strPrefix As String) As String
+        Return strPrefix & Guid.NewGuid.ToString("N").Substring(0, 8)
+    End Function
+
     ''' <summary>Makes the database anew from db/ (schema and seed rows).</summary>
     Public Sub ResetDatabase()
         Dim p As Process = Process.Start(New ProcessStartInfo("bash", """" & IO.Path.Combine(Root, "db", "setup.sh") & """ reset") With {.UseShellExecute = False})
