@@ -97,6 +97,8 @@ Partial Public Class frmAssetEdit
             Dim psi As New ProcessStartInfo(strFileName)
             ' UseShellExecute lets the shell open a document with its associated program, not only
             ' executables. A missing file or missing association is reported in the message box.
+            ' Mono runs only executables that way, so on Unix the desktop's opener gets the file.
+            If Environment.OSVersion.Platform = PlatformID.Unix Then psi = New ProcessStartInfo("xdg-open", """" & strFileName.Replace("\", "/") & """")
             psi.UseShellExecute = True
             psi.WindowStyle = ProcessWindowStyle.Normal
 

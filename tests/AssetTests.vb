@@ -462,7 +462,7 @@ Public Class AssetHistoryPrintTests
 
 End Class
 
-''' <summary>An attachment added to the asset (copied to the file share under the asset's ID) and deleted (row and file).</summary>
+''' <summary>An attachment added to the asset (copied to the file share under the asset's ID), viewed through the desktop's opener, and deleted (row and file).</summary>
 Public Class AssetAttachmentTests
 
     <Fact>
@@ -482,22 +482,46 @@ Public Class AssetAttachmentTests
                                                  Press(f, "btnSaveExit")
                                              End Sub
         Dim strShared As String = System.Configuration.ConfigurationManager.AppSettings("FileShare") & id & "\" & IO.Path.GetFileName(strFile)
+        Dim strOpened As String = DesktopViewer(b.u)
         Dim shown As New List(Of Object)
         EditAsset(view, "F" & b.u, Sub(f)
                                        Item(f, "Attachment", "Add")
                                        Dim row As UltraGridRow = Pick(f, "dgAttachment", "AttachmentTypeDescription", "Manual" & b.u)
                                        shown.Add(row.Cells("AssetAttachmentFileName").Text)
                                        shown.Add(IO.File.ReadAllText(strShared))
+                                       Item(f, "Attachment", "View")
+                                       shown.Add(Opened(strOpened))
+                                       Pick(f, "dgAttachment", "AttachmentTypeDescription", "Manual" & b.u)
                                        Item(f, "Attachment", "Delete")
                                        shown.Add(CType(Ctl(f, "dgAttachment"), UltraGrid).Rows.Count)
                                        Item(f, "Asset", "Cancel")
                                    End Sub)
-        Assert.Equal(New Object() {strShared, "manual", 0}, shown.ToArray)
+        Assert.Equal(New Object() {strShared, "manual", "manual", 0}, shown.ToArray)
         Assert.False(IO.File.Exists(strShared))
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM eaAssetAttachment WHERE AssetID = @p0", id)))
         Assert.Equal(New String() {"Deleting Attachment: Are you sure you want to delete Attachment?"}, Messages)
         view.Close()
     End Sub
+
+    ''' <summary>Makes a desktop default viewer for text files (through xdg-open's own settings) that copies the
+    ''' file it is given; returns where the copy appears.</summary>
+    Private Shared Function DesktopViewer(u As String) As String
+        Dim strDir As String = IO.Path.Combine(IO.Path.GetTempPath(), "viewer-" & u)
+        IO.Directory.CreateDirectory(IO.Path.Combine(strDir, "applications"))
+        IO.File.WriteAllText(IO.Path.Combine(strDir, "mimeapps.list"), "[Default Applications]" & vbLf & "text/plain=assetview.desktop" & vbLf)
+        IO.File.WriteAllText(IO.Path.Combine(strDir, "applications/assetview.desktop"), "[Desktop Entry]" & vbLf & "Type=Application" & vbLf & "Name=View" & vbLf & "Exec=cp %f " & strDir & "/opened.txt" & vbLf)
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", strDir)
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", strDir)
+        Return IO.Path.Combine(strDir, "opened.txt")
+    End Function
+
+    Private Shared Function Opened(strPath As String) As String
+        For i As Integer = 1 To 100
+            If IO.File.Exists(strPath) Then Return IO.File.ReadAllText(strPath)
+            Threading.Thread.Sleep(100)
+        Next
+        Return Nothing
+    End Function
 
 End Class
 
