@@ -177,13 +177,7 @@ Partial Public Class clsDatabaseFunctions
     ''' </summary>
     Private Shared Function FillSelect(ByVal ds As DataSet, ByVal strSQL As String, ByVal ParamArray args() As Object) As DataSet
         If ds.Tables.Count = 0 Then ds.Tables.Add("Table")
-        DataAccess.Run(Of Integer)(Function(cn, tr)
-                                       Using cmd As MySqlConnector.MySqlCommand = DataAccess.NewCommand(cn, tr, strSQL, args)
-                                           Using da As New MySqlConnector.MySqlDataAdapter(cmd)
-                                               Return da.Fill(ds.Tables(0))
-                                           End Using
-                                       End Using
-                                   End Function)
+        DataAccess.Fill(ds.Tables(0), strSQL, args)
         Return ds
     End Function
 

@@ -24,7 +24,7 @@
 ' a connection of their own (autocommit). Fill appends rows (rows with the same primary key are refreshed).
 ' Update inserts Added rows (writing the new AUTO_INCREMENT id back), updates Modified rows by primary key,
 ' deletes Deleted rows, then accepts the changes. A typed getter on DBNull throws StrongTypingException
-' (check row.IsNull("X") or IsDBNull(Rows(0)("X")) first). Other SQL in the data layer: DataAccess.Run / NewCommand.
+' (check row.IsNull("X") or IsDBNull(Rows(0)("X")) first). Other SQL in the data layer: DataAccess.Fill / Run / NewCommand.
 Imports MySqlConnector
 
 Namespace ValtatiaAsset
@@ -49,6 +49,17 @@ Namespace ValtatiaAsset
             Using cn As MySqlConnection = OpenConnection()
                 Return work(cn, Nothing)
             End Using
+        End Function
+
+        ' Appends the rows of a SELECT to table.
+        Public Shared Function Fill(table As DataTable, sql As String, args As Object()) As Integer
+            Return Run(Of Integer)(Function(cn, tr)
+                                       Using cmd As MySqlCommand = NewCommand(cn, tr, sql, args)
+                                           Using da As New MySqlDataAdapter(cmd)
+                                               Return da.Fill(table)
+                                           End Using
+                                       End Using
+                                   End Function)
         End Function
 
         Public Shared Function NewCommand(cn As MySqlConnection, tr As MySqlTransaction, sql As String, args As Object()) As MySqlCommand
@@ -246,14 +257,7 @@ Namespace ValtatiaAsset
         End Function
 
         Protected Function FillSql(ds As DataSet, sql As String, ParamArray args() As Object) As Integer
-            Dim table As TTable = TableOf(ds)
-            Return DataAccess.Run(Of Integer)(Function(cn, tr)
-                                      Using cmd As MySqlCommand = DataAccess.NewCommand(cn, tr, sql, args)
-                                          Using da As New MySqlDataAdapter(cmd)
-                                              Return da.Fill(table)
-                                          End Using
-                                      End Using
-                                  End Function)
+            Return DataAccess.Fill(TableOf(ds), sql, args)
         End Function
     End Class
 
