@@ -1,9 +1,8 @@
 ' Stand-in for the desktop access library to the handheld's SQL CE database (Primeworks.DesktopSqlCe):
 ' SqlCeConnection, SqlCeCommand and SqlCeDataAdapter as mdlPrimeworksInterface uses them. The device's
 ' database is the MariaDB database AssetDevice (schema in stubs/device.sql), reached through MySqlConnector
-' with the connection string the program gives. Each statement passes SqlTranslate.ToMariaDB, and the device
-' table name Condition, a reserved word in MariaDB, is quoted outside string literals.
-Imports System.Text.RegularExpressions
+' with the connection string the program gives. Each statement passes SqlTranslate.ToMariaDB, which also quotes
+' the device table name Condition, a reserved word in MariaDB.
 Imports MySqlConnector
 
 Namespace Primeworks.DesktopSqlCe
@@ -29,12 +28,6 @@ Namespace Primeworks.DesktopSqlCe
             Connection.Dispose()
         End Sub
 
-        Private Shared ReadOnly rxDevice As New Regex("'(?:[^']|'')*'|(?<![`\w])Condition(?![`\w])", RegexOptions.IgnoreCase)
-
-        Friend Shared Function ToDevice(ByVal strSQL As String) As String
-            Return rxDevice.Replace(SqlTranslate.ToMariaDB(strSQL), Function(m As Match) If(m.Value.StartsWith("'"), m.Value, "`" & m.Value & "`"))
-        End Function
-
     End Class
 
     Public Class SqlCeCommand
@@ -42,7 +35,7 @@ Namespace Primeworks.DesktopSqlCe
         Private ReadOnly mCommand As MySqlCommand
 
         Public Sub New(ByVal commandText As String, ByVal connection As SqlCeConnection)
-            mCommand = New MySqlCommand(SqlCeConnection.ToDevice(commandText), connection.Connection)
+            mCommand = New MySqlCommand(SqlTranslate.ToMariaDB(commandText), connection.Connection)
         End Sub
 
         Public ReadOnly Property Parameters() As MySqlParameterCollection
@@ -62,7 +55,7 @@ Namespace Primeworks.DesktopSqlCe
         Private ReadOnly mAdapter As MySqlDataAdapter
 
         Public Sub New(ByVal selectCommandText As String, ByVal connection As SqlCeConnection)
-            mAdapter = New MySqlDataAdapter(SqlCeConnection.ToDevice(selectCommandText), connection.Connection)
+            mAdapter = New MySqlDataAdapter(SqlTranslate.ToMariaDB(selectCommandText), connection.Connection)
         End Sub
 
         Public Function Fill(ByVal dataSet As DataSet) As Integer
