@@ -79,10 +79,6 @@ Friend Module AssetSteps
         Loop
     End Sub
 
-    Public Sub Press(ByVal f As Form, ByVal strButton As String)
-        CType(Ctl(f, strButton), Button).PerformClick()
-    End Sub
-
     ''' <summary>Answers the open-file dialog with this file.</summary>
     Public Sub ChooseFile(ByVal f As Form, ByVal strPath As String)
         Const flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance

@@ -1,19 +1,8 @@
 Imports System.Reflection
 Imports Infragistics.Win.UltraWinExplorerBar
 
-''' <summary>Helpers for the company and contact screens: explorer-bar items, dialogs, test rows.</summary>
+''' <summary>Helpers for the company and contact screens: dialogs, test rows, grid columns.</summary>
 Friend NotInheritable Class ContactUi
-
-    ''' <summary>A name no other test uses.</summary>
-    ''' <summary>Clicks the explorer-bar item (Ui.ClickItem), as the user does.</summary>
-    Public Shared Sub ClickItem(ByVal f As Form, ByVal strItem As String)
-        Ui.ClickItem(Ctl(f, "UltraExplorerBar1"), strItem)
-    End Sub
-
-    Public Shared Sub Press(ByVal f As Form, ByVal strButton As String)
-        Dim b As Button = Ctl(f, strButton)
-        GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, New Object() {EventArgs.Empty})
-    End Sub
 
     Private Shared ReadOnly Acted As New HashSet(Of Form)
 
@@ -33,18 +22,10 @@ Friend NotInheritable Class ContactUi
                End Function
     End Function
 
-    ''' <summary>Picks a file in the program's own OpenFileDialog (Mono draws it as a form).</summary>
-    Public Shared Sub PickFile(ByVal f As Form, ByVal strPath As String)
-        Dim all As New List(Of Control)
-        Dim walk As Action(Of Control) = Sub(c As Control)
-                                             all.Add(c)
-                                             For Each child As Control In c.Controls
-                                                 walk(child)
-                                             Next
-                                         End Sub
-        walk(f)
-        all.OfType(Of ComboBox).First(Function(c) c.Visible AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = strPath
-        all.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+    ''' <summary>Runs the button's Click handlers directly: PerformClick acts only on a button that can take the focus.</summary>
+    Public Shared Sub Press(ByVal f As Form, ByVal strButton As String)
+        Dim b As Button = Ctl(f, strButton)
+        GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, New Object() {EventArgs.Empty})
     End Sub
 
     Public Shared Function NewCompany(ByVal strCode As String, ByVal strType As String) As Long
@@ -82,9 +63,9 @@ Public Class CompanyTests
                                           Ctl(e, "txtCode").Text = strCode
                                           Ctl(e, "txtName").Text = "Name " & strCode
                                           Ctl(e, "cmbType").Value = CLng(Scalar("SELECT CompanyTypeID FROM xCompanyTypes WHERE CompanyTypeName = 'Customer'"))
-                                          ContactUi.ClickItem(e, "Save")
+                                          ClickItem(e, "Save")
                                       End Sub}}))
-        ContactUi.ClickItem(f, "Add")
+        ClickItem(f, "Add")
         Assert.Contains(strCode, ContactUi.GridColumn(f, "dg", 1))
 
         Ctl(f, "txtCode").Text = strCode
@@ -96,7 +77,7 @@ Public Class CompanyTests
         ContactUi.Press(f, "btnSearch")
         Assert.Equal({strCode}, ContactUi.GridColumn(f, "dg", 1))
 
-        ContactUi.ClickItem(f, "Select")
+        ClickItem(f, "Select")
         Assert.Equal(CLng(Scalar("SELECT CompanyID FROM xCompanies WHERE CompanyCode = @p0", strCode)), gCompanyID)
         Assert.False(f.Visible)
         Assert.Empty(Messages)
@@ -117,13 +98,13 @@ Public Class CompanyTests
                                                     Ctl(s, "txtCode").Text = strCode
                                                     ContactUi.Press(s, "btnSearch")
                                                     ContactUi.Activate(s, "dg", 1, strCode)
-                                                    ContactUi.ClickItem(s, "Select")
+                                                    ClickItem(s, "Select")
                                                 End Sub},
             {GetType(frmCompanyEdit), Sub(e As Form)
                                           strShown = Ctl(e, "txtName").Text
-                                          ContactUi.ClickItem(e, "Exit")
+                                          ClickItem(e, "Exit")
                                       End Sub}}))
-        ContactUi.ClickItem(main, "Customers Companies")
+        ClickItem(main, "Customers Companies")
         main.Close()
         Assert.NotEmpty(customers)
         Assert.All(customers, Sub(t) Assert.Equal("Customer", t))
@@ -172,8 +153,8 @@ Public Class ContactTests
                                           ContactUi.Press(c, "btnAddPicture")
                                           ContactUi.Press(c, "btnSaveExit")
                                       End Sub},
-            {GetType(Form), Sub(d As Form) ContactUi.PickFile(d, strPicture)}}))
-        ContactUi.ClickItem(f, "Add")
+            {GetType(Form), Sub(d As Form) ChooseFile(d, strPicture)}}))
+        ClickItem(f, "Add")
         Assert.Empty(Messages)
         Assert.Equal({"Ann"}, ContactUi.GridColumn(f, "dgContacts", 0))
         f.Close()
@@ -205,8 +186,8 @@ Public Class ContactTests
                                           ContactUi.Press(c, "btnSaveExit")
                                       End Sub}}))
         ContactUi.Activate(f, "dgContacts", 3, CStr(lngID))
-        ContactUi.ClickItem(f, "Edit")
-        ContactUi.ClickItem(f, "Add")
+        ClickItem(f, "Edit")
+        ClickItem(f, "Add")
         f.Close()
         Assert.Empty(Messages)
         Assert.Equal("old@example.com", strLoaded)
@@ -269,7 +250,7 @@ Public Class ContactAttachmentTests
                                                     End If
                                                     ContactUi.Press(a, "btnSaveExit")
                                                 End Sub},
-            {GetType(Form), Sub(d As Form) ContactUi.PickFile(d, strFile)}}))
+            {GetType(Form), Sub(d As Form) ChooseFile(d, strFile)}}))
         ContactUi.Press(c, "btnAdd")
         Assert.Equal({strFile}, ContactUi.GridColumn(c, "dgAttachments", 1))
 
@@ -313,7 +294,7 @@ Public Class PickerTests
             ContactUi.Press(f, "btnSearch")
             Assert.Equal({strName}, ContactUi.GridColumn(f, "dg", 1))
             gEmployeeID = 0
-            ContactUi.ClickItem(f, "Select")
+            ClickItem(f, "Select")
             Assert.Equal(lngEmployee, gEmployeeID)
             Assert.False(f.Visible)
         Next
@@ -330,7 +311,7 @@ Public Class PickerTests
         ContactUi.Press(f, "btnSearch")
         Assert.Equal({CStr(lngContact)}, ContactUi.GridColumn(f, "dg", 3))
         AnswerDialogs()
-        ContactUi.ClickItem(f, "Select")
+        ClickItem(f, "Select")
         Assert.Equal(lngContact, gCustomerID)
         Assert.False(f.Visible)
         Assert.Empty(Messages)
@@ -348,12 +329,12 @@ Public Class PickerTests
                                           strType = Ctl(e, "cmbType").Text
                                           Ctl(e, "txtCode").Text = strCode
                                           Ctl(e, "txtName").Text = strCode
-                                          ContactUi.ClickItem(e, "Save")
+                                          ClickItem(e, "Save")
                                       End Sub}}))
-        ContactUi.ClickItem(f, "Add")
+        ClickItem(f, "Add")
         Assert.Equal("Supplier", strType)
         Assert.Equal({strCode}, ContactUi.GridColumn(f, "dg", 1))
-        ContactUi.ClickItem(f, "Select")
+        ClickItem(f, "Select")
         Assert.Equal(CLng(Scalar("SELECT CompanyID FROM xCompanies WHERE CompanyCode = @p0", strCode)), gSupplierID)
         Assert.False(f.Visible)
         Assert.Empty(Messages)
@@ -371,7 +352,7 @@ Public Class PickerTests
         Assert.Equal({strCode}, ContactUi.GridColumn(f, "dg", 1))
         ContactUi.Activate(f, "dg", 1, strCode)
         AnswerDialogs()
-        ContactUi.ClickItem(f, "Select")
+        ClickItem(f, "Select")
         Assert.Equal(lngID, gManufacturerID)
         Assert.False(f.Visible)
         Assert.Empty(Messages)

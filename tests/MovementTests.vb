@@ -1,14 +1,6 @@
 ''' <summary>The data each movement test makes for itself (through the data layer, as the screens save it), and the grid ticks.</summary>
 Public MustInherit Class MovementSteps
 
-    Private Shared intCount As Integer
-
-    ''' <summary>A name no other test or run has used.</summary>
-    Protected Shared Function Unique(ByVal strPrefix As String) As String
-        intCount += 1
-        Return strPrefix & Now.ToString("HHmmssfff") & intCount
-    End Function
-
     ''' <summary>A new site with one location; returns the location ID (site in lngSiteID).</summary>
     Protected Shared Function NewLocation(ByVal strName As String, Optional ByRef lngSiteID As Long = 0) As Long
         clsDatabaseFunctions.SiteInsert(strName, strName, "", True)

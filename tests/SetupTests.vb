@@ -11,15 +11,6 @@ Public MustInherit Class SetupTest
         Return f
     End Function
 
-    Protected Shared Sub Press(ByVal f As Form, ByVal strButton As String)
-        CType(Ctl(f, strButton), Button).PerformClick()
-    End Sub
-
-    ''' <summary>Clicks the item with this text in the form's explorer bar.</summary>
-    Protected Shared Sub ClickItem(ByVal f As Form, ByVal strText As String)
-        Ui.ClickItem(CType(Ctl(f, "UltraExplorerBar1"), UltraExplorerBar), strText)
-    End Sub
-
     ''' <summary>
     ''' Hands each modal form that opens, in turn, to the next action (message boxes get OK). The action
     ''' runs from the form's own message loop, not from the timer, so the dialogs it opens are answered too.

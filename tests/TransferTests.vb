@@ -170,15 +170,7 @@ Public Class DataTransferTests
 
     ''' <summary>Runs a statement on the device's database, as the handheld would.</summary>
     Private Function Device(ByVal strSql As String, ByVal ParamArray args() As Object) As Object
-        Using conn As New MySqlConnector.MySqlConnection(System.Configuration.ConfigurationManager.AppSettings("SqlCeConnectionString"))
-            conn.Open()
-            Using cmd As New MySqlConnector.MySqlCommand(strSql, conn)
-                For i As Integer = 0 To args.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, args(i))
-                Next
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
+        Return ScalarOn("SqlCeConnectionString", strSql, args)
     End Function
 
     <Fact>

@@ -24,7 +24,12 @@ Public Module Ui
     End Sub
 
     Public Function Scalar(ByVal strSql As String, ByVal ParamArray args() As Object) As Object
-        Using conn As New MySqlConnection(System.Configuration.ConfigurationManager.AppSettings("ConnectionString"))
+        Return ScalarOn("ConnectionString", strSql, args)
+    End Function
+
+    ''' <summary>Runs a statement on the database that this connection-string setting names.</summary>
+    Public Function ScalarOn(ByVal strSetting As String, ByVal strSql As String, ByVal ParamArray args() As Object) As Object
+        Using conn As New MySqlConnection(System.Configuration.ConfigurationManager.AppSettings(strSetting))
             conn.Open()
             Using cmd As New MySqlCommand(strSql, conn)
                 For i As Integer = 0 To args.Length - 1
@@ -92,6 +97,15 @@ Public Module Ui
             Next
         Next
         Throw New ArgumentException("No item " & strText)
+    End Sub
+
+    ''' <summary>Clicks the item with this text in the form's explorer bar.</summary>
+    Public Sub ClickItem(ByVal f As Form, ByVal strText As String)
+        ClickItem(CType(Ctl(f, "UltraExplorerBar1"), Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar), strText)
+    End Sub
+
+    Public Sub Press(ByVal f As Form, ByVal strButton As String)
+        CType(Ctl(f, strButton), Button).PerformClick()
     End Sub
 
 End Module
