@@ -236,14 +236,36 @@ Public Class DatabaseBackupTests
 
 End Class
 
-''' <summary>E-mail through clsEmail.</summary>
+''' <summary>E-mail through clsEmail, with stubs/smtp-sink.py as the mail server on port 25.</summary>
 Public Class EmailTests
 
     <Fact>
-    Public Sub SendEmailAnswersTheServiceCheck()
-        ' The check for the Windows SMTP service (smtpsvc) comes first, outside any Try: Mono has no service list.
-        Dim mail As New clsEmail("From=asset@localhost;To=someone@localhost;Subject=Test;Body=Hello;Server=127.0.0.1", IO.Path.GetTempFileName())
-        Assert.Throws(Of NotImplementedException)(Function() mail.SendEmail())
+    Public Sub SendEmailThroughTheLocalMailServer()
+        Dim strDir As String = IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid.ToString("N"))
+        Dim strA As String = IO.Path.Combine(IO.Path.GetTempPath, "first" & Guid.NewGuid.ToString("N") & ".txt")
+        Dim strB As String = IO.Path.Combine(IO.Path.GetTempPath, "second" & Guid.NewGuid.ToString("N") & ".txt")
+        IO.File.WriteAllText(strA, "one")
+        IO.File.WriteAllText(strB, "two")
+        Dim strMessage As String = "From=asset@localhost;To=someone@localhost;Subject=Overdue;Body=Hello;Server=127.0.0.1;User=asset;Password=" & New clsSecurity().DESEncryptString("secret")
+        Dim psi As New ProcessStartInfo("python3", String.Format("""{0}"" --port 25 --dir ""{1}""", IO.Path.Combine(Root, "stubs", "smtp-sink.py"), strDir))
+        psi.UseShellExecute = False
+        psi.RedirectStandardOutput = True
+        Dim p As Process = Process.Start(psi)
+        p.StandardOutput.ReadLine()
+        Try
+            Assert.Equal(clsEmail.Error_codes.No_Error, New clsEmail(strMessage, strA & ";" & strB).SendEmail())
+            Dim strEml As String = IO.File.ReadAllText(IO.Directory.GetFiles(strDir).Single())
+            Assert.Contains("X-Envelope-From: <asset@localhost>", strEml)
+            Assert.Contains("X-Envelope-To: <someone@localhost>", strEml)
+            Assert.Contains("Subject: Overdue", strEml)
+            Assert.Contains(IO.Path.GetFileName(strA), strEml)
+            Assert.Contains(IO.Path.GetFileName(strB), strEml)
+            Assert.Equal(clsEmail.Error_codes.No_Email_Address, New clsEmail(strMessage.Replace("To=someone@localhost", "To="), "").SendEmail())
+        Finally
+            p.Kill()
+            p.WaitForExit()
+        End Try
+        Assert.Equal(clsEmail.Error_codes.Cant_Start_Service, New clsEmail(strMessage, "").SendEmail())
     End Sub
 
 End Class
