@@ -10,7 +10,7 @@ Module ApplicationVariables
     Public gManufacturerString As String = "Manufacturer"
     Public gSupplierString As String = "Supplier"
     Public gEmployeeString As String = ""
-    Public gstrSavePath As String = "C:\"
+    Public gstrSavePath As String = If(Environment.OSVersion.Platform = PlatformID.Unix, "/", "C:\")
     Public gCategoryCode As String = ""
     Public gAssetTypeCode As String = ""
     Public gAssetTypeDescription As String = ""

@@ -20,7 +20,7 @@ Partial Public Class frmAssetEdit
                 f.ShowDialog()
                 ' ShowDialog blocks until the dialog closes, so the grid is reloaded after any
                 ' edits made there.
-                PopulateMaintenance()
+                populateMaintenanceHistoryGrid()
             End If
         Catch ex As Exception
             MessageBox.Show("Must Select an entry from the grid.")

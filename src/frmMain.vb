@@ -1,8 +1,9 @@
 Imports Infragistics.Win.UltraWinExplorerBar
 
 ''' <summary>
-''' The main window: one explorer-bar group for each ApplicationVariables.Group that has screens,
-''' each item opening one screen after setting the hand-off globals that screen reads (0 or empty = new).
+''' The main window: one explorer-bar group for each ApplicationVariables.Group that has screens (Administration
+''' only for an Admin login), each item opening one screen after setting the hand-off globals that screen reads
+''' (0 or empty = new).
 ''' </summary>
 Public Class frmMain
 
@@ -14,7 +15,7 @@ Public Class frmMain
         AddGroup(ApplicationVariables.Group.Mobility, "Data Transfer", "Staged Handheld Items", "Scanner Check In/Out", "RFID Reader", "RFID Port Settings")
         AddGroup(ApplicationVariables.Group.Maintenance, "Maintenance Entry")
         AddGroup(ApplicationVariables.Group.Contacts, "Companies", "Customers Companies", "Employees Edit")
-        AddGroup(ApplicationVariables.Group.Administration, "Users", "Configuration", "File Share", "Defaults", "Import Export", "Restart", "Database Backup")
+        If gPermission = ApplicationVariables.Permission.Admin Then AddGroup(ApplicationVariables.Group.Administration, "Users", "Configuration", "File Share", "Defaults", "Import Export", "Restart", "Database Backup")
         AddGroup(ApplicationVariables.Group.Application_Setup, "Sites", "Locations", "Conditions", "Departments", "Asset Categories", _
                  "Attachment Types", "Company Types", "Salutations")
     End Sub
@@ -49,6 +50,17 @@ Public Class frmMain
             If e.Item.Key = "Departments" AndAlso gDepartmentID <> 0 Then
                 Dim frmEdit As New frmDepartmentEdit
                 frmEdit.ShowDialog()
+            End If
+            ' An employee chosen with Select opens for editing, within its company.
+            If e.Item.Key = "Employees Edit" AndAlso gEmployeeID <> 0 Then
+                Dim ds As New ValtatiaAsset.xContactsDataSet
+                Dim da As New ValtatiaAsset.xContactsDataAdapter
+                da.Fill(ds, gEmployeeID)
+                gContactID = gEmployeeID
+                gCompanyID = ds.xContacts(0).CompanyID
+                gContactPicture = Nothing
+                Dim frmContact As New frmContactEdit
+                frmContact.ShowDialog()
             End If
         Catch ex As Exception
             LogError("Error frmMain " & ex.Message)

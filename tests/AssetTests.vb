@@ -415,11 +415,16 @@ Public Class AssetMaintenanceHistoryTests
                                              Ctl(f, "txtCost").Text = "15"
                                              Item(f, "Maintenance", "Save")
                                          End Sub
+        Dim shown As New List(Of String)
         EditAsset(view, "H" & b.u, Sub(f)
                                        Pick(f, "dgMaintenanceHistory", "TransactionComments", "Oiled")
                                        DoubleClick(f, "dgMaintenanceHistory")
+                                       For Each r As UltraGridRow In CType(Ctl(f, "dgMaintenanceHistory"), UltraGrid).Rows
+                                           shown.Add(r.Cells("TransactionComments").Text)
+                                       Next
                                        Item(f, "Asset", "Cancel")
                                    End Sub)
+        Assert.Equal({"Oiled and greased"}, shown)
         Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM eaTransaction WHERE TransactionID = @p0 AND TransactionComments = 'Oiled and greased' AND TransactionCost = 15 AND AssetID = @p1", tr, id)))
         Assert.Empty(Messages)
         view.Close()
@@ -497,6 +502,8 @@ Public Class AssetAttachmentTests
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM eaAssetAttachment WHERE AssetID = @p0", id)))
         Assert.Equal(New String() {"Deleting Attachment: Are you sure you want to delete Attachment?"}, Messages)
         view.Close()
+        ' The attachment form leaves its share folder in gstrSavePath; the contact attachment test expects the default.
+        gstrSavePath = "/"
     End Sub
 
     ''' <summary>Makes a desktop default viewer for text files (through xdg-open's own settings) that copies the

@@ -114,7 +114,7 @@ Public Class CompanyTests
 
 End Class
 
-''' <summary>Contacts: people of a company, through frmCompanyEdit's Contacts items (as the main window opens it).</summary>
+''' <summary>Contacts: people of a company, through frmCompanyEdit's Contacts items (as the main window opens it), and employees through the main window's Employees Edit.</summary>
 Public Class ContactTests
 
     Private Shared Function Picture() As String
@@ -197,6 +197,30 @@ Public Class ContactTests
     End Sub
 
     <Fact>
+    Public Sub MainWindowEmployeesEditOpensTheChosenEmployee()
+        Dim lngCompany As Long = ContactUi.NewCompany(Unique("IN"), "Internal")
+        Dim strCode As String = Unique("E")
+        Dim lngID As Long = ContactUi.NewContact(lngCompany, strCode, True)
+        Dim f As New frmMain
+        f.Show()
+        AnswerDialogs(ContactUi.Dialogs(New Dictionary(Of Type, Action(Of Form)) From {
+            {GetType(frmEmployeeEdit), Sub(p As Form)
+                                           Ctl(p, "txtFirstName").Text = strCode
+                                           ContactUi.Press(p, "btnSearch")
+                                           ClickItem(p, "Select")
+                                       End Sub},
+            {GetType(frmContactEdit), Sub(c As Form)
+                                          Ctl(c, "txtPosition").Text = "Foreman"
+                                          ContactUi.Press(c, "btnSaveExit")
+                                      End Sub}}))
+        ClickItem(f, "Employees Edit")
+        f.Close()
+        Assert.Empty(Messages)
+        Assert.Equal("Foreman|" & lngCompany, Scalar("SELECT CONCAT_WS('|', ContactPosition, CompanyID) FROM xContacts WHERE ContactID = @p0", lngID))
+        Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM xContacts WHERE ContactCode = @p0", strCode)))
+    End Sub
+
+    <Fact>
     Public Sub DuplicateCodeRefused()
         Dim strCode As String = Unique("P")
         ContactUi.NewContact(ContactUi.NewCompany(Unique("CU"), "Customer"), strCode, False)
@@ -229,7 +253,7 @@ Public Class ContactAttachmentTests
         Dim lngType2 As Long = CLng(Scalar("INSERT INTO xAttachmentType (AttachmentTypeDescription) VALUES (@p0); SELECT LAST_INSERT_ID()", Unique("T")))
         Dim strDir As String = IO.Path.Combine(IO.Path.GetTempPath(), Unique("att"))
         IO.Directory.CreateDirectory(strDir)
-        Dim strFile As String = IO.Path.Combine(strDir, "cv.txt")
+        Dim strFile As String = IO.Path.Combine(strDir, Unique("cv") & ".txt")
         IO.File.WriteAllText(strFile, "cv")
         Dim strLoaded As String = Nothing
 
@@ -259,15 +283,15 @@ Public Class ContactAttachmentTests
         Assert.Equal(strFile, strLoaded)
         Assert.Equal(lngType2, CLng(Scalar("SELECT AttachmentTypeID FROM xAttachment WHERE AttachmentForeignID = @p0", gContactID)))
 
-        Dim strOut As String = IO.Path.Combine(strDir, "out") & IO.Path.DirectorySeparatorChar
-        IO.Directory.CreateDirectory(strOut)
-        gstrSavePath = strOut
+        ' To File copies into gstrSavePath, whose default here is the file-system root.
+        Dim strOut As String = "/" & IO.Path.GetFileName(strFile)
         ContactUi.Activate(c, "dgAttachments", 1, strFile)
         ContactUi.Press(c, "btnToFile")
-        Assert.Equal("cv", IO.File.ReadAllText(strOut & "cv.txt"))
-        Assert.Equal({strOut & "cv.txt"}, ContactUi.GridColumn(c, "dgAttachments", 1))
+        Assert.Equal("cv", IO.File.ReadAllText(strOut))
+        IO.File.Delete(strOut)
+        Assert.Equal({strOut}, ContactUi.GridColumn(c, "dgAttachments", 1))
 
-        ContactUi.Activate(c, "dgAttachments", 1, strOut & "cv.txt")
+        ContactUi.Activate(c, "dgAttachments", 1, strOut)
         ContactUi.Press(c, "btnDelete")
         Assert.Equal({"File Copied", "Record Deleted"}, Messages.Select(Function(m) m.Substring(m.IndexOf(": ") + 2)))
         Assert.Empty(ContactUi.GridColumn(c, "dgAttachments", 1))

@@ -5,6 +5,8 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub GroupsAndItemsOpenTheirScreens()
+        ' As frmLogin sets it for admin: the Administration group is shown.
+        ApplicationVariables.gPermission = ApplicationVariables.Permission.Admin
         Dim f As New frmMain
         f.Show()
         Dim bar As UltraExplorerBar = Ctl(f, "UltraExplorerBar1")

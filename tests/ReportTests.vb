@@ -48,6 +48,9 @@ Public Class LocationReportTests
         Dim k As String = NewKey()
         Dim lngSiteID As Long = Insert("INSERT INTO eaSite (SiteName, SiteDescription, SiteIsActive) VALUES (@p0, @p1, 1)", k & "S", k & " site")
         Insert("INSERT INTO eaLocation (SiteID, LocationName, LocationDescription, LocationIsActive) VALUES (@p0, @p1, 'Store', 1)", lngSiteID, k & "L")
+        ' A site whose description starts with the chosen one's: its locations are not listed.
+        Dim lngAnnexID As Long = Insert("INSERT INTO eaSite (SiteName, SiteDescription, SiteIsActive) VALUES (@p0, @p1, 1)", k & "X", k & " site Annex")
+        Insert("INSERT INTO eaLocation (SiteID, LocationName, LocationDescription, LocationIsActive) VALUES (@p0, @p1, 'Store', 1)", lngAnnexID, k & "M")
         Dim f As Form = New frmMain().OpenItem("Location Report")
         f.Show()
         Ctl(f, "cbSite").Value = lngSiteID

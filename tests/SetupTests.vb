@@ -279,6 +279,8 @@ Public Class ConfigurationTests
         Finally
             ValtatiaAssetBusinessFramework.clsAppconfigSettings.WriteSetting("FileShare", strOld)
             Scalar("UPDATE xConfigurations SET ConfigurationValue = @p0 WHERE ConfigurationKey = 'FileShare'", strOld)
+            ' The attachment form leaves its share folder in gstrSavePath; the contact attachment test expects the default.
+            ApplicationVariables.gstrSavePath = "/"
         End Try
     End Sub
 

@@ -1,3 +1,5 @@
+Imports Infragistics.Win.UltraWinExplorerBar
+
 ''' <summary>The start: login, and the licence check behind it.</summary>
 Public Class StartTests
 
@@ -29,6 +31,27 @@ Public Class StartTests
         Login("", "admin")
         Assert.Contains(Messages, Function(m) m.StartsWith("Warning Blank User Name"))
         f.Close()
+    End Sub
+
+    ''' <summary>The keys of the groups that frmMain shows to the user logged in last.</summary>
+    Private Function MainGroups() As List(Of String)
+        Dim f As New frmMain
+        f.Show()
+        Dim keys As List(Of String) = CType(Ctl(f, "UltraExplorerBar1"), UltraExplorerBar).Groups.Cast(Of UltraExplorerBarGroup).Select(Function(g) g.Key).ToList()
+        f.Close()
+        Return keys
+    End Function
+
+    <Fact>
+    Public Sub AdministrationOnlyForAdmin()
+        Dim strUser As String = Unique("U")
+        Scalar("INSERT INTO xUsers (UserName, UserPassword, UserIsActive, PrivilegeID) VALUES (@p0, 'pw', 1, 2)", strUser)
+        Login(strUser, "pw")
+        Assert.Equal(ApplicationVariables.Permission.User, ApplicationVariables.gPermission)
+        Assert.DoesNotContain("Administration", MainGroups())
+        Assert.Contains("Contacts", MainGroups())
+        Login("admin", "admin")
+        Assert.Contains("Administration", MainGroups())
     End Sub
 
     <Fact>

@@ -701,7 +701,7 @@ Namespace ValtatiaAsset
         End Function
     End Class
 
-    ' Report rptLocation: the active locations of the sites whose description starts with the text.
+    ' Report rptLocation: the active locations of the site with this description ("" = all sites).
     Public Class vwReportLocationDataSet
         Inherits EntityDataSet
 
@@ -728,8 +728,8 @@ Namespace ValtatiaAsset
         Inherits QueryDataAdapter(Of vwReportLocationDataSet.vwReportLocationDataTable)
 
         Public Function Fill(ds As DataSet, SiteDescription As String) As Integer
-            Return FillSql(ds, "SELECT * FROM vwReportLocation WHERE SiteDescription LIKE @p0 ORDER BY SiteName, LocationName",
-                           QueryFilter.Prefix(SiteDescription))
+            Return FillSql(ds, "SELECT * FROM vwReportLocation WHERE (@p0 = '' OR SiteDescription = @p0) ORDER BY SiteName, LocationName",
+                           QueryFilter.Exact(SiteDescription))
         End Function
     End Class
 
