@@ -232,7 +232,9 @@ Public Class StagedItemsTests
         Dim lngCategory As Long = CLng(Scalar("SELECT AssetCategoryID FROM eaAssetCategory WHERE AssetCategoryDescription = @p0", "C" & u))
         ' As a synch stages them from the handheld.
         Scalar("INSERT INTO eaMobileNewLocation (MobileNewLocationCode, SiteID) VALUES (@p0, @p1)", "NL" & u, lngSite)
-        Scalar("INSERT INTO eaMobileNewAssetType (MobileNewAssetTypeCode, MobileNewAssetTypeDescription, MobileNewAssetTypeCODuration, AssetCategoryID) VALUES (@p0, 'Drill', 7, @p1)", "NT" & u, lngCategory)
+        For Each strCode As String In {"NS", "NT", "NU"}
+            Scalar("INSERT INTO eaMobileNewAssetType (MobileNewAssetTypeCode, MobileNewAssetTypeDescription, MobileNewAssetTypeCODuration, AssetCategoryID) VALUES (@p0, 'Drill', 7, @p1)", strCode & u, lngCategory)
+        Next
         Scalar("INSERT INTO eaMobileEditAsset (MobileEditAssetNo, MobileEditAssetTypeCode, MobileEditAssetSiteCode, MobileEditAssetLocationCode) VALUES (@p0, @p1, @p2, @p3)", "A" & u, "T" & u, "S" & u, "L" & u)
         Scalar("INSERT INTO eaMobileMove (eaMobileMoveAssetNo, eaMobileMoveLocationCode, eaMobileMoveSiteCode) VALUES (@p0, @p1, @p2)", "A" & u, "NL" & u, "S" & u)
         ApplicationVariables.gAssetTypeID = 0
@@ -251,9 +253,20 @@ Public Class StagedItemsTests
         Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM eaLocation WHERE LocationName = @p0 AND SiteID = @p1", "NL" & u, lngSite)))
         SelectRow(f, "dgNewLocation", 0, "NL" & u)
         Ui.ClickItem(bar, "Delete Location")
-        SelectRow(f, "dgNewAssetTypes", 0, "NT" & u)
-        Dim dg As Object = Ctl(f, "dgNewAssetTypes")
-        dg.GetType.GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dg, {New DataGridViewCellEventArgs(0, dg.ActiveRow.Index)})
+        ' The middle of three staged types, double-clicked with the mouse: the click leaves its cell in edit mode
+        ' while the dialog saves and the list reloads.
+        Dim tc As Infragistics.Win.UltraWinTabControl.UltraTabControl = CType(Ctl(f, "tcDataManipulation"), Infragistics.Win.UltraWinTabControl.UltraTabControl)
+        tc.SelectedTab = tc.Tabs("New Asset Types")
+        Dim dg As Infragistics.Win.UltraWinGrid.UltraGrid = CType(Ctl(f, "dgNewAssetTypes"), Infragistics.Win.UltraWinGrid.UltraGrid)
+        Dim rc As Drawing.Rectangle = dg.GetCellDisplayRectangle(0, 1, True)
+        Dim pt As Drawing.Point = dg.PointToScreen(New Drawing.Point(rc.X + rc.Width \ 2, rc.Y + rc.Height \ 2))
+        Dim mouse As Process = Process.Start("xdotool", String.Format("mousemove {0} {1} click --repeat 2 --delay 80 1", pt.X, pt.Y))
+        WaitUntil(Function() mouse.HasExited AndAlso CLng(Scalar("SELECT COUNT(*) FROM eaAssetType WHERE AssetTypeName = @p0", "NT" & u)) = 1)
+        Assert.Equal({"NS" & u, "NU" & u}, dg.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Select(Function(r) CStr(r.Cells(0).Value)))
+        For Each strCode As String In {"NS", "NU"}
+            SelectRow(f, "dgNewAssetTypes", 0, strCode & u)
+            Ui.ClickItem(bar, "Delete Type")
+        Next
         Assert.Equal("Drill|7|" & lngCategory, Scalar("SELECT CONCAT_WS('|', AssetTypeDescription, AssetTypeCheckoutLength, AssetCategoryID) FROM eaAssetType WHERE AssetTypeName = @p0", "NT" & u))
         Assert.Equal("L" & u, Scalar(strLocation, "A" & u))
         SelectRow(f, "dgAssets", 1, "A" & u)

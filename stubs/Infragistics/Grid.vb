@@ -647,6 +647,9 @@ Namespace Infragistics.Win.UltraWinGrid
         End Function
 
         Private Sub MakeColumns()
+            ' A cell left in edit mode (a click with CellClickAction EditAndSelectText) is cancelled first: clearing
+            ' the rows under an open edit throws on Mono.
+            If IsCurrentCellInEditMode Then CancelEdit() : EndEdit()
             MyBase.Rows.Clear()
             MyBase.Columns.Clear()
             For Each col As UltraGridColumn In _data.Band.Columns
