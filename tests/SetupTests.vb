@@ -279,6 +279,8 @@ Public Class ConfigurationTests
         Finally
             ValtatiaAssetBusinessFramework.clsAppconfigSettings.WriteSetting("FileShare", strOld)
             Scalar("UPDATE xConfigurations SET ConfigurationValue = @p0 WHERE ConfigurationKey = 'FileShare'", strOld)
+            ' Asset 42 may be another test's asset: its attachment list gets no row from here.
+            Scalar("DELETE FROM eaAssetAttachment WHERE AssetID = 42")
             ' The attachment form leaves its share folder in gstrSavePath; the contact attachment test expects the default.
             ApplicationVariables.gstrSavePath = "/"
         End Try
