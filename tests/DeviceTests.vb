@@ -3,9 +3,13 @@ Friend Module Devices
 
     ''' <summary>Starts the reader (answering with strTag) and the scanner (codes from stdin) on the configured ports.</summary>
     Friend Function StartDevices(ByVal strTag As String, Optional ByVal strRFiDPort As String = Nothing) As Process
-        Dim psi As New ProcessStartInfo("python3", String.Format("""{0}"" --tag {1} --rfid ""{2}"" --scanner ""{3}""",
-            IO.Path.Combine(Root, "stubs", "serial-devices.py"), strTag,
+        Return StartStub("serial-devices.py", String.Format("--tag {0} --rfid ""{1}"" --scanner ""{2}""", strTag,
             If(strRFiDPort, ValtatiaAssetBusinessFramework.clsAppconfigSettings.ReadSetting("RFiDPortName")), ValtatiaAssetBusinessFramework.clsAppconfigSettings.ReadSetting("ScannerPortName")))
+    End Function
+
+    ''' <summary>Runs a script of stubs/ with python3 and returns once it has printed its first line (it is ready).</summary>
+    Friend Function StartStub(ByVal strScript As String, ByVal strArgs As String) As Process
+        Dim psi As New ProcessStartInfo("python3", String.Format("""{0}"" {1}", IO.Path.Combine(Root, "stubs", strScript), strArgs))
         psi.UseShellExecute = False
         psi.RedirectStandardInput = True
         psi.RedirectStandardOutput = True
@@ -247,11 +251,7 @@ Public Class EmailTests
         IO.File.WriteAllText(strA, "one")
         IO.File.WriteAllText(strB, "two")
         Dim strMessage As String = "From=asset@localhost;To=someone@localhost;Subject=Overdue;Body=Hello;Server=127.0.0.1;User=asset;Password=" & New clsSecurity().DESEncryptString("secret")
-        Dim psi As New ProcessStartInfo("python3", String.Format("""{0}"" --port 25 --dir ""{1}""", IO.Path.Combine(Root, "stubs", "smtp-sink.py"), strDir))
-        psi.UseShellExecute = False
-        psi.RedirectStandardOutput = True
-        Dim p As Process = Process.Start(psi)
-        p.StandardOutput.ReadLine()
+        Dim p As Process = StartStub("smtp-sink.py", String.Format("--port 25 --dir ""{0}""", strDir))
         Try
             Assert.Equal(clsEmail.Error_codes.No_Error, New clsEmail(strMessage, strA & ";" & strB).SendEmail())
             Dim strEml As String = IO.File.ReadAllText(IO.Directory.GetFiles(strDir).Single())

@@ -262,7 +262,7 @@ Public Class StagedItemsTests
         Dim pt As Drawing.Point = dg.PointToScreen(New Drawing.Point(rc.X + rc.Width \ 2, rc.Y + rc.Height \ 2))
         Dim mouse As Process = Process.Start("xdotool", String.Format("mousemove {0} {1} click --repeat 2 --delay 80 1", pt.X, pt.Y))
         WaitUntil(Function() mouse.HasExited AndAlso CLng(Scalar("SELECT COUNT(*) FROM eaAssetType WHERE AssetTypeName = @p0", "NT" & u)) = 1)
-        Assert.Equal({"NS" & u, "NU" & u}, dg.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow).Select(Function(r) CStr(r.Cells(0).Value)))
+        Assert.Equal({"NS" & u, "NU" & u}, ContactUi.GridColumn(f, "dgNewAssetTypes", 0))
         For Each strCode As String In {"NS", "NU"}
             SelectRow(f, "dgNewAssetTypes", 0, strCode & u)
             Ui.ClickItem(bar, "Delete Type")
