@@ -20,6 +20,23 @@ Public Class frmMain
                  "Attachment Types", "Company Types", "Salutations")
     End Sub
 
+    ''' <summary>
+    ''' Once the main window shows, the overdue screens open in turn: the overdue check outs, then the
+    ''' maintenance entry on its overdue list (gMaintenanceWarning). Neither opens when nothing is overdue.
+    ''' </summary>
+    Private Sub frmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        If clsDatabaseFunctions.CheckedOutCheckOverDue() > 0 Then
+            Dim frmWarning As New frmCheckOutWarning
+            frmWarning.ShowDialog()
+        End If
+        Dim da As New ValtatiaAsset.vwMaintenanceOverdueDataAdapter
+        If da.Fill(New ValtatiaAsset.vwMaintenanceOverdueDataSet) > 0 Then
+            gMaintenanceWarning = True
+            Dim frmMaintenance As New frmMaintenanceEntry
+            frmMaintenance.ShowDialog()
+        End If
+    End Sub
+
     Private Sub AddGroup(ByVal grp As ApplicationVariables.Group, ByVal ParamArray strItems() As String)
         Dim group As New UltraExplorerBarGroup
         group.Key = grp.ToString

@@ -28,6 +28,22 @@ Public MustInherit Class MovementSteps
         Return Lng("SELECT AssetID FROM eaAsset WHERE AssetNo = @p0", strAssetNo)
     End Function
 
+    ''' <summary>An asset checked out to a new employee until the due date, as Check Out leaves it.</summary>
+    Protected Shared Function CheckedOutAsset(ByVal strTag As String, ByVal dateDue As Date, ByRef lngLocationID As Long) As Long
+        lngLocationID = NewLocation(strTag)
+        Dim lngAsset As Long = NewAsset(strTag, lngLocationID, NewAssetType(strTag, 14))
+        clsGeneralMethods.SaveDateCheckedOut(lngAsset, dateDue)
+        clsDatabaseFunctions.TransactionInsert(3, Now, 0, 0, lngAsset, 1, 1, "out", 0, 0, "", "", "Employee", NewContact(strTag, 1))
+        Return lngAsset
+    End Function
+
+    ''' <summary>A new maintenance schedule (a new occurrence); returns its ID.</summary>
+    Protected Shared Function NewMaintenance(ByVal strTag As String) As Long
+        clsDatabaseFunctions.MaintenanceOccursInsert(strTag, 0, 0, 0, 0, False, True, 3)
+        clsDatabaseFunctions.MaintenanceInsert(Lng("SELECT MaintenanceOccursID FROM eaMaintenanceOccurs WHERE MaintenanceOccursDescription = @p0", strTag), strTag, 1, Today.AddYears(-1), Today, Today, "", True)
+        Return Lng("SELECT MaintenanceID FROM eaMaintenance WHERE MaintenanceInstructions = @p0", strTag)
+    End Function
+
     ''' <summary>A new contact of a new company of this type (1 Internal = employee, 4 Customer).</summary>
     Protected Shared Function NewContact(ByVal strName As String, ByVal lngCompanyTypeID As Long) As Long
         clsDatabaseFunctions.CompanyInsert(strName, strName, "", Today, True, "", "", lngCompanyTypeID)
@@ -111,15 +127,6 @@ Public Class MovementCheckOutTests
         Next
         f.Close()
     End Sub
-
-    ''' <summary>An asset checked out to a new employee until the due date, as Check Out leaves it.</summary>
-    Private Function CheckedOutAsset(ByVal strTag As String, ByVal dateDue As Date, ByRef lngLocationID As Long) As Long
-        lngLocationID = NewLocation(strTag)
-        Dim lngAsset As Long = NewAsset(strTag, lngLocationID, NewAssetType(strTag, 14))
-        clsGeneralMethods.SaveDateCheckedOut(lngAsset, dateDue)
-        clsDatabaseFunctions.TransactionInsert(3, Now, 0, 0, lngAsset, 1, 1, "out", 0, 0, "", "", "Employee", NewContact(strTag, 1))
-        Return lngAsset
-    End Function
 
     <Fact>
     Public Sub CheckInAtItsLocation()
@@ -365,9 +372,7 @@ Public Class MovementMaintenanceTests
     <Fact>
     Public Sub SaveMaintenanceOfAnOverdueAsset()
         Dim strTag As String = Unique("ME")
-        clsDatabaseFunctions.MaintenanceOccursInsert(strTag, 0, 0, 0, 0, False, True, 3)
-        clsDatabaseFunctions.MaintenanceInsert(Lng("SELECT MaintenanceOccursID FROM eaMaintenanceOccurs WHERE MaintenanceOccursDescription = @p0", strTag), strTag, 1, Today.AddYears(-1), Today, Today, "", True)
-        Dim lngMaintenanceID As Long = Lng("SELECT MaintenanceID FROM eaMaintenance WHERE MaintenanceInstructions = @p0", strTag)
+        Dim lngMaintenanceID As Long = NewMaintenance(strTag)
         Dim lngLocationID As Long = NewLocation(strTag)
         Dim lngTypeID As Long = NewAssetType(strTag, 14)
         Dim lngAsset As Long = NewAsset(strTag & "A", lngLocationID, lngTypeID, lngMaintenanceID, Today.AddDays(-5))

@@ -2,6 +2,7 @@ Imports Infragistics.Win.UltraWinExplorerBar
 
 ''' <summary>The start: login, and the licence check behind it.</summary>
 Public Class StartTests
+    Inherits MovementSteps
 
     Private Function Login(ByVal strUser As String, ByVal strPassword As String) As frmLogin
         Dim f As New frmLogin
@@ -52,6 +53,48 @@ Public Class StartTests
         Assert.Contains("Contacts", MainGroups())
         Login("admin", "admin")
         Assert.Contains("Administration", MainGroups())
+    End Sub
+
+    ''' <summary>Shows frmMain as it shows after the login, lets it run for a second and closes it.</summary>
+    Private Sub ShowMainWindow()
+        Dim f As New frmMain
+        f.Show()
+        Dim t As Date = Now.AddSeconds(1)
+        While Now < t
+            Application.DoEvents()
+        End While
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub OverdueScreensOpenWhenTheMainWindowShows()
+        Dim strTag As String = Unique("OV")
+        CheckedOutAsset(strTag & "A", Today.AddDays(-2), 0)
+        CheckedOutAsset(strTag & "B", Today.AddDays(-9), 0)
+        CheckedOutAsset(strTag & "C", Today.AddDays(2), 0)
+        Dim lngMaintenanceID As Long = NewMaintenance(strTag)
+        Dim lngLocationID As Long = NewLocation(strTag)
+        Dim lngTypeID As Long = NewAssetType(strTag, 14)
+        NewAsset(strTag & "D", lngLocationID, lngTypeID, lngMaintenanceID, Today.AddDays(-3))
+        NewAsset(strTag & "E", lngLocationID, lngTypeID, lngMaintenanceID, Today.AddDays(-30))
+        NewAsset(strTag & "F", lngLocationID, lngTypeID, lngMaintenanceID, Today.AddDays(3))
+        Dim opened As New List(Of String)
+        AnswerDialogs(Function(d As Form)
+                          Dim listed As New List(Of String)
+                          For Each r As Infragistics.Win.UltraWinGrid.UltraGridRow In Ctl(d, "dg").Rows
+                              listed.Add(Replace(CStr(r.Cells("AssetNo").Value), strTag, ""))
+                          Next
+                          listed.Sort()
+                          opened.Add(d.GetType.Name & ": " & String.Join(" ", listed))
+                          Return False
+                      End Function)
+        ShowMainWindow()
+        Assert.Equal({"frmCheckOutWarning: A B", "frmMaintenanceEntry: D E"}, opened)
+        ' Nothing overdue: no screen opens.
+        Scalar("UPDATE eaAsset SET AssetDueBackDate = @p0, AssetNextMaintenance = @p0 WHERE AssetNo LIKE @p1", Today, strTag & "%")
+        opened.Clear()
+        ShowMainWindow()
+        Assert.Empty(opened)
     End Sub
 
     <Fact>
