@@ -149,7 +149,7 @@ Public Class ScannerKioskTests
 
     <Fact>
     Public Sub ScanCheckOutAndCheckIn()
-        Dim strA As String = "KA" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim strA As String = Unique("KA")
         Dim strB As String = "KB" & strA.Substring(2)
         Scalar("INSERT INTO eaSite (SiteName, SiteDescription, SiteIsActive) VALUES (@p0, @p0, 1); SET @s = LAST_INSERT_ID();" &
                "INSERT INTO eaLocation (SiteID, LocationName, LocationDescription, LocationIsActive) VALUES (@s, @p0, @p0, 1); SET @l = LAST_INSERT_ID();" &

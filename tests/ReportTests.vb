@@ -4,10 +4,6 @@ Imports Infragistics.Win.UltraWinExplorerBar
 ''' <summary>The reports: opened as frmMain opens them, read back from the report stand-in.</summary>
 Public MustInherit Class ReportTestBase
 
-    Protected Shared Function NewKey() As String
-        Return "R" & Guid.NewGuid.ToString("N").Substring(0, 8)
-    End Function
-
     ''' <summary>Runs an INSERT and gives the new row's ID.</summary>
     Protected Shared Function Insert(ByVal strSql As String, ByVal ParamArray args() As Object) As Long
         Return CLng(Scalar(strSql & "; SELECT LAST_INSERT_ID()", args))
@@ -45,7 +41,7 @@ Public Class LocationReportTests
 
     <Fact>
     Public Sub LocationReportShowsTheSitesLocations()
-        Dim k As String = NewKey()
+        Dim k As String = Unique("R")
         Dim lngSiteID As Long = Insert("INSERT INTO eaSite (SiteName, SiteDescription, SiteIsActive) VALUES (@p0, @p1, 1)", k & "S", k & " site")
         Insert("INSERT INTO eaLocation (SiteID, LocationName, LocationDescription, LocationIsActive) VALUES (@p0, @p1, 'Store', 1)", lngSiteID, k & "L")
         ' A site whose description starts with the chosen one's: its locations are not listed.
@@ -68,7 +64,7 @@ Public Class MaintenanceReportTests
 
     <Fact>
     Public Sub MaintenanceReportShowsTheAssetsHistory()
-        Dim k As String = NewKey()
+        Dim k As String = Unique("R")
         Dim lngAssetID As Long = Insert("INSERT INTO eaAsset (AssetNo, ConditionID) VALUES (@p0, 1)", k & "A")
         Dim lngOtherID As Long = Insert("INSERT INTO eaAsset (AssetNo, ConditionID) VALUES (@p0, 1)", k & "B")
         For Each id As Long In {lngAssetID, lngAssetID, lngOtherID}
@@ -92,7 +88,7 @@ Public Class OtherReportTests
 
     ''' <summary>One asset checked out to an employee and audited, one checked out to a customer.</summary>
     Private Shared Function MakeData() As String
-        Dim k As String = NewKey()
+        Dim k As String = Unique("R")
         Dim lngSite As Long = Insert("INSERT INTO eaSite (SiteName, SiteDescription, SiteIsActive) VALUES (@p0, @p0, 1)", k & "S")
         Dim lngLocation As Long = Insert("INSERT INTO eaLocation (SiteID, LocationName, LocationDescription, LocationIsActive) VALUES (@p0, @p1, @p1, 1)", lngSite, k & "L")
         Dim lngDept As Long = Insert("INSERT INTO xDepartment (DepartmentCode, DepartmentName) VALUES (@p0, @p0)", k & "D")

@@ -342,7 +342,7 @@ Public Class PrivilegeTests
 
     <Fact>
     Public Sub PrivilegeAddedFromUserEditAppearsInCombo()
-        Dim strName As String = "P" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim strName As String = Unique("P")
         Dim f As Form = New frmMain().OpenItem("Users")
         f.Show()
         ApplicationVariables.gPrivilegeID = 0

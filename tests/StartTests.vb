@@ -34,10 +34,17 @@ Public Class StartTests
         f.Close()
     End Sub
 
-    ''' <summary>The keys of the groups that frmMain shows to the user logged in last.</summary>
-    Private Function MainGroups() As List(Of String)
+    ''' <summary>
+    ''' Shows frmMain as it shows after the login, lets it run for a second (the screens it opens are answered) and
+    ''' closes it; returns the keys of the groups it showed to the user logged in last.
+    ''' </summary>
+    Private Function ShowMainWindow() As List(Of String)
         Dim f As New frmMain
         f.Show()
+        Dim t As Date = Now.AddSeconds(1)
+        While Now < t
+            Application.DoEvents()
+        End While
         Dim keys As List(Of String) = CType(Ctl(f, "UltraExplorerBar1"), UltraExplorerBar).Groups.Cast(Of UltraExplorerBarGroup).Select(Function(g) g.Key).ToList()
         f.Close()
         Return keys
@@ -49,21 +56,11 @@ Public Class StartTests
         Scalar("INSERT INTO xUsers (UserName, UserPassword, UserIsActive, PrivilegeID) VALUES (@p0, 'pw', 1, 2)", strUser)
         Login(strUser, "pw")
         Assert.Equal(ApplicationVariables.Permission.User, ApplicationVariables.gPermission)
-        Assert.DoesNotContain("Administration", MainGroups())
-        Assert.Contains("Contacts", MainGroups())
+        Dim groups As List(Of String) = ShowMainWindow()
+        Assert.DoesNotContain("Administration", groups)
+        Assert.Contains("Contacts", groups)
         Login("admin", "admin")
-        Assert.Contains("Administration", MainGroups())
-    End Sub
-
-    ''' <summary>Shows frmMain as it shows after the login, lets it run for a second and closes it.</summary>
-    Private Sub ShowMainWindow()
-        Dim f As New frmMain
-        f.Show()
-        Dim t As Date = Now.AddSeconds(1)
-        While Now < t
-            Application.DoEvents()
-        End While
-        f.Close()
+        Assert.Contains("Administration", ShowMainWindow())
     End Sub
 
     <Fact>
@@ -80,12 +77,10 @@ Public Class StartTests
         NewAsset(strTag & "F", lngLocationID, lngTypeID, lngMaintenanceID, Today.AddDays(3))
         Dim opened As New List(Of String)
         AnswerDialogs(Function(d As Form)
-                          Dim listed As New List(Of String)
-                          For Each r As Infragistics.Win.UltraWinGrid.UltraGridRow In Ctl(d, "dg").Rows
-                              listed.Add(Replace(CStr(r.Cells("AssetNo").Value), strTag, ""))
-                          Next
+                          ' Column 1 of both screens' lists is the asset number.
+                          Dim listed As List(Of String) = ContactUi.GridColumn(d, "dg", 1)
                           listed.Sort()
-                          opened.Add(d.GetType.Name & ": " & String.Join(" ", listed))
+                          opened.Add(d.GetType.Name & ": " & String.Join(" ", listed).Replace(strTag, ""))
                           Return False
                       End Function)
         ShowMainWindow()
