@@ -321,6 +321,7 @@ Partial Public Class frmAssetEdit
     ''' Controls are cleared before the captions, combo lists and maintenance data are loaded.
     ''' </summary>
     Private Sub frmAssetEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        gAssetPicture = Nothing
         clearAllControls()
 
         PopulateLabels()

@@ -263,7 +263,7 @@ Public Class AssetViewTests
 
 End Class
 
-''' <summary>Asset add (type picked through its select form) and edit; a duplicate asset number refused.</summary>
+''' <summary>Asset add (type picked through its select form) and edit, each keeping its own picture; a duplicate asset number refused.</summary>
 Public Class AssetEditTests
 
     Private Sub Fill(ByVal f As Form, ByVal b As Basics, ByVal strNo As String)
@@ -312,6 +312,10 @@ Public Class AssetEditTests
                 strNo, b.Site, b.Location, b.Department, b.Type, "S" & strNo, "U" & strNo, "PO" & strNo)))
         Next
         Assert.Empty(Messages)
+        ' An asset added with no picture chosen stores none.
+        AddAsset(view, b, "A3" & b.u)
+        Dim noPicture As Func(Of Long) = Function() CLng(Scalar("SELECT COUNT(*) FROM eaAsset WHERE AssetNo = @p0 AND AssetPicture IS NULL", "A3" & b.u))
+        Assert.Equal(1L, noPicture())
 
         ' Reopen the first: every field shows what was saved; change the serial and save.
         Dim shown As New List(Of Object)
@@ -333,6 +337,9 @@ Public Class AssetEditTests
         Assert.Equal("Changed", Scalar("SELECT AssetSerialNo FROM eaAsset WHERE AssetNo = @p0", "A1" & b.u))
         Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM eaDepreciation d JOIN eaAsset a ON d.AssetID = a.AssetID WHERE AssetNo = @p0", "A1" & b.u)))
         Assert.Empty(Messages)
+        ' Opened and saved after an asset with a picture, it still stores none.
+        EditAsset(view, "A3" & b.u, Sub(f) Item(f, "Asset", "Save"))
+        Assert.Equal(1L, noPicture())
 
         ' A second asset with the same number is refused.
         strNo = "A1" & b.u
