@@ -422,13 +422,12 @@ Public Class AssetMaintenanceHistoryTests
                                              Ctl(f, "txtCost").Text = "15"
                                              Item(f, "Maintenance", "Save")
                                          End Sub
-        Dim shown As New List(Of String)
+        Dim shown As List(Of String) = Nothing
         EditAsset(view, "H" & b.u, Sub(f)
                                        Pick(f, "dgMaintenanceHistory", "TransactionComments", "Oiled")
                                        DoubleClick(f, "dgMaintenanceHistory")
-                                       For Each r As UltraGridRow In CType(Ctl(f, "dgMaintenanceHistory"), UltraGrid).Rows
-                                           shown.Add(r.Cells("TransactionComments").Text)
-                                       Next
+                                       ' Column 8 is TransactionComments.
+                                       shown = ContactUi.GridColumn(f, "dgMaintenanceHistory", 8)
                                        Item(f, "Asset", "Cancel")
                                    End Sub)
         Assert.Equal({"Oiled and greased"}, shown)
