@@ -59,8 +59,8 @@ Public Class frmCompanyTypeEdit
 
         Try
 
-            ' A name of only spaces is not empty and passes this check.
-            If String.IsNullOrEmpty(txtName.Text) = True Or String.IsNullOrEmpty(txtName.Text) = True Then
+            ' A name of only spaces counts as empty and fails this check.
+            If String.IsNullOrEmpty(txtName.Text) = True Or String.IsNullOrEmpty(txtName.Text.Trim()) = True Then
                 MsgBox("Company Type is empty.", MsgBoxStyle.OkOnly, "Data Error")
                 Exit Sub
 
