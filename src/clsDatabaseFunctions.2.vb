@@ -656,6 +656,7 @@ Partial Public Class clsDatabaseFunctions
         Dim da As New eaDiscrepancyDataAdapter
         Try
             ds.eaDiscrepancy.AddeaDiscrepancyRow(intLocationID, intStatusID, strAssetNo)
+            ds.eaDiscrepancy(0).SiteID = intSiteId
             da.Update(ds)
             Transaction.Commit()
             DiscrepancyInsert = True
