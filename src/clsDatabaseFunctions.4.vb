@@ -79,6 +79,7 @@ Partial Public Class clsDatabaseFunctions
 
 
         Catch ex As Exception
+            blnReturn = False
             LogError("MobileCheckOkayToWrite " & ex.Message)
         End Try
 
