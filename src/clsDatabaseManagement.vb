@@ -12,9 +12,11 @@ Public Class clsDatabaseManagement
         'summary   : take backup of Database
         'returns   : boolean
 
+        Dim bConnected As Boolean = False
         Try
             Dim oSQLBack As SQLDMO.Backup = CreateObject("SQLDMO.Backup")
             If SQLDB_Connect(strServerName, strDBLogin, strDBPassword) = True Then
+                bConnected = True
                 ' The device name is wrapped in square brackets as an entry in the SQL-DMO device
                 ' list.
                 oSQLBack.Devices = "[" & strBackDev & "]"
@@ -22,14 +24,21 @@ Public Class clsDatabaseManagement
                 oSQLBack.BackupSetName = strBackSet
                 oSQLBack.BackupSetDescription = strBackDesc
                 oSQLBack.SQLBackup(oSQLServer)
-                ' Disconnects only on success; a failure during the backup jumps to the catch
-                ' first.
+                ' Disconnects here on success; a failure during the backup disconnects in the
+                ' catch.
                 oSQLServer.DisConnect()
+                bConnected = False
                 SQLDB_Backup = True
             End If
 
         Catch
             SQLDB_Backup = False
+            If bConnected Then
+                Try
+                    oSQLServer.DisConnect()
+                Catch
+                End Try
+            End If
 
         End Try
 
