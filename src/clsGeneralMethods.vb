@@ -328,8 +328,8 @@ Public Class clsGeneralMethods
             MessageBox.Show("GetImageFromByteArray :" & ex.Message)
 
         Finally
-            ' Close the memory stream
-            If memStream IsNot Nothing Then
+            ' Close the memory stream when no image was created from it
+            If memStream IsNot Nothing AndAlso imgResult Is Nothing Then
                 memStream.Close()
                 memStream.Dispose()
             End If
@@ -366,14 +366,9 @@ Public Class clsGeneralMethods
 
             ds = returnDataset(conn, strSQL)
 
-            ' The device table is emptied once its rows are in memory and before the desktop
-            ' inserts run. If an insert throws, the rows not yet inserted are no longer on the
-            ' device. SynchFromMobileMove, Dispose, CheckOut, CheckIn, Audit and Maintenance
-            ' follow the same order.
-            clearTable(conn, "NewLocation")
-
-            closeSqlCeConnection(conn)
-
+            ' The device table is emptied only after all desktop inserts have run. If an insert
+            ' throws, the rows stay on the device. SynchFromMobileMove, Dispose, CheckOut,
+            ' CheckIn, Audit and Maintenance follow the same order.
             For Each dr As DataRow In ds.Tables(0).Rows
 
                 intSiteID = clsDatabaseFunctions.getSiteID(dr("SiteCode"))
@@ -381,6 +376,10 @@ Public Class clsGeneralMethods
                 clsDatabaseFunctions.MobileLocationInsert(dr("LocationCode"), intSiteID)
 
             Next
+
+            clearTable(conn, "NewLocation")
+
+            closeSqlCeConnection(conn)
 
         Catch E As Exception
 
@@ -417,10 +416,8 @@ Public Class clsGeneralMethods
 
             ds = returnDataset(conn, strSQL)
 
-            ' Unlike the other steps, the connection stays open through the loop. Each code is
+            ' The connection stays open through the loop. Each code is
             ' looked up in the device AssetType table on this same connection.
-            clearTable(conn, "NewAssetType")
-
             For Each dr As DataRow In ds.Tables(0).Rows
 
                 strAssetType = "Select * from AssetType Where AssetTypeBarcode = '" & Replace(dr("AssetTypeCode").ToString, "'", "''") & "'"
@@ -435,6 +432,8 @@ Public Class clsGeneralMethods
                 Next
 
             Next
+
+            clearTable(conn, "NewAssetType")
 
             closeSqlCeConnection(conn)
 
@@ -471,15 +470,15 @@ Public Class clsGeneralMethods
 
             ds = returnDataset(conn, strSQL)
 
-            clearTable(conn, "Move")
-
-            closeSqlCeConnection(conn)
-
             For Each dr As DataRow In ds.Tables(0).Rows
 
                 clsDatabaseFunctions.MobileMoveInsert(dr("AssetNo"), dr("SiteName"), dr("LocationName"))
 
             Next
+
+            clearTable(conn, "Move")
+
+            closeSqlCeConnection(conn)
 
         Catch E As Exception
 
@@ -581,8 +580,6 @@ Public Class clsGeneralMethods
 
             ds = returnDataset(conn, strSQL)
 
-            clearTable(conn, "EditAsset")
-
             'read all mobile edited assets
             For Each dr As DataRow In ds.Tables(0).Rows
 
@@ -605,6 +602,8 @@ Public Class clsGeneralMethods
                 End If
 
             Next
+
+            clearTable(conn, "EditAsset")
 
             closeSqlCeConnection(conn)
 
@@ -640,15 +639,15 @@ Public Class clsGeneralMethods
 
             ds = returnDataset(conn, strSQL)
 
-            clearTable(conn, "Dispose")
-
-            closeSqlCeConnection(conn)
-
             For Each dr As DataRow In ds.Tables(0).Rows
 
                 clsDatabaseFunctions.MobileDisposeInsert(dr("AssetNo"), dr("ReasonID"))
 
             Next
+
+            clearTable(conn, "Dispose")
+
+            closeSqlCeConnection(conn)
 
         Catch E As Exception
 
@@ -671,7 +670,7 @@ Public Class clsGeneralMethods
 
         Try
             ' Each staged row is deleted only after its disposal and transaction are written. Any
-            ' exception ends the loop without a message. That row and all later ones stay staged
+            ' exception ends the loop after a message. That row and all later ones stay staged
             ' and are processed again on the next run.
             For Each drDisposeDataRow In dsDisposeDataSet.Tables(0).Rows
                 clsDatabaseFunctions.AssetDispose(clsDatabaseFunctions.getAssetID(drDisposeDataRow("MobileDisposeAssetNo")))
@@ -684,7 +683,7 @@ Public Class clsGeneralMethods
 
             Next
         Catch ex As Exception
-
+            MessageBox.Show("Error doDispose " & ex.Message)
         End Try
 
 
@@ -712,15 +711,15 @@ Public Class clsGeneralMethods
 
             ds = returnDataset(conn, strSQL)
 
-            clearTable(conn, "CheckOut")
-
-            closeSqlCeConnection(conn)
-
             For Each dr As DataRow In ds.Tables(0).Rows
 
                 clsDatabaseFunctions.MobileCheckOutInsert(clsDatabaseFunctions.getAssetID(dr("AssetNo")), clsDatabaseFunctions.ContactGetID(dr("ContactCode")), dr("DueDate"))
 
             Next
+
+            clearTable(conn, "CheckOut")
+
+            closeSqlCeConnection(conn)
 
         Catch E As Exception
 
@@ -833,19 +832,21 @@ Public Class clsGeneralMethods
 
             ds = returnDataset(conn, strSQL)
 
-            clearTable(conn, "CheckIn")
-
-            closeSqlCeConnection(conn)
-
             For Each dr As DataRow In ds.Tables(0).Rows
 
                 clsDatabaseFunctions.MobileCheckInInsert(dr("AssetNo"))
 
             Next
 
+            clearTable(conn, "CheckIn")
+
+            closeSqlCeConnection(conn)
+
         Catch E As Exception
 
             MessageBox.Show("Error SynchFromMobileCheckIn " & E.Message)
+
+            SynchFromMobileCheckIn = False
 
         Finally
             ds.Dispose()
@@ -912,19 +913,21 @@ Public Class clsGeneralMethods
 
             ds = returnDataset(conn, strSQL)
 
-            clearTable(conn, "Audit")
-
-            closeSqlCeConnection(conn)
-
             For Each dr As DataRow In ds.Tables(0).Rows
 
                 clsDatabaseFunctions.MobileAuditInsert(dr("AssetNo"), CType(dr("AuditTypeID"), Int64), CType(dr("SiteCode"), String), CType(dr("LocationCode"), String))
 
             Next
 
+            clearTable(conn, "Audit")
+
+            closeSqlCeConnection(conn)
+
         Catch E As Exception
 
             MessageBox.Show("Error SynchFromMobileAudit " & E.Message)
+
+            SynchFromMobileAudit = False
 
         Finally
             ds.Dispose()
@@ -998,17 +1001,19 @@ Public Class clsGeneralMethods
 
             ds = returnDataset(conn, strSQL)
 
-            clearTable(conn, "Maintenance")
-
-            closeSqlCeConnection(conn)
-
             For Each dr As DataRow In ds.Tables(0).Rows
                 clsDatabaseFunctions.MobileMaintenanceInsert(dr("AssetNo"), dr("MaintenanceNotes"), dr("MaintenanceCompletedDate"), dr("ConditionID"), ApplicationVariables.gDefaultContactID)
             Next
 
+            clearTable(conn, "Maintenance")
+
+            closeSqlCeConnection(conn)
+
         Catch E As Exception
 
             MessageBox.Show("Error SynchFromMobileMaintenance " & E.Message)
+
+            SynchFromMobileMaintenance = False
 
         Finally
             ds.Dispose()
@@ -1107,6 +1112,7 @@ Public Class clsGeneralMethods
             End If
 
             If Not SynchFromMobileCheckOut() Then
+                rtn = False
                 Exit Try
             End If
 
@@ -1596,7 +1602,7 @@ Public Class clsGeneralMethods
             dsSiteList = returnSQLDataset(strSQL, "table")
 
             For intSeq As Integer = 0 To dsSiteList.Tables(0).Rows.Count - 1
-                ' A NULL cost, salvage value or period throws on conversion. The empty Catch then
+                ' A NULL cost, salvage value or period throws on conversion. The Catch then shows it and
                 ' ends the whole run, leaving earlier rows updated and the rest unchanged.
                 dblOriginalCost = dsSiteList.Tables(0).Rows(intSeq).Item("DepreciationPurchaseCost")
                 dblSalvageValue = dsSiteList.Tables(0).Rows(intSeq).Item("DepreciationSalvageValue")
@@ -1605,7 +1611,7 @@ Public Class clsGeneralMethods
                 dblTotalDepreciationAmount = dblOriginalCost - dblSalvageValue
                 ' Straight-line depreciation. For example, cost 12000, salvage 2000 and period 60
                 ' give 10000 to depreciate at 166.67 a month. 24 months after purchase the stored
-                ' value is 10000 - 4000 = 6000. Salvage is not added back to the stored value.
+                ' value is 12000 - 4000 = 8000. Salvage is added back to the stored value.
                 dblMonthlyDepreciateAmount = dblTotalDepreciationAmount / intDepreciationPeriod
                 ' DateDiff by Month counts calendar-month boundaries crossed, not full months, so
                 ' a purchase on 31 Jan and a run on 1 Feb give 1.
@@ -1615,7 +1621,7 @@ Public Class clsGeneralMethods
                 ' stored value stays. A period of 0 gives an Infinity or NaN rate but never passes
                 ' this test for past purchase dates.
                 If intDepreciationPeriod > intDiffBetweenMonths Then
-                    dblAmountToDepreciate = dblTotalDepreciationAmount - Math.Abs((dblMonthlyDepreciateAmount * intDiffBetweenMonths))
+                    dblAmountToDepreciate = dblTotalDepreciationAmount - Math.Abs((dblMonthlyDepreciateAmount * intDiffBetweenMonths)) + dblSalvageValue
                     ' InvariantCulture keeps the decimal separator a '.' whatever the Windows
                     ' locale, so SQL Server parses the literal as a number.
                     strSQL = "UPDATE eaDepreciation SET DepreciationCurrentValue = " & dblAmountToDepreciate.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", DepreciationLastDepreciationDate = CONVERT(DATETIME, '" & Format(DateTime.Now, "yyyy-MM-dd HH:mm:ss") & "', 102) " & _
@@ -1626,7 +1632,7 @@ Public Class clsGeneralMethods
             Next
 
         Catch ex As Exception
-
+            MessageBox.Show("Error CalculateDepreciation " & ex.Message)
         End Try
 
     End Function

@@ -553,8 +553,8 @@ Public Class AssetDepreciationTests
             MessageAnswer = DialogResult.OK
         End Try
         Assert.Equal({"Depreciation Level Adjustment: You are about to update the depreciation values for all assets... Are you sure you want to proceed?"}, Messages)
-        ' 10000 to depreciate over 60 months, 24 of them gone: 10000 - 24 * 10000 / 60.
-        Assert.Equal(6000D, CDec(Scalar("SELECT DepreciationCurrentValue FROM eaDepreciation WHERE DepreciationID = @p0", running)))
+        ' 10000 to depreciate over 60 months, 24 of them gone: 12000 - 24 * 10000 / 60.
+        Assert.Equal(8000D, CDec(Scalar("SELECT DepreciationCurrentValue FROM eaDepreciation WHERE DepreciationID = @p0", running)))
         Assert.Equal(Today, CDate(Scalar("SELECT DepreciationLastDepreciationDate FROM eaDepreciation WHERE DepreciationID = @p0", running)).Date)
         ' Past its period the value is left as it was.
         Assert.Equal(777D, CDec(Scalar("SELECT DepreciationCurrentValue FROM eaDepreciation WHERE DepreciationID = @p0", ended)))
