@@ -14,6 +14,7 @@ Public Class clsReadRFiD
     Private strParity As String
     Private blnRead As Boolean
     Private strData As String
+    Private ReadOnly objDataLock As New Object()
     Public strRFiDData As String
 
     Public Sub New()
@@ -68,6 +69,7 @@ Public Class clsReadRFiD
                 Return True
             End If
         Catch ex As Exception
+            strRFiDData = ""
             Return False
         End Try
     End Function
@@ -80,7 +82,9 @@ Public Class clsReadRFiD
             For i = 0 To commPort.BytesToRead() - 1
                 Dim intData As Integer
                 intData = commPort.ReadChar()
-                strData = strData + Chr(intData)
+                SyncLock objDataLock
+                    strData = strData + Chr(intData)
+                End SyncLock
             Next
         End If
     End Sub
@@ -90,7 +94,9 @@ Public Class clsReadRFiD
             If (ConnectSerialPort()) Then
                 blnRead = True
                 Do
-                    strData = ""
+                    SyncLock objDataLock
+                        strData = ""
+                    End SyncLock
                     If blnRead Then
                         Application.DoEvents()
                         commPort.Write("@ru" & Chr(13)) ' request Id
@@ -98,18 +104,20 @@ Public Class clsReadRFiD
                     End If
                     System.Threading.Thread.Sleep(sleeptime) 'delay in ms
                     Application.DoEvents()
-                    If Not String.IsNullOrEmpty(strData) Then
-                        strData = Trim(strData)
-                        If strData.Length < 7 Then
+                    SyncLock objDataLock
+                        If Not String.IsNullOrEmpty(strData) Then
+                            strData = Trim(strData)
+                            If strData.Length < 7 Then
+                                blnRead = True
+                                Continue Do
+                            End If
+                            'input ru * x04 05 ffffffffffff 09 * 16  ff ffffffffffffffffffff ffff00000000000000000000000000 ffff cd 0d
+                            strRFiDData = Mid(strData, 3)
+                            Exit Do
+                        Else
                             blnRead = True
-                            Continue Do
                         End If
-                        'input ru * x04 05 ffffffffffff 09 * 16  ff ffffffffffffffffffff ffff00000000000000000000000000 ffff cd 0d
-                        strRFiDData = Mid(strData, 3)
-                        Exit Do
-                    Else
-                        blnRead = True
-                    End If
+                    End SyncLock
                 Loop
             End If
 
