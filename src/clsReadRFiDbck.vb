@@ -12,6 +12,7 @@ Public Class clsReadRFiDbck
     Private strParity As String
     Private blnRead As Boolean
     Private strData As String
+    Private ReadOnly objDataLock As New Object()
     Public strRFiDData As String
 
     Public Sub New()
@@ -66,6 +67,7 @@ Public Class clsReadRFiDbck
                 Return True
             End If
         Catch ex As Exception
+            strRFiDData = ""
             Return False
         End Try
     End Function
@@ -77,17 +79,24 @@ Public Class clsReadRFiDbck
             For i = 0 To commPort.BytesToRead() - 1
                 Dim intData As Integer
                 intData = commPort.ReadChar()
-                strData = strData + Chr(intData)
+                SyncLock objDataLock
+                    strData = strData + Chr(intData)
+                End SyncLock
             Next
         End If
     End Sub
     Public Function MonitorSerialPort() As String
         Dim sleeptime As Integer = 500
+        Dim maxAttempts As Integer = 20
+        Dim attempts As Integer = 0
         Try
             If (ConnectSerialPort()) Then
                 blnRead = True
+                strRFiDData = ""
                 Do
-                    strData = ""
+                    SyncLock objDataLock
+                        strData = ""
+                    End SyncLock
                     If blnRead Then
                         Application.DoEvents()
                         commPort.Write("@ru" & Chr(13)) ' request Id
@@ -95,19 +104,23 @@ Public Class clsReadRFiDbck
                     End If
                     System.Threading.Thread.Sleep(sleeptime) 'delay in ms
                     Application.DoEvents()
-                    If Not String.IsNullOrEmpty(strData) Then
-                        strData = Trim(strData)
-                        If strData.Length < 7 Then
+                    SyncLock objDataLock
+                        If Not String.IsNullOrEmpty(strData) Then
+                            strData = Trim(strData)
+                            If strData.Length < 7 Then
+                                blnRead = True
+                                Continue Do
+                            End If
+                            'input ru * x04 05 ffffffffffff 09 * 16  ff ffffffffffffffffffff ffff00000000000000000000000000 ffff cd 0d
+                            strRFiDData = Mid(strData, 3)
+                            Exit Do
+                        Else
+                            ' Only polls with no answer at all count towards the limit.
+                            attempts += 1
                             blnRead = True
-                            Continue Do
                         End If
-                        'input ru * x04 05 ffffffffffff 09 * 16  ff ffffffffffffffffffff ffff00000000000000000000000000 ffff cd 0d
-                        strRFiDData = Mid(strData, 3)
-                        Exit Do
-                    Else
-                        blnRead = True
-                    End If
-                Loop
+                    End SyncLock
+                Loop While attempts < maxAttempts
             End If
 
         Catch ex As Exception
