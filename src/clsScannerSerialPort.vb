@@ -88,7 +88,7 @@ Public Class clsScannerSerialPort
         If commPort.BytesToRead > 0 Then
             Dim strBytesRec As String
             strBytesRec = commPort.ReadExisting()
-            strData = strBytesRec
+            Volatile.Write(strData, Volatile.Read(strData) & strBytesRec)
         End If
     End Sub
 
@@ -101,11 +101,11 @@ Public Class clsScannerSerialPort
         Try
             If ConnectSerialPort() Then
 
-                strData = ""
+                Volatile.Write(strData, "")
                 Do
-                    If Not String.IsNullOrEmpty(strData) Then
-                        strSerialData = strData
+                    If Not String.IsNullOrEmpty(Volatile.Read(strData)) Then
                         Thread.Sleep(100)
+                        strSerialData = Volatile.Read(strData)
                         Exit Do
                     End If
                 Loop While commPort.IsOpen
