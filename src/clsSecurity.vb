@@ -99,8 +99,8 @@ Public Class clsSecurity
 
 #Region "Asymmetric"
     Public Function RSAEncrypt(ByVal strData As String) As String
+        Dim strResult As String = ""
         Try
-            Dim strResult As String
             Dim myEncoder As New System.Text.ASCIIEncoding
             Dim encryptThis() As Byte = myEncoder.GetBytes(strData)
 
@@ -111,20 +111,20 @@ Public Class clsSecurity
             ' encrypt our string
             encryptData = RSA.Encrypt(encryptThis, False)
 
-            strResult = myEncoder.GetString(encryptData)
+            strResult = Convert.ToBase64String(encryptData)
         Catch ex As Exception
             LogError("clsSecurity:RSAEncrypt" & vbCrLf & _
                      "Exception Number: " & Err.Number.ToString & vbCrLf & _
                      "Exception Information :" & ex.ToString())
         End Try
-        Return strData
+        Return strResult
     End Function
 
     Public Function RSADecrypt(ByVal strData As String) As String
+        Dim strResult As String = ""
         Try
-            Dim strResult As String
             Dim myEncoder As New System.Text.ASCIIEncoding
-            Dim DecryptThis() As Byte = myEncoder.GetBytes(strData)
+            Dim DecryptThis() As Byte = Convert.FromBase64String(strData)
 
             Dim decryptData() As Byte
 
@@ -139,7 +139,7 @@ Public Class clsSecurity
                      "Exception Number: " & Err.Number.ToString & vbCrLf & _
                      "Exception Information :" & ex.ToString())
         End Try
-        Return strData
+        Return strResult
     End Function
 #End Region
 
