@@ -12,6 +12,7 @@ Public Class clsSerialPort
     Private strParity As String
     Private blnRead As Boolean
     Private strData As String
+    Private objDataLock As New Object
 #Region "DataRecieved Event"
 
     Public Event DataRecieved(ByRef strData As String)
@@ -30,14 +31,18 @@ Public Class clsSerialPort
 
         commPort.ReadTimeout = 500
         commPort.WriteTimeout = 500
-        ConnectSerialPort()
-        tPollPort.Start()
+        If ConnectSerialPort() Then
+            tPollPort.Start()
+        End If
     End Sub
 
 
     Public Sub StartPoll()
 
-        tPollPort.Start()
+        If commPort.IsOpen AndAlso Not tPollPort.IsAlive Then
+            tPollPort = New Thread(AddressOf MonitorSerialPort)
+            tPollPort.Start()
+        End If
 
     End Sub
 
@@ -53,7 +58,9 @@ Public Class clsSerialPort
         blnRead = True
         While (1)
             'powermax write
-            strData = ""
+            SyncLock objDataLock
+                strData = ""
+            End SyncLock
             If blnRead Then
                 Application.DoEvents()
                 commPort.Write("@ru" & vbCr)
@@ -61,12 +68,16 @@ Public Class clsSerialPort
             End If
             Thread.Sleep(500)
 
-            If Not String.IsNullOrEmpty(strData) Then
+            Dim strReceived As String
+            SyncLock objDataLock
                 strData = Trim(strData)
-                If strData.Length < 4 Then
+                strReceived = strData
+            End SyncLock
+            If Not String.IsNullOrEmpty(strReceived) Then
+                If strReceived.Length < 4 Then
                     blnRead = True
                 Else
-                    RaiseEvent DataRecieved(strData)
+                    RaiseEvent DataRecieved(strReceived)
                     Thread.Sleep(5000)
                 End If
 
@@ -85,12 +96,18 @@ Public Class clsSerialPort
             For i As Integer = 0 To commPort.BytesToRead - 1
                 Ic = commPort.ReadChar()
 
-                strData = strData & Chr(Ic)
+                SyncLock objDataLock
+                    strData = strData & Chr(Ic)
+                End SyncLock
             Next
         End If
     End Sub
 
     Public Sub Dispose()
+        If tPollPort.IsAlive Then
+            StopPoll()
+            tPollPort.Join()
+        End If
         commPort.Close()
         commPort.Dispose()
     End Sub
