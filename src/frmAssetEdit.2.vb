@@ -73,14 +73,14 @@ Partial Public Class frmAssetEdit
     End Function
 
     ''' <summary>
-    ''' If the query throws, the error is swallowed and the function returns its default, False.
+    ''' If the query throws, the error is shown and the function returns True, so the number is not treated as free.
     ''' </summary>
     Private Function CheckAssetExist(ByVal strAssetNo As String) As Boolean
         Try
 
             Dim strSQL As String
             ' Single quotes are doubled so the asset number stays inside the N'' literal.
-            strSQL = "SELECT AssetNo FROM eaAsset WHERE (AssetNo LIKE N'" &
+            strSQL = "SELECT AssetNo FROM eaAsset WHERE (AssetNo = N'" &
                      Replace(strAssetNo, "'", "''") & "')"
 
             Dim myDataSet As DataSet
@@ -94,7 +94,8 @@ Partial Public Class frmAssetEdit
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show("Error Checking Asset " & ex.Message)
+            Return True
         End Try
 
     End Function
@@ -137,9 +138,9 @@ Partial Public Class frmAssetEdit
                 cbSite.Value = myDataSet.Tables(0).Rows(0).Item("SiteID")
                 cbLocation.Value = myDataSet.Tables(0).Rows(0).Item("LocationID")
                 cbDeptCode.Value = myDataSet.Tables(0).Rows(0).Item("DepartmentID")
-                txtSerialNo.Text = myDataSet.Tables(0).Rows(0).Item("AssetSerialNo")
+                txtSerialNo.Text = myDataSet.Tables(0).Rows(0).Item("AssetSerialNo").ToString()
                 cbCondition.Value = myDataSet.Tables(0).Rows(0).Item("ConditionID")
-                txtAdditionalInfo.Text = myDataSet.Tables(0).Rows(0).Item("AssetAdditionalInfo")
+                txtAdditionalInfo.Text = myDataSet.Tables(0).Rows(0).Item("AssetAdditionalInfo").ToString()
                 If myDataSet.Tables(0).Rows(0).Item("AssetIsMaintained") = True Then
                     chkMaintainAsset.Checked = True
                 Else
@@ -156,16 +157,16 @@ Partial Public Class frmAssetEdit
 
                 End If
 
-                txtUserDefined1.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined1")
-                txtUserDefined2.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined2")
-                txtUserDefined3.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined3")
-                txtUserDefined4.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined4")
-                txtUserDefined5.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined5")
-                txtUserDefined6.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined6")
-                txtUserDefined7.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined7")
-                txtUserDefined8.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined8")
-                txtUserDefined9.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined9")
-                txtUserDefined10.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined10")
+                txtUserDefined1.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined1").ToString()
+                txtUserDefined2.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined2").ToString()
+                txtUserDefined3.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined3").ToString()
+                txtUserDefined4.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined4").ToString()
+                txtUserDefined5.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined5").ToString()
+                txtUserDefined6.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined6").ToString()
+                txtUserDefined7.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined7").ToString()
+                txtUserDefined8.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined8").ToString()
+                txtUserDefined9.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined9").ToString()
+                txtUserDefined10.Text = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined10").ToString()
                 calUserDefined11.Value = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined11")
                 calUserDefined12.Value = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined12")
                 calUserDefined13.Value = myDataSet.Tables(0).Rows(0).Item("AssetUserDefined13")
