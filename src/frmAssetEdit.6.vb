@@ -40,9 +40,9 @@ Partial Public Class frmAssetEdit
                 Case 3
                     'Move to Last Day 
                     tempDate = SetDayToEndOfMonth(tempDate)
-                    ' Backing up a week from the month end means the forward search for the
+                    ' Backing up six days from the month end means the forward search for the
                     ' weekday starts inside the month's final seven days.
-                    tempDate = DateAdd(DateInterval.Weekday, -7, tempDate)
+                    tempDate = DateAdd(DateInterval.Weekday, -6, tempDate)
                     days2Add = GetDaysOfWeekToAdd(tempDate.DayOfWeek, intDayOfWeek)
                     tempDate = DateAdd(DateInterval.Weekday, days2Add, tempDate)
             End Select
@@ -179,10 +179,9 @@ Partial Public Class frmAssetEdit
                 Case 1 'Jan
                     ' No problem can select 31 as is
                 Case 2 ' Feb 28ths if less than 28
-                    ' February is always capped at 28, so day 29 is never chosen, even in a leap
-                    ' year.
-                    If intDay > 28 Then
-                        intDay = 28
+                    ' February is capped at its length, 29 in a leap year and 28 otherwise.
+                    If intDay > DateTime.DaysInMonth(dateCurrentDate.Year, 2) Then
+                        intDay = DateTime.DaysInMonth(dateCurrentDate.Year, 2)
                     End If
                 Case 3 ' Mar 
                     ' No problem can select 31 as is
