@@ -32,6 +32,7 @@ Public Class frmAssetSelect
     ''' is restored after an error, a cancel or a result alike.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing Then Exit Sub
         If Not (e.Error Is Nothing) Then
             MsgBox(e.Error.Message)
         ElseIf e.Cancelled Then
@@ -57,8 +58,11 @@ Public Class frmAssetSelect
             objAssetDA.Fill(AssetDB, strLocationName, strSiteName, strConditionDescription, strSerialNo, strDepartmentName, strCategoryDescription, strAssetNo, False)
             dg.DataSource = AssetDB
 
-            ' With no rows the grid is still bound and the position text is left as it was.
-            If AssetDB.Tables(0).Rows.Count = 0 Then Exit Sub
+            ' With no rows the grid is still bound and the position text shows "0 of 0".
+            If AssetDB.Tables(0).Rows.Count = 0 Then
+                txtGridLocation.Text = "0 of 0"
+                Exit Sub
+            End If
 
             dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.FirstRowInGrid)
             Application.DoEvents()
