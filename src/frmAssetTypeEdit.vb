@@ -291,7 +291,7 @@ Public Class frmAssetTypeEdit
                 validateForm = False
                 MessageBox.Show("Must enter a Type Name")
 
-            ElseIf intTypeID > -1 And gAssetTypeID = 0 Then
+            ElseIf intTypeID > -1 And (gAssetTypeID = 0 Or intTypeID <> gAssetTypeID) Then
                 validateForm = False
                 MessageBox.Show("Type Already Exists")
 
@@ -331,6 +331,7 @@ Public Class frmAssetTypeEdit
 
 
         Catch ex As Exception
+            validateForm = False
             MessageBox.Show("Error Validating " & ex.Message)
 
         End Try
