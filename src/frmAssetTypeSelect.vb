@@ -11,8 +11,9 @@ Public Class frmAssetTypeSelect
             da.Fill(ds, strSupplierName, strCategoryDescription, strTypeName)
             dg.DataSource = ds
 
-            ' On an empty result the location text keeps its previous value.
+            ' On an empty result the location text shows that there are no rows.
             If ds.Tables(0).Rows.Count = 0 Then
+                txtGridLocation.Text = "0 of 0"
                 Exit Sub
             End If
 
