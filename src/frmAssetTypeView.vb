@@ -171,7 +171,7 @@ Public Class frmAssetTypeView
 
                 Case "Update"
 
-                    If dg.ActiveRow.Cells(0).Value Is Nothing Then
+                    If dg.ActiveRow Is Nothing OrElse dg.ActiveRow.Cells(0).Value Is Nothing Then
                         MsgBox("Need to select record to update.", MsgBoxStyle.OkCancel, "No Record Selected")
                     Else
                         varColumn = dg.ActiveRow.Cells(0).Value
