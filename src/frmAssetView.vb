@@ -239,6 +239,7 @@ Partial Public Class frmAssetView
             ' current filter values.
             frmAssetEdit = New frmAssetEdit
             frmAssetEdit.ShowDialog()
+            frmAssetEdit.Dispose()
 
             'Populate grid
             PopulateDG(cbLocation.Text, cbSite.Text, cbCondition.Text, txtSerialNo.Text, "", "", txtAsset.Text)
@@ -380,10 +381,11 @@ Partial Public Class frmAssetView
     ''' </summary>
     Private Sub cbSite_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbSite.ValueChanged
 
-        ' cbSite.Value converts to Long at this call, outside PopulateLocation's Try. A cleared
-        ' combo gives Nothing, which converts to 0.
+        ' A cleared site, or typed text that is no site, gives 0.
         EnableLocation()
-        PopulateLocation("", cbSite.Value)
+        Dim lngSiteID As Long
+        Long.TryParse(Convert.ToString(cbSite.Value), lngSiteID)
+        PopulateLocation("", lngSiteID)
 
         'Clear location combo
         cbLocation.Text = ""
@@ -575,6 +577,7 @@ Partial Public Class frmAssetView
 
                     frmAssetEdit = New frmAssetEdit
                     frmAssetEdit.ShowDialog()
+                    frmAssetEdit.Dispose()
 
                 Case "Edit"
 
@@ -596,6 +599,7 @@ Partial Public Class frmAssetView
 
                         frmAssetEdit2 = New frmAssetEdit
                         frmAssetEdit2.ShowDialog()
+                        frmAssetEdit2.Dispose()
 
                     Else
 
@@ -645,9 +649,14 @@ Partial Public Class frmAssetView
 
         Catch ex As Exception
 
-            ' Every error in this handler ends here with the same message, including a missing
-            ' active row on Edit or a failure in CalculateDepreciation.
-            MsgBox("Need to select record to update.", MsgBoxStyle.OkCancel, "No Record Selected")
+            ' Every error in this handler is logged here. A missing active row on Edit shows the
+            ' select-record message; other errors show their own message.
+            LogError("frmAssetView - UltraExplorerBar1_ItemClick:" & ex.Message)
+            If e.Item.Text = "Edit" Then
+                MsgBox("Need to select record to update.", MsgBoxStyle.OkCancel, "No Record Selected")
+            Else
+                MsgBox(ex.Message)
+            End If
 
         End Try
 
