@@ -160,7 +160,7 @@ Public Class frmAudit
         Catch ex As Exception
             MessageBox.Show("PopulateMissingStock:" & ex.Message)
         Finally
-            ds.Dispose()
+            If ds IsNot Nothing Then ds.Dispose()
         End Try
 
     End Sub
@@ -292,16 +292,16 @@ Public Class frmAudit
     End Sub
 
     ''' <summary>
-    ''' CLng of an empty Value gives 0, so clearing the site loads locations for site 0. The flag is
-    ''' set after the location text is cleared, so it silences the next empty-location prompt.
-    ''' PopulateLocation clears it again.
+    ''' An empty Value gives 0, so clearing the site loads locations for site 0. The flag is set
+    ''' before the locations are reloaded, so the location left blank by the reload raises no
+    ''' empty-location prompt.
     ''' </summary>
     Private Sub cbSite_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbSite.ValueChanged
 
         EnableLocation()
+        boolResetLocationFlag = True
         PopulateLocation("", CLng(cbSite.Value))
         cbLocation.Text = ""
-        boolResetLocationFlag = True
         Me.txtEnteredTag.Focus()
 
     End Sub
@@ -309,7 +309,6 @@ Public Class frmAudit
     Private Sub PopulateLocation(ByVal strLocationName As String, ByVal intSiteID As Long)
 
         Try
-            boolResetLocationFlag = False
             Dim ds As DataSet = clsDatabaseFunctions.LocationGetDataset(strLocationName, intSiteID)
             cbLocation.DataSource = ds.Tables(0)
             cbLocation.ValueMember = "LocationID"
