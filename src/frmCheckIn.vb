@@ -75,7 +75,7 @@ Public Class frmCheckIn
             End If
             dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.LastRowInGrid)
             System.Windows.Forms.Application.DoEvents()
-            txtGridLocation.Text = CStr(1) & " of " & CStr(dg.Rows.Count)
+            txtGridLocation.Text = CStr(Me.dg.ActiveRow.Index + 1) & " of " & CStr(dg.Rows.Count)
         Catch ex As Exception
             MessageBox.Show("PopulateDG:" & ex.Message)
         End Try
