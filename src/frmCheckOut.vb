@@ -37,6 +37,8 @@ Public Class frmCheckOut
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, _
      ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        ' A read that finishes after the form is gone has no controls left to update.
+        If Me.IsDisposed OrElse Me.Disposing Then Exit Sub
 
         ' Error must be checked before Result, and Cancelled too, because reading e.Result throws
         ' when the work failed or was cancelled.
@@ -582,6 +584,7 @@ Public Class frmCheckOut
 
         Catch ex As Exception
             LogError("frmCheckOut - doCheckOut:" & ex.Message)
+            Throw
         End Try
 
 
@@ -681,24 +684,31 @@ Public Class frmCheckOut
                     Dim currentRow As Infragistics.Win.UltraWinGrid.UltraGridRow = Nothing
                     Dim intCurrentAssetId As Long
                     Dim boolCheckedOut As Boolean = False
+                    Dim boolFailed As Boolean = False
                     intCurrentAssetId = 0
                     If validateForm() Then
-                        ' Each ticked row is checked out on its own. doCheckOut catches its own
-                        ' errors, so one failing asset does not stop the rest.
+                        ' Each ticked row is checked out on its own. doCheckOut logs and rethrows
+                        ' its errors; they are caught here, so one failing asset does not stop the rest.
                         For Each currentRow In dg.Rows
                             If currentRow.Cells("Selected").Value = True Then
                                 intCurrentAssetId = currentRow.Cells(0).Value
-                                doCheckOut(intCurrentAssetId)
-                                boolCheckedOut = True
+                                Try
+                                    doCheckOut(intCurrentAssetId)
+                                    boolCheckedOut = True
+                                Catch exCheckOut As Exception
+                                    boolFailed = True
+                                End Try
                             End If
                         Next
                         If boolCheckedOut Then
                             ' The reload hides lblStatus, so the label is shown only after it.
                             PopulateDG(cbLocation.Text, cbSite.Text, "", cbDepartment.Text, "", txtAsset.Text, cbType.Text, chkIsCheckedOut.Checked, False)
-                            lblStatus.Visible = True
-                            ' ClearFields runs after the reload and keeps the filters and the
-                            ' Employee/Customer choice.
-                            ClearFields()
+                            If Not boolFailed Then
+                                lblStatus.Visible = True
+                                ' ClearFields runs after the reload and keeps the filters and the
+                                ' Employee/Customer choice.
+                                ClearFields()
+                            End If
                         End If
                     Else
                         Exit Sub
