@@ -58,6 +58,9 @@ Public Class frmCheckOutWarning
         ' is cut to intRFiDCodeLength characters. With a length of 10 and a 12-character read,
         ' only the first 10 reach txtAsset. A Nothing result becomes "". The button is re-enabled
         ' after success, error or cancel alike.
+        If Me.IsDisposed OrElse Me.Disposing Then
+            Exit Sub
+        End If
         If e.Error IsNot Nothing Then
             MsgBox(e.Error.Message)
         ElseIf e.Cancelled Then
