@@ -61,8 +61,9 @@ Public Class frmCompanyCustomerSelect
                             End If
                         Case "Add"
                             gCompanyID = 0
-                            Dim frm As New frmCompanyEdit
-                            frm.ShowDialog()
+                            Using frm As New frmCompanyEdit
+                                frm.ShowDialog()
+                            End Using
                             ' Reloads with empty filters, ignoring the text boxes, so the new
                             ' company is listed.
                             PopulateDG("", "")
