@@ -8,8 +8,9 @@ Public Class frmCompanySelect
 
          dg.DataSource = ds
 
-         ' With no rows there is nothing to activate, and the position text is not updated.
+         ' With no rows there is nothing to activate, and the position text shows "0 of 0".
          If ds.Tables(0).Rows.Count = 0 Then
+            Me.txtGridLocation.Text = "0 of 0"
             Exit Sub
          End If
 
@@ -130,6 +131,10 @@ Public Class frmCompanySelect
 
                      ' Column 0 is the hidden first column of the grid, and its value becomes the
                      ' selected company id for the caller.
+                     If Me.dg.ActiveRow Is Nothing Then
+                        MessageBox.Show("Select an Employee")
+                        Exit Sub
+                     End If
                      gCompanyID = Me.dg.ActiveRow.Cells(0).Value
 
                      'check incase of mistaken id
