@@ -62,6 +62,7 @@ Public Class frmConditionView
 
         frm = New frmConditionEdit
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub UltraExplorerBar1_ItemClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinExplorerBar.ItemEventArgs) Handles UltraExplorerBar1.ItemClick
@@ -77,6 +78,7 @@ Public Class frmConditionView
                     gConditionID = 0
                     frmInsert = New frmConditionEdit
                     frmInsert.ShowDialog()
+                    frmInsert.Dispose()
                 Case "Update"
                     ' An active row is required; without one the exception reaches the outer Catch
                     ' and no dialog opens.
@@ -88,6 +90,7 @@ Public Class frmConditionView
                     End Try
                     frmUpdate = New frmConditionEdit
                     frmUpdate.ShowDialog()
+                    frmUpdate.Dispose()
                 Case "Delete"
                     Dim strMsg As Object = MsgBox("Are you sure you want to delete Condition?", MsgBoxStyle.OkCancel, "Deleting Condition")
 
@@ -96,8 +99,7 @@ Public Class frmConditionView
                         Dim ds As New eaConditionDataSet
                         Dim da As New eaConditionDataAdapter
                         objConditionID = dg.ActiveRow.Cells(0).Value
-                        ' Any failure here is swallowed, so the list refreshes with no message
-                        ' shown.
+                        ' Any failure here is shown in a message, then the list refreshes.
                         Try
                             da.Fill(ds, objConditionID)
                             ' Deleting only sets ConditionIsActive to False; the condition row
@@ -105,7 +107,7 @@ Public Class frmConditionView
                             ds.eaCondition(0).ConditionIsActive = False
                             da.Update(ds)
                         Catch ex As Exception
-
+                            MessageBox.Show("Error Delete " & ex.Message)
                         End Try
                     End If
             End Select
