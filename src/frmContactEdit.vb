@@ -148,7 +148,7 @@ Public Class frmContactEdit
     ''' <summary>
     ''' Returns the contact ID only when exactly one contact matches the company and code. No match
     ''' or several matches return 0, which makes the caller insert. After an error the message is
-    ''' shown and 0 is returned.
+    ''' shown and the error is passed on to the caller.
     ''' </summary>
     Private Function ValidateData(ByVal intCoID As Long, ByVal strCode As String) As Long
 
@@ -168,11 +168,12 @@ Public Class frmContactEdit
             Return tempID
         Catch ex As Exception
             MessageBox.Show("Error Validate Data " & ex.Message)
+            Throw
         End Try
 
     End Function
     ''' <summary>
-    ''' An error shows a message and returns 0, so saving continues as if the code were free.
+    ''' An error shows a message and is passed on to the caller, so saving stops.
     ''' </summary>
     Private Function ValidateCode(ByVal strCode As String) As Long
 
@@ -191,6 +192,7 @@ Public Class frmContactEdit
             Return tempID
         Catch ex As Exception
             MessageBox.Show("Error Validate Data " & ex.Message)
+            Throw
         End Try
 
     End Function
@@ -216,8 +218,8 @@ Public Class frmContactEdit
                 Exit Sub
             End If
 
-            ' Only a new contact is checked for a duplicate code. For an existing contact the id
-            ' is reloaded by ValidateData, so gContactID here only skips the -1 check.
+            ' Only a new contact is checked for a duplicate code. For an existing contact
+            ' gContactID is kept as the id to update.
             If gContactID = 0 Then
                 id = ValidateCode(Me.txtCode.Text)
             Else
@@ -227,7 +229,9 @@ Public Class frmContactEdit
                 MessageBox.Show("Code already exists")
             Else
                 'if id found then update else add new
-                id = ValidateData(gCompanyID, Me.txtCode.Text)
+                If gContactID = 0 Then
+                    id = ValidateData(gCompanyID, Me.txtCode.Text)
+                End If
                 blnIsEmployee = CheckIfEmployee(gCompanyID)
                 ' blnIsEmployee is only passed on insert. An update does not change it.
                 If id > 0 Then
