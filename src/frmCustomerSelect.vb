@@ -8,8 +8,9 @@ Public Class frmCustomerSelect
 
             dg.DataSource = ds
 
-            ' On an empty result the location text keeps its previous value.
+            ' On an empty result the location text shows "0 of 0".
             If ds.Tables(0).Rows.Count = 0 Then
+                txtGridLocation.Text = "0 of 0"
                 Exit Sub
             End If
 
