@@ -147,7 +147,9 @@ Public Class frmDataTransfer
     Private Sub cbSite_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbSite.ValueChanged
         ' Locations depend on the selected site. They are reloaded here and the old location is
         ' cleared so it cannot point at another site.
-        PopulateLocation(CLng(cbSite.Value))
+        Dim lngSiteID As Long
+        Long.TryParse(Convert.ToString(cbSite.Value), lngSiteID)
+        PopulateLocation(lngSiteID)
         cbLocation.Value = ""
     End Sub
 
