@@ -34,7 +34,8 @@ ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWo
     ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 
         ' This handler runs on the UI thread, so it can set txtAsset directly. The button is reset
-        ' whatever the outcome.
+        ' whatever the outcome, unless the form has already been disposed.
+        If Me.IsDisposed OrElse Me.Disposing Then Exit Sub
         If (e.Error IsNot Nothing) Then
             MsgBox(e.Error.Message)
         ElseIf e.Cancelled Then
@@ -72,8 +73,11 @@ ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWo
         Try
             da.Fill(ds, strLocationName, strSiteName, strConditionDescription, strSerialNo, strDepartmentName, strCategoryDescription, strAssetNo, boolIsDisposed)
             dg.DataSource = ds
-            ' An empty result leaves the counter text as it was before the search.
-            If ds.Tables(0).Rows.Count = 0 Then Exit Sub
+            ' An empty result shows the counter as "0 of 0".
+            If ds.Tables(0).Rows.Count = 0 Then
+                txtGridLocation.Text = "0 of 0"
+                Exit Sub
+            End If
 
             dg.PerformAction(UltraGridAction.FirstRowInGrid)
             Application.DoEvents()
