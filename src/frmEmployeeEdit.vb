@@ -12,8 +12,9 @@ Public Class frmEmployeeEdit
             da.Fill(ds, strFirstName, strLastName)
             dg.DataSource = ds
 
-            ' With no rows, the position text keeps its previous value.
+            ' With no rows, the position text shows "0 of 0".
             If ds.Tables(0).Rows.Count = 0 Then
+                txtGridLocation.Text = "0 of 0"
                 Exit Sub
             End If
 
