@@ -150,8 +150,8 @@ Public Class frmImportExport
 
             End If
 
-            ' A Nothing result from the reader is the only case marked as an incorrect format.
-            ' Exceptions are swallowed and leave the label as it was.
+            ' A Nothing result from the reader is marked as an incorrect format.
+            ' Exceptions are swallowed and are marked the same way.
             If Not dsDataset Is Nothing Then
                 'populate datagrid
                 dg.DataSource = dsDataset
@@ -167,7 +167,8 @@ Public Class frmImportExport
                 lblSummary.ForeColor = Color.Red
             End If
         Catch ex As Exception
-            'nothing to do
+            lblSummary.Text = "File format is incorrect... please check data in import file."
+            lblSummary.ForeColor = Color.Red
         End Try
 
     End Sub
@@ -188,10 +189,10 @@ Public Class frmImportExport
                         Exit Sub
                     Else
                         ' The extension is the text after the last dot and is compared
-                        ' case-sensitively. Any other extension, including upper-case ones, leaves
+                        ' without regard to case. Any other extension leaves
                         ' the grid and label unchanged.
                         Dim strStepNames() As String = Split(txtLocation.Text, ".")
-                        Select Case strStepNames(strStepNames.Length - 1)
+                        Select Case LCase(strStepNames(strStepNames.Length - 1))
                             Case "csv"
                                 PopulateAssetDG(True, frmImportExport.File_Type.csv)
                             Case "txt"
@@ -429,7 +430,7 @@ Public Class frmImportExport
 
             SQL = "SELECT AssetID" _
                   & " FROM eaAsset" _
-                  & " WHERE (AssetNo LIKE N'" & Replace(strAssetNumber, "'", "''") & "')"
+                  & " WHERE (AssetNo = N'" & Replace(strAssetNumber, "'", "''") & "')"
 
             dsData = clsGeneralMethods.returnSQLDataset(SQL, "table")
 
@@ -589,37 +590,37 @@ Public Class frmImportExport
 
                 'first check if all fields that cannot be null has a value
                 If ds.Tables(0).Rows(i).Item("Site") Is DBNull.Value OrElse String.IsNullOrEmpty(CStr(ds.Tables(0).Rows(i).Item("Site"))) = True Then
-                    ' A row with no Site ends the whole loop, not just this row. Rows after it are
-                    ' not imported, and the success message is still returned. Site is the only
+                    ' A row with no Site is skipped, and the loop goes on with the next row.
+                    ' The success message is still returned. Site is the only
                     ' column also checked for an empty string.
-                    Exit For
+                    Continue For
                 End If
                 Dim strSite As String = Trim(CStr(ds.Tables(0).Rows(i).Item("Site")))
 
-                ' As with Site, a DBNull here stops the loop. Empty strings are not rejected for
+                ' As with Site, a DBNull here skips the row. Empty strings are not rejected for
                 ' these columns, so they are looked up and inserted under an empty name.
                 If ds.Tables(0).Rows(i).Item("Location") Is DBNull.Value Then
-                    Exit For
+                    Continue For
                 End If
                 Dim strLocation As String = Trim(CStr(ds.Tables(0).Rows(i).Item("Location")))
 
                 If ds.Tables(0).Rows(i).Item("Department") Is DBNull.Value Then
-                    Exit For
+                    Continue For
                 End If
                 Dim strDepartment As String = Trim(CStr(ds.Tables(0).Rows(i).Item("Department")))
 
                 If ds.Tables(0).Rows(i).Item("Category") Is DBNull.Value Then
-                    Exit For
+                    Continue For
                 End If
                 Dim strCategory As String = Trim(CStr(ds.Tables(0).Rows(i).Item("Category")))
 
                 If ds.Tables(0).Rows(i).Item("Type") Is DBNull.Value Then
-                    Exit For
+                    Continue For
                 End If
                 Dim strType As String = Trim(CStr(ds.Tables(0).Rows(i).Item("Type")))
 
                 If ds.Tables(0).Rows(i).Item("Asset Number") Is DBNull.Value Then
-                    Exit For
+                    Continue For
                 End If
                 Dim strAssetNumber As String = Trim(CStr(ds.Tables(0).Rows(i).Item("Asset Number")))
 
@@ -719,8 +720,8 @@ Public Class frmImportExport
 
                 End If
             Next
-            ' This is reached whenever the loop ends without an exception, including when it
-            ' stopped early on a missing value.
+            ' This is reached whenever the loop ends without an exception, including when
+            ' rows were skipped for a missing value.
             ImportAsset = "File was successfully imported..."
         Catch ex As Exception
             ' Any exception ends the import and its message becomes the result. Rows already
