@@ -48,6 +48,7 @@ Public Class frmLocationView
         Dim val As Object
         ' If the ID cell cannot convert to gLocationID, the Catch sets it to 0, which the delete
         ' branch treats as no selection.
+        If dg.ActiveRow Is Nothing Then Exit Sub
         val = dg.ActiveRow.Cells(0).Value
         Try
             gLocationID = val
@@ -57,6 +58,7 @@ Public Class frmLocationView
 
         Dim f As New frmLocationEdit
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     Private Sub dg_InitializeLayout(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles dg.InitializeLayout
@@ -115,6 +117,7 @@ Public Class frmLocationView
                         gLocationID = 0
                         Dim f As New frmLocationEdit
                         f.ShowDialog()
+                        f.Dispose()
                     End If
 
                 Case "Update"
@@ -130,11 +133,12 @@ Public Class frmLocationView
 
                         Dim f As New frmLocationEdit
                         f.ShowDialog()
+                        f.Dispose()
                     End If
 
                 Case "Delete"
-                    val = dg.ActiveRow.Cells(0).Value
                     Try
+                        val = dg.ActiveRow.Cells(0).Value
                         gLocationID = val
                     Catch ex As Exception
                         gLocationID = 0
