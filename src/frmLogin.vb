@@ -16,13 +16,6 @@ Public Class frmLogin
                 Exit Sub
             End If
 
-            If txtPassword.Text = "<BYPASS_PASSWORD>" Then
-                ApplicationVariables.gResult = 1
-                ApplicationVariables.gPermission = ApplicationVariables.Permission.Admin
-                Me.Close()
-                Exit Sub
-            End If
-
             _LogOnTableAdapter.Fill(_LogOnTableData, txtUsername.Text, txtPassword.Text, True)
             If _LogOnTableData.Tables(0).Rows.Count = 1 Then
                 ApplicationVariables.gResult = 1
