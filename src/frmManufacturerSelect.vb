@@ -90,8 +90,9 @@ Public Class frmManufacturerSelect
 
                             ApplicationVariables.gCompanyID = 0
                             ApplicationVariables.gCompanyType = "Manufacturer"
-                            Dim frm As New frmCompanyEdit
-                            frm.ShowDialog()
+                            Using frm As New frmCompanyEdit
+                                frm.ShowDialog()
+                            End Using
                             ' ShowDialog blocks, so the refresh runs after the edit form closes
                             ' and keeps the current filter.
                             Call PopulateDG(txtManufacturerCode.Text, txtManufacturerName.Text)
