@@ -256,12 +256,13 @@ Public Class frmMove
     End Sub
 
     ''' <summary>
-    ''' The target location list is reloaded for the new target site. The location text is not
+    ''' The target location list is reloaded for the new target site. The location text is
     ''' cleared here.
     ''' </summary>
     Private Sub cbSiteTo_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbSiteTo.ValueChanged
         EnableLocationTo()
         PopulateLocationTo("", cbSiteTo.Value)
+        cbLocationTo.Text = ""
 
     End Sub
 
