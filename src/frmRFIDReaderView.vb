@@ -61,9 +61,9 @@ Partial Public Class frmRFIDReaderView
     ''' <param name="msg">The MSG.</param>
     ''' <returns>Byte()</returns>
     Private Function HexToByte(ByVal msg As String) As Byte()
-        ' The even-length check runs before spaces are removed. "0A1B" yields two bytes, &H0A and
+        ' The even-length check runs after spaces are removed. "0A1B" yields two bytes, &H0A and
         ' &H1B.
-        If msg.Length Mod 2 = 0 Then
+        If msg.Replace(" ", "").Length Mod 2 = 0 Then
             _msg = msg
             _msg = msg.Replace(" ", "")
             Dim comBuffer(_msg.Length / 2 - 1) As Byte
@@ -133,6 +133,7 @@ Partial Public Class frmRFIDReaderView
                         ' Write data to the COM port
                         SerialPort1.Write("@ru" & vbCr)
                         Application.DoEvents()
+                        System.Threading.Thread.Sleep(WaitForSerialDataMs)
 
                         ' Read the data
                         If SerialPort1.BytesToRead > 0 Then
@@ -179,7 +180,7 @@ Partial Public Class frmRFIDReaderView
 
             End Select
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
