@@ -29,6 +29,7 @@ Public Class frmReportLocation
         gSiteID = 0
         Dim myScreen As New frmSiteSelect
         myScreen.ShowDialog()
+        myScreen.Dispose()
         If gSiteID <> 0 Then
             cbSite.Value = gSiteID
         End If
@@ -50,6 +51,7 @@ Public Class frmReportLocation
                     gRptFileName = "\Reports\rptLocation.rpt"
                     Dim myScreen As New frmReportsViewer
                     myScreen.ShowDialog()
+                    myScreen.Dispose()
                     gSiteName = ""
             End Select
         Catch ex As Exception
