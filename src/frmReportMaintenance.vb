@@ -77,8 +77,9 @@ Public Class frmReportMaintenance
                     ' stands for all assets.
                     gAssetID = CLng(cbAsset.Value)
                     gRptFileName = "\Reports\rptMaintenanceByAsset.rpt"
-                    Dim frmView As New frmReportsViewer
-                    frmView.ShowDialog()
+                    Using frmView As New frmReportsViewer
+                        frmView.ShowDialog()
+                    End Using
             End Select
         Catch ex As Exception
             MessageBox.Show("Error Action Bar " & ex.Message)
