@@ -12,12 +12,12 @@ Public Class frmReportsViewer
     Private Sub frmReportsViewer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 #Region "DECLARE DATA VARIABLES"
         Dim ds As DataSet
+        Dim lRptdocument As ReportDocument = Nothing
 
 #End Region
 
         Try
 
-            Dim lRptdocument As ReportDocument
             Dim sFile As String
             Dim sTitle As String
             Dim sSql As String
@@ -109,9 +109,10 @@ Public Class frmReportsViewer
                         ds = clsGeneralMethods.returnSQLDataset(sSql, "table1")
 
                     Catch ex As Exception
-                        ' Each case catches and only logs its own errors, so the report is still
-                        ' bound with whatever ds holds at this point.
+                        ' Errors here, as in the other cases, are logged and passed on to the
+                        ' outer handler, which shows them.
                         LogError("Error " & ex.Message)
+                        Throw
                     End Try
 
                 Case "\Reports\rptAssets.rpt"
@@ -135,6 +136,7 @@ Public Class frmReportsViewer
 
                     Catch ex As Exception
                         LogError("Error " & ex.Message)
+                        Throw
                     End Try
 
                 Case "\Reports\rptAssetType.rpt"
@@ -150,6 +152,7 @@ Public Class frmReportsViewer
                         ApplicationVariables.gSupplierString = ""
                     Catch ex As Exception
                         LogError("Error " & ex.Message)
+                        Throw
                     End Try
 
                 Case "\Reports\rptCheckOutCompany.rpt"
@@ -160,6 +163,7 @@ Public Class frmReportsViewer
                         ds = clsDatabaseFunctions.ReportCheckOutCustomer(sTitle)
                     Catch ex As Exception
                         LogError("Error " & ex.Message)
+                        Throw
                     End Try
 
                 Case "\Reports\rptCheckOutEmployee.rpt"
@@ -174,6 +178,7 @@ Public Class frmReportsViewer
                         ApplicationVariables.gEmployeeID = 0
                     Catch ex As Exception
                         LogError("Error " & ex.Message)
+                        Throw
                     End Try
 
                 Case "\Reports\rptCustomers.rpt"
@@ -190,6 +195,7 @@ Public Class frmReportsViewer
                         ApplicationVariables.gCompanyString = ""
                     Catch ex As Exception
                         LogError("Error " & ex.Message)
+                        Throw
                     End Try
 
                 Case "\Reports\rptEmployee.rpt"
@@ -204,6 +210,7 @@ Public Class frmReportsViewer
                         ds.DataSetName = "vwReportEmployee"
                     Catch ex As Exception
                         LogError("Error " & ex.Message)
+                        Throw
                     End Try
 
                 Case "\Reports\rptLocation.rpt"
@@ -215,8 +222,8 @@ Public Class frmReportsViewer
                             sSiteName.Text = ""
                         Else
                             ' The site name is looked up to get its description, and a lookup with
-                            ' no row throws and is only logged. The fill then filters by the label
-                            ' text, so a blank label means every site.
+                            ' no row throws; the error is logged and shown. The fill filters by the
+                            ' label text, so a blank label means every site.
                             dSiteDataset = clsDatabaseFunctions.SiteGetDataset(ApplicationVariables.gSiteName, True)
                             sSiteName.Text = dSiteDataset.Tables(0).Rows(0).Item("SiteDescription")
                         End If
@@ -228,6 +235,7 @@ Public Class frmReportsViewer
                         ApplicationVariables.gSiteName = ""
                     Catch ex As Exception
                         LogError("Error " & ex.Message)
+                        Throw
                     End Try
 
                 Case "\Reports\rptMaintenanceByAsset.rpt"
@@ -239,6 +247,7 @@ Public Class frmReportsViewer
                         ApplicationVariables.gAssetID = 0
                     Catch ex As Exception
                         LogError("Error " & ex.Message)
+                        Throw
                     End Try
 
                 ' This case has no Try of its own, so its errors go to the outer handler and show
@@ -306,6 +315,11 @@ Public Class frmReportsViewer
             CrystalReportViewer1.Refresh()
 
         Catch ex As Exception
+            If lRptdocument IsNot Nothing Then
+                CrystalReportViewer1.ReportSource = Nothing
+                lRptdocument.Close()
+                lRptdocument.Dispose()
+            End If
             MessageBox.Show("Report Error :" & ex.Message)
         Finally
 

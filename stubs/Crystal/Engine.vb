@@ -33,6 +33,15 @@ Namespace CrystalDecisions.CrystalReports.Engine
             End If
         End Sub
 
+        ' Releases the bound rows.
+        Public Sub Close()
+            mTable = Nothing
+        End Sub
+
+        Public Sub Dispose()
+            Close()
+        End Sub
+
         ' The bound rows, as the viewer shows them.
         Public ReadOnly Property Table() As DataTable
             Get
