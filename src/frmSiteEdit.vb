@@ -32,8 +32,8 @@ Public Class frmSiteEdit
     End Sub
 
     Private Function ValidateSiteName(ByVal strSiteName As String) As Boolean
-        ' Starts as True and the Catch never resets it, so if the lookup throws, the name counts
-        ' as free and the insert goes ahead.
+        ' Starts as True; if the lookup throws, the Catch resets it to False so the insert
+        ' does not go ahead without a duplicate check.
         ValidateSiteName = True
         Try
             Dim xds As DataSet
@@ -45,6 +45,7 @@ Public Class frmSiteEdit
             End If
         Catch ex As Exception
             MessageBox.Show("Error ValidateSiteName" & ex.Message)
+            ValidateSiteName = False
         End Try
 
     End Function
