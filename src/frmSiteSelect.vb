@@ -8,7 +8,10 @@ Public Class frmSiteSelect
 
             ' On an empty result the grid is still rebound to the empty table. The steps below
             ' need a first row.
-            If ds.Tables(0).Rows.Count = 0 Then Exit Sub
+            If ds.Tables(0).Rows.Count = 0 Then
+                txtGridLocation.Text = "0 of 0"
+                Exit Sub
+            End If
 
             dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.FirstRowInGrid)
             Application.DoEvents()
