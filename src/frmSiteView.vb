@@ -41,6 +41,8 @@ Public Class frmSiteView
         Dim t As New frmSiteEdit
 
         t.ShowDialog()
+        t.Dispose()
+        PopulateDG(txtSiteName.Text)
 
     End Sub
 
@@ -74,6 +76,7 @@ Public Class frmSiteView
                     gSiteID = 0
                     Dim InsertBox As New frmSiteEdit
                     InsertBox.ShowDialog()
+                    InsertBox.Dispose()
 
 
                 Case "Update"
@@ -91,6 +94,7 @@ Public Class frmSiteView
 
                     Dim updateBox As New frmSiteEdit
                     updateBox.ShowDialog()
+                    updateBox.Dispose()
 
                 Case "Delete"
 
