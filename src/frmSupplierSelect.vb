@@ -14,9 +14,12 @@ Public Class frmSupplierSelect
             Dim ds As DataSet = clsDatabaseFunctions.CompanyGetDataset(strSupplierCode, strSupplierName, "Supplier", True, True)
 
             dg.DataSource = ds.Tables(0)
-            ' An empty result leaves the grid bound with no rows and returns before
-            ' txtGridLocation is updated.
-            If ds.Tables(0).Rows.Count = 0 Then Exit Sub
+            ' An empty result leaves the grid bound with no rows, shows
+            ' "0 of 0" in txtGridLocation and returns.
+            If ds.Tables(0).Rows.Count = 0 Then
+                txtGridLocation.Text = "0 of 0"
+                Exit Sub
+            End If
 
             dg.PerformAction(UltraGridAction.FirstRowInBand)
             ' DoEvents pumps pending messages so the grid settles on the first row, and other
