@@ -402,7 +402,7 @@ Partial Class frmAssetTypeView
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "frmAssetTypeView"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "frmUsersView"
+        Me.Text = "Asset Type View"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.dg, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtTypeName, System.ComponentModel.ISupportInitialize).EndInit()

@@ -605,7 +605,7 @@ Partial Class frmAssetView
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "frmAssetView"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "frmUsersView"
+        Me.Text = "Asset View"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.dg, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SplitContainer1.Panel1.ResumeLayout(False)

@@ -768,7 +768,7 @@ Partial Class frmAudit
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "frmAudit"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "frmUsersView"
+        Me.Text = "Audit"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.dg, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SplitContainer1.Panel1.ResumeLayout(False)

@@ -813,7 +813,7 @@ Partial Class frmCheckIn
 		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
 		Me.Name = "frmCheckIn"
 		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-		Me.Text = "frmUsersView"
+		Me.Text = "Check In"
 		Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
 		CType(Me.dg, System.ComponentModel.ISupportInitialize).EndInit()
 		Me.SplitContainer1.Panel1.ResumeLayout(False)

@@ -955,7 +955,7 @@ Partial Class frmCheckOut
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "frmCheckOut"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "frmUsersView"
+        Me.Text = "Check Out"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.dg, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SplitContainer1.Panel1.ResumeLayout(False)

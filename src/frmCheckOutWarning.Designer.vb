@@ -837,7 +837,7 @@ Partial Class frmCheckOutWarning
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "frmCheckOutWarning"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "frmUsersView"
+        Me.Text = "Check Out Warning"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.dg, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SplitContainer1.Panel1.ResumeLayout(False)

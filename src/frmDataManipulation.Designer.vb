@@ -744,7 +744,7 @@ Partial Class frmDataManipulation
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "frmDataManipulation"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "frmUsersView"
+        Me.Text = "Data Manipulation"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.UltraTabPageControl1.ResumeLayout(False)
         Me.gbLocation.ResumeLayout(False)

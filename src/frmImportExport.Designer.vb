@@ -432,7 +432,7 @@ Partial Class frmImportExport
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "frmImportExport"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "frmUsersView"
+        Me.Text = "Import Export"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.txtLocation, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SplitContainer1.Panel1.ResumeLayout(False)

@@ -206,7 +206,7 @@ Partial Class frmRFIDReaderView
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Name = "frmRFIDReaderView"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "frmUsersView"
+        Me.Text = "RFID Reader View"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.dg, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtCategoryDescription, System.ComponentModel.ISupportInitialize).EndInit()
