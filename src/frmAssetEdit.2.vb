@@ -38,6 +38,7 @@ Partial Public Class frmAssetEdit
 
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing Then Exit Sub
 
         ' This handler is where the worker's result reaches the form. An exception from DoWork
         ' arrives in e.Error, and a cancelled read leaves the asset number unchanged.

@@ -67,6 +67,7 @@ Partial Public Class frmAssetView
     ''' error, a cancel or a result.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing Then Exit Sub
 
         If Not e.Error Is Nothing Then
             MsgBox(e.Error.Message)

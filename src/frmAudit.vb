@@ -61,6 +61,7 @@ Public Class frmAudit
     ' This event handler deals with the results of the
     ' background operation.
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing Then Exit Sub
         ' Runs on the thread that started the worker (the UI thread here), so controls can be
         ' touched. The trimmed read is cut to intRFiDCodeLength characters. With a length of 8, "
         ' ABCD123456 " becomes "ABCD1234", and a shorter read is kept whole.

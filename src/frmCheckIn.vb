@@ -29,6 +29,7 @@ Public Class frmCheckIn
         e.Result = WaitForRFiDData(e.Argument, worker, e)
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing Then Exit Sub
         If Not e.Error Is Nothing Then
             MsgBox(e.Error.Message)
         ElseIf e.Cancelled Then

@@ -47,6 +47,7 @@ Public Class frmMaintenanceEntry
     ''' succeeded.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing Then Exit Sub
         Dim strTag As String
 
         If Not e.Error Is Nothing Then

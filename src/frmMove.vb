@@ -51,6 +51,7 @@ Public Class frmMove
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, _
         ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) _
         Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing Then Exit Sub
         If e.Error IsNot Nothing Then
             MsgBox(e.Error.Message)
         ElseIf e.Cancelled Then
