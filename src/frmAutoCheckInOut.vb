@@ -394,6 +394,7 @@ Public Class frmAutoCheckInOut
         Catch ex As Exception
 
             LogError("frmCheckOut - doCheckOut:" & ex.Message)
+            Throw
         End Try
     End Sub
 
@@ -473,17 +474,22 @@ Public Class frmAutoCheckInOut
             Select Case e.Item.Text
                 Case "Check Out"
                     Dim lngAssetID As Long = 0
+                    Dim boolFailed As Boolean = False
                     If validateForm() Then
                         For Each row As Infragistics.Win.UltraWinGrid.UltraGridRow In dg.Rows
                             If row.Cells.Item("Selected").Value = True Then
                                 lngAssetID = CLng(row.Cells.Item(0).Value)
-                                doCheckOut(lngAssetID)
-                                lblStatus.Visible = True
+                                Try
+                                    doCheckOut(lngAssetID)
+                                    lblStatus.Visible = True
+                                Catch exCheckOut As Exception
+                                    boolFailed = True
+                                End Try
 
                             End If
 
                         Next
-                        ClearFields()
+                        If Not boolFailed Then ClearFields()
                     End If
             End Select
         Catch ex As Exception
