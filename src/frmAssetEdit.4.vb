@@ -330,7 +330,9 @@ Partial Public Class frmAssetEdit
     Private Sub cbSite_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbSite.ValueChanged
         ' The list is rebuilt first and then the selection is cleared, so a location from the
         ' previous site is not kept against the new one.
-        PopulateLocation(cbSite.Value)
+        Dim lngSiteID As Long
+        Long.TryParse(Convert.ToString(cbSite.Value), lngSiteID)
+        PopulateLocation(lngSiteID)
         cbLocation.Value = ""
     End Sub
     ''' <summary>

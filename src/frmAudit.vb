@@ -301,7 +301,9 @@ Public Class frmAudit
 
         EnableLocation()
         boolResetLocationFlag = True
-        PopulateLocation("", CLng(cbSite.Value))
+        Dim lngSiteID As Long
+        Long.TryParse(Convert.ToString(cbSite.Value), lngSiteID)
+        PopulateLocation("", lngSiteID)
         cbLocation.Text = ""
         Me.txtEnteredTag.Focus()
 

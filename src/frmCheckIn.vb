@@ -183,7 +183,9 @@ Public Class frmCheckIn
         EnableLocation()
         ' Locations are reloaded for the chosen site and the text is cleared, so a location from
         ' the previous site cannot stay in the filter.
-        PopulateLocation("", cbSite.Value)
+        Dim lngSiteID As Long
+        Long.TryParse(Convert.ToString(cbSite.Value), lngSiteID)
+        PopulateLocation("", lngSiteID)
         Me.cbLocation.Text = ""
     End Sub
     Private Sub PopulateLocation(ByVal strLocationName As String, ByVal intSiteID As Long)

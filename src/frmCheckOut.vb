@@ -207,7 +207,9 @@ Public Class frmCheckOut
     ''' </summary>
     Private Sub cbSite_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbSite.ValueChanged
         EnableLocation()
-        PopulateLocation("", cbSite.Value)
+        Dim lngSiteID As Long
+        Long.TryParse(Convert.ToString(cbSite.Value), lngSiteID)
+        PopulateLocation("", lngSiteID)
         cbLocation.Text = ""
     End Sub
 

@@ -257,8 +257,10 @@ Public Class frmCheckOutWarning
         ' if site selected, then enable locations
         EnableLocation()
 
-        ' When the site is cleared, Value is Nothing and CLng gives 0.
-        PopulateLocation("", CLng(cbSite.Value))
+        ' A cleared site, or typed text that is no site, gives 0.
+        Dim lngSiteID As Long
+        Long.TryParse(Convert.ToString(cbSite.Value), lngSiteID)
+        PopulateLocation("", lngSiteID)
 
         ' Clears the location text so a location from the previous site is not used as the search
         ' prefix.

@@ -255,12 +255,14 @@ Public Class frmMaintenanceEntry
     End Sub
 
     ''' <summary>
-    ''' A site change reloads the locations for that site and clears the location text. CLng of
-    ''' Nothing gives 0.
+    ''' A site change reloads the locations for that site and clears the location text. A cleared
+    ''' site, or typed text that is no site, gives 0.
     ''' </summary>
     Private Sub cbSite_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbSite.ValueChanged
         EnableLocation()
-        PopulateLocation("", CLng(cbSite.Value))
+        Dim lngSiteID As Long
+        Long.TryParse(Convert.ToString(cbSite.Value), lngSiteID)
+        PopulateLocation("", lngSiteID)
         cbLocation.Text = ""
     End Sub
 

@@ -228,7 +228,9 @@ Public Class frmMove
     ''' </summary>
     Private Sub cbSite_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbSite.ValueChanged
         EnableLocation()
-        PopulateLocation("", cbSite.Value)
+        Dim lngSiteID As Long
+        Long.TryParse(Convert.ToString(cbSite.Value), lngSiteID)
+        PopulateLocation("", lngSiteID)
         cbLocation.Text = ""
     End Sub
 
@@ -262,7 +264,9 @@ Public Class frmMove
     ''' </summary>
     Private Sub cbSiteTo_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbSiteTo.ValueChanged
         EnableLocationTo()
-        PopulateLocationTo("", cbSiteTo.Value)
+        Dim lngSiteID As Long
+        Long.TryParse(Convert.ToString(cbSiteTo.Value), lngSiteID)
+        PopulateLocationTo("", lngSiteID)
         cbLocationTo.Text = ""
 
     End Sub
