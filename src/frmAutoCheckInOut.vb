@@ -157,15 +157,15 @@ Public Class frmAutoCheckInOut
                 For intCount = 0 To strAssets.Length - 1
 
                     If String.IsNullOrEmpty(strWhereStatement) Then
-                        ' Quotes are doubled so the code stays inside the SQL literal. Because
-                        ' this is LIKE, a % or _ in a scanned code acts as a wildcard.
-                        strWhereStatement = "WHERE (eaAsset.AssetNo LIKE N'" + Replace(strAssets(intCount), "'", "''") + "') AND " & strFilter
+                        ' Quotes are doubled so the code stays inside the SQL literal, and the
+                        ' code is matched exactly.
+                        strWhereStatement = "WHERE (eaAsset.AssetNo = N'" + Replace(strAssets(intCount), "'", "''") + "') AND " & strFilter
                     Else
                         ' SQL binds AND tighter than OR, so the status filter is repeated after
                         ' each code to keep every "(code) AND filter" group separate. Two codes A1
-                        ' and A2 give "WHERE (AssetNo LIKE N'A1') AND f OR (AssetNo LIKE N'A2')
+                        ' and A2 give "WHERE (AssetNo = N'A1') AND f OR (AssetNo = N'A2')
                         ' AND f".
-                        strWhereStatement &= " OR (eaAsset.AssetNo LIKE N'" + Replace(strAssets(intCount), "'", "''") + "') AND " & strFilter
+                        strWhereStatement &= " OR (eaAsset.AssetNo = N'" + Replace(strAssets(intCount), "'", "''") + "') AND " & strFilter
                     End If
 
                 Next

@@ -100,16 +100,15 @@ Public Class frmMove
             strFilter = "(eaLocation.LocationDescription LIKE N'" & Replace(strLocationName, "'", "''") & "%') AND (eaSite.SiteDescription LIKE N'" & Replace(strSiteName, "'", "''") & "%') AND (eaAsset.AssetSerialNo LIKE N'" & Replace(strSerialNo, "'", "''") & "%') AND (xDepartment.DepartmentName LIKE N'" & Replace(strDepartmentName, "'", "''") & "%') AND (eaAssetCategory.AssetCategoryDescription LIKE N'" & Replace(strCategoryDescription, "'", "''") & "%') AND (eaAssetType.AssetTypeDescription LIKE N'" & Replace(strAssetTypeDescription, "'", "''") & "%') AND (eaAsset.AssetIsDisposed = 0)"
             If Not String.IsNullOrEmpty(strAssetNo) Then
                 ' The asset-number list is joined with "::". For "A1::A2" the clause becomes
-                ' "WHERE (AssetNo LIKE N'A1') AND <filter> OR (AssetNo LIKE N'A2') AND <filter>".
+                ' "WHERE (AssetNo = N'A1') AND <filter> OR (AssetNo = N'A2') AND <filter>".
                 ' AND binds tighter than OR, so each number must carry its own copy of the common
-                ' filter. No % is appended, so a number matches exactly unless it holds wildcards
-                ' itself.
+                ' filter. Each number matches exactly.
                 spiltString = Split(strAssetNo, "::")
                 For i = 0 To spiltString.Length - 1
                     If String.IsNullOrEmpty(strAssetNoFilter) Then
-                        strAssetNoFilter = "WHERE (eaAsset.AssetNo LIKE N'" & Replace(spiltString(i), "'", "''") & "') AND " & strFilter
+                        strAssetNoFilter = "WHERE (eaAsset.AssetNo = N'" & Replace(spiltString(i), "'", "''") & "') AND " & strFilter
                     Else
-                        strAssetNoFilter = strAssetNoFilter & " OR (eaAsset.AssetNo LIKE N'" & Replace(spiltString(i), "'", "''") & "') AND " & strFilter
+                        strAssetNoFilter = strAssetNoFilter & " OR (eaAsset.AssetNo = N'" & Replace(spiltString(i), "'", "''") & "') AND " & strFilter
                     End If
                 Next i
             Else
