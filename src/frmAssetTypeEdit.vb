@@ -287,7 +287,7 @@ Public Class frmAssetTypeEdit
             ' A result above -1 means the name already exists. This runs before the blank-name
             ' check, so it also runs for an empty name.
             intTypeID = clsDatabaseFunctions.AssetTypeGetID(Me.txtTypeName.Text)
-            If Me.txtTypeName.Text = "" Then
+            If Me.txtTypeName.Text.Trim() = "" Then
                 validateForm = False
                 MessageBox.Show("Must enter a Type Name")
 

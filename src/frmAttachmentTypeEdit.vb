@@ -54,7 +54,7 @@ Public Class frmAttachmentTypeEdit
 
             'save data
             'check empty
-            If String.IsNullOrEmpty(txtName.Text) Or String.IsNullOrEmpty(txtName.Text) Then
+            If String.IsNullOrEmpty(txtName.Text) Or String.IsNullOrEmpty(txtName.Text.Trim()) Then
                 MsgBox("Attachmemt Type is empty.", MsgBoxStyle.OkOnly, "Data Error")
                 Exit Sub
             End If

@@ -28,7 +28,7 @@ Public Class frmCategoryEdit
     Private Sub btnSaveExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveExit.Click
         Try
 
-            If String.IsNullOrEmpty(txtCategoryDescription.Text) Then
+            If String.IsNullOrEmpty(txtCategoryDescription.Text.Trim()) Then
                 MsgBox("Category is empty.", MsgBoxStyle.OkOnly, "Data Error")
                 Return
             End If

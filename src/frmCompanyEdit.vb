@@ -113,10 +113,10 @@ Public Class frmCompanyEdit
 
     Private Function validateForm() As Boolean
         validateForm = True
-        If Me.txtCode.Text = "" Then
+        If Me.txtCode.Text.Trim() = "" Then
             validateForm = False
             MessageBox.Show("Must enter a Code")
-        ElseIf Me.txtName.Text = "" Then
+        ElseIf Me.txtName.Text.Trim() = "" Then
             validateForm = False
             MessageBox.Show("Must enter a Name")
         ElseIf IsNothing(Me.cmbType.Value) OrElse IsDBNull(Me.cmbType.Value) Then

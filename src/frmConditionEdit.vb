@@ -27,7 +27,7 @@ Public Class frmConditionEdit
 
     Private Sub btnSaveExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveExit.Click
         Try
-            If String.IsNullOrEmpty(txtDescription.Text) Then
+            If String.IsNullOrEmpty(txtDescription.Text.Trim()) Then
                 MsgBox("Salutation is empty.", MsgBoxStyle.OkOnly, "Data Error")
                 Exit Sub
             End If

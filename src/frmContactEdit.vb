@@ -205,15 +205,15 @@ Public Class frmContactEdit
         Dim id As Long
         Dim blnIsEmployee As Boolean
         Try
-            If String.IsNullOrEmpty(Me.txtCode.Text) Then
+            If String.IsNullOrEmpty(Me.txtCode.Text.Trim()) Then
                 MsgBox("Code field is empty", MsgBoxStyle.OkOnly, "Data Error")
                 Exit Sub
             End If
-            If String.IsNullOrEmpty(Me.txtFirstName.Text) Then
+            If String.IsNullOrEmpty(Me.txtFirstName.Text.Trim()) Then
                 MsgBox("First Name field is empty", MsgBoxStyle.OkOnly, "Data Error")
                 Exit Sub
             End If
-            If String.IsNullOrEmpty(Me.txtLastName.Text) Then
+            If String.IsNullOrEmpty(Me.txtLastName.Text.Trim()) Then
                 MsgBox("Last Name field is empty", MsgBoxStyle.OkOnly, "Data Error")
                 Exit Sub
             End If

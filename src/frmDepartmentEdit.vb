@@ -23,7 +23,7 @@ Public Class frmDepartmentEdit
     Private Sub btnSaveExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveExit.Click
         Try
             ' Text made only of spaces passes this check.
-            If String.IsNullOrEmpty(txtDepartmentCode.Text) Or String.IsNullOrEmpty(txtDepartmentName.Text) Then
+            If String.IsNullOrEmpty(txtDepartmentCode.Text.Trim()) Or String.IsNullOrEmpty(txtDepartmentName.Text.Trim()) Then
                 MsgBox("Department Code is empty.", MsgBoxStyle.OkOnly, "Data Error")
                 Exit Sub
             End If

@@ -43,9 +43,9 @@ Public Class frmLocationEdit
    End Function
    Private Sub btnSaveExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveExit.Click
       Try
-         ' Whitespace-only text passes this check.
-         If String.IsNullOrEmpty(Me.txtName.Text) = True _
-        Or String.IsNullOrEmpty(Me.txtDescription.Text) = True Then
+         ' Whitespace-only text counts as empty.
+         If String.IsNullOrEmpty(Me.txtName.Text.Trim()) = True _
+        Or String.IsNullOrEmpty(Me.txtDescription.Text.Trim()) = True Then
             MsgBox("Name or Description is empty.", MsgBoxStyle.OkOnly, "Data Error")
             Exit Sub
          End If

@@ -31,7 +31,7 @@ Public Class frmPrivilegeEdit
     ''' The level is the number frmLogin reads: 1 Admin, 2 User, 3 Viewer.
     ''' </summary>
     Private Sub btnSaveExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveExit.Click
-        If String.IsNullOrEmpty(Me.txtDescription.Text) Then
+        If String.IsNullOrEmpty(Me.txtDescription.Text.Trim()) Then
             MsgBox("Description is empty.", MsgBoxStyle.OkOnly, "Data Error")
             Exit Sub
         End If

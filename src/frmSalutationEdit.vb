@@ -20,8 +20,8 @@ Public Class frmSalutationEdit
 
     Private Sub btnSaveExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSaveExit.Click
         Try
-            ' Text of only spaces passes this check.
-            If String.IsNullOrEmpty(txtSalutation.Text) Then
+            ' Text of only spaces counts as empty.
+            If String.IsNullOrEmpty(txtSalutation.Text.Trim()) Then
                 MsgBox("Salutation is empty.", MsgBoxStyle.OkOnly, "Data Error")
                 Exit Sub
             End If

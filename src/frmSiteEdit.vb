@@ -55,7 +55,7 @@ Public Class frmSiteEdit
         Try
 
             ' Notes may be left empty; name and description may not.
-            If String.IsNullOrEmpty(Me.txtName.Text) Or String.IsNullOrEmpty(Me.txtDescription.Text) Then
+            If String.IsNullOrEmpty(Me.txtName.Text.Trim()) Or String.IsNullOrEmpty(Me.txtDescription.Text.Trim()) Then
                 MsgBox("Site Name or Description is empty.", MsgBoxStyle.OkOnly, "Data Error") : Exit Sub
             End If
 
