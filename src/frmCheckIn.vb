@@ -69,9 +69,9 @@ Public Class frmCheckIn
                 Row("Selected") = Selected
             Next
             dg.DataSource = sCheckedOutDataSet.Tables(0)
-            ' On an empty result the grid is still bound, but the position text keeps whatever it
-            ' showed before.
+            ' On an empty result the grid is still bound, and the position text shows "0 of 0".
             If sCheckedOutDataSet.Tables(0).Rows.Count = 0 Then
+                txtGridLocation.Text = "0 of 0"
                 Exit Sub
             End If
             dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.LastRowInGrid)

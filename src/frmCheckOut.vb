@@ -94,8 +94,9 @@ Public Class frmCheckOut
             Next
 
             dg.DataSource = dsAsset.Tables(0)
-            ' An empty result stops here and leaves the position box with its previous text.
+            ' An empty result stops here and shows "0 of 0" in the position box.
             If dsAsset.Tables(0).Rows.Count = 0 Then
+                txtGridLocation.Text = "0 of 0"
                 Exit Sub
             End If
 

@@ -133,8 +133,9 @@ Public Class frmCheckOutWarning
             ' Assigning the DataSource raises dg_InitializeLayout again on every requery.
             dg.DataSource = dsGeneral.Tables(0)
 
-            ' With no rows, txtGridLocation keeps whatever it showed before.
+            ' With no rows, txtGridLocation shows "0 of 0".
             If dsGeneral.Tables(0).Rows.Count = 0 Then
+                txtGridLocation.Text = "0 of 0"
                 Exit Sub
             Else
                 ' Activating the first row gives the navigation buttons an ActiveRow to move from.

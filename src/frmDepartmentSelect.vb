@@ -8,6 +8,7 @@ Public Class frmDepartmentSelect
 
             ' With no matching rows there is no first row to move to.
             If dset.Tables(0).Rows.Count = 0 Then
+                Me.txtGridLocation.Text = "0 of 0"
                 Exit Sub
             End If
 

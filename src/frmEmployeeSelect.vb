@@ -10,8 +10,10 @@ Public Class frmEmployeeSelect
         Try
             da.Fill(ds, strFirstName, strLastName)
             dg.DataSource = ds
-            ' An empty result leaves the grid bound with no rows and skips row activation.
+            ' An empty result leaves the grid bound with no rows, shows "0 of 0" and skips row
+            ' activation.
             If ds.Tables(0).Rows.Count = 0 Then
+                txtGridLocation.Text = "0 of 0"
                 Exit Sub
             End If
             dg.PerformAction(UltraGridAction.FirstRowInGrid)

@@ -8,8 +8,9 @@ Public Class frmLocationSelect
         Try
             dsTemp = clsDatabaseFunctions.LocationGetDataset(strLocationName, ApplicationVariables.gSiteID)
             dg.DataSource = dsTemp.Tables(0)
-            ' With no rows the counter keeps its previous text.
+            ' With no rows the counter shows "0 of 0".
             If dsTemp.Tables(0).Rows.Count = 0 Then
+                txtGridLocation.Text = "0 of 0"
                 Exit Sub
             End If
             dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.FirstRowInGrid)

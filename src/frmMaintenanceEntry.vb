@@ -126,10 +126,11 @@ Public Class frmMaintenanceEntry
             Next
 
             ' The grid is bound before the empty check, so a search with no results clears it. The
-            ' counter text is then left as it was.
+            ' counter then shows "0 of 0".
             dg.DataSource = dsTemp.Tables(0)
 
             If dsTemp.Tables(0).Rows.Count = 0 Then
+                txtGridLocation.Text = "0 of 0"
                 Exit Sub
             End If
 

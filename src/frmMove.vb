@@ -126,8 +126,9 @@ Public Class frmMove
             Next
             Me.dg.DataSource = ds.Tables(0)
 
-            ' With no rows, the position box keeps whatever it showed before.
+            ' With no rows, the position box shows "0 of 0".
             If ds.Tables(0).Rows.Count = 0 Then
+                Me.txtGridLocation.Text = "0 of 0"
                 Exit Sub
             End If
             Me.dg.PerformAction(UltraGridAction.FirstRowInGrid)
