@@ -298,7 +298,7 @@ Public Class frmCheckIn
     Private Sub btnGridPrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGridPrevious.Click
         Try
             If dg.Rows.Count > 1 Then
-                dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.AboveCell)
+                dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.PrevRow)
                 txtGridLocation.Text = CStr(Me.dg.ActiveRow.Index + 1) & " of " & CStr(dg.Rows.Count)
             End If
         Catch ex As Exception
@@ -308,7 +308,7 @@ Public Class frmCheckIn
     Private Sub btnGridNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGridNext.Click
         Try
             If dg.Rows.Count > 1 Then
-                dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.BelowCell)
+                dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.NextRow)
                 txtGridLocation.Text = CStr(Me.dg.ActiveRow.Index + 1) & " of " & CStr(dg.Rows.Count)
             End If
         Catch ex As Exception

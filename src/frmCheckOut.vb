@@ -417,7 +417,7 @@ Public Class frmCheckOut
     Private Sub btnGridPrevious_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGridPrevious.Click
         Try
             If dg.Rows.Count > 1 Then
-                dg.PerformAction(UltraGridAction.AboveCell)
+                dg.PerformAction(UltraGridAction.PrevRow)
                 txtGridLocation.Text = dg.ActiveRow.Index + 1 & " of " & dg.Rows.Count
             End If
         Catch ex As Exception
@@ -429,7 +429,7 @@ Public Class frmCheckOut
     Private Sub btnGridNext_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGridNext.Click
         Try
             If dg.Rows.Count > 1 Then
-                dg.PerformAction(UltraGridAction.BelowCell)
+                dg.PerformAction(UltraGridAction.NextRow)
                 txtGridLocation.Text = dg.ActiveRow.Index + 1 & " of " & dg.Rows.Count
             End If
         Catch ex As Exception

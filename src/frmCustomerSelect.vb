@@ -64,7 +64,7 @@ Public Class frmCustomerSelect
 
         Try
             If dg.Rows.Count > 1 Then
-                dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.AboveCell)
+                dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.PrevRow)
                 txtGridLocation.Text = dg.ActiveRow.Index + 1 & " of " & dg.Rows.Count
             End If
         Catch ex As Exception
@@ -77,7 +77,7 @@ Public Class frmCustomerSelect
 
         Try
             If dg.Rows.Count > 1 Then
-                dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.BelowCell)
+                dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.NextRow)
                 txtGridLocation.Text = dg.ActiveRow.Index + 1 & " of " & dg.Rows.Count
             End If
         Catch ex As Exception

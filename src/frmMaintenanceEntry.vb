@@ -495,7 +495,7 @@ Public Class frmMaintenanceEntry
     Private Sub btnGridPrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGridPrevious.Click
         Try
             If dg.Rows.Count > 1 Then
-                dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.AboveCell)
+                dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.PrevRow)
                 txtGridLocation.Text = CInt(dg.ActiveRow.Index) + 1 & " of " & dg.Rows.Count
 
             End If
@@ -506,7 +506,7 @@ Public Class frmMaintenanceEntry
     Private Sub btnGridNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGridNext.Click
         Try
             If dg.Rows.Count > 1 Then
-                dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.BelowCell)
+                dg.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.NextRow)
                 txtGridLocation.Text = CInt(dg.ActiveRow.Index) + 1 & " of " & dg.Rows.Count
 
             End If
