@@ -171,8 +171,12 @@ Public Class frmAssetSelect
             ' form.
             Select Case e.Item.Text
                 Case "Select"
-                    ' The ID comes from hidden column 0. With no active row the Catch shows the
-                    ' message and the form stays open.
+                    ' The ID comes from hidden column 0. With no active row a message asks for
+                    ' one and the form stays open.
+                    If dg.ActiveRow Is Nothing Then
+                        MessageBox.Show("Select an Asset")
+                        Exit Sub
+                    End If
                     ApplicationVariables.gAssetID = CType(dg.ActiveRow.Cells(0).Value, Int64)
                     Me.Close()
                 Case "Add"

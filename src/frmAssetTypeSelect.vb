@@ -146,7 +146,11 @@ Public Class frmAssetTypeSelect
                         Case "Select"  'decides which form to show from option chosen
                             ' Column 0 is hidden in the grid but holds the asset type ID read
                             ' here, so the column order from the dataset must stay fixed. With no
-                            ' active row this line throws and the handler below shows the message.
+                            ' active row the user is asked to select one.
+                            If dg.ActiveRow Is Nothing Then
+                                MessageBox.Show("Select an Asset")
+                                Exit Sub
+                            End If
                             gAssetTypeID = dg.ActiveRow.Cells(0).Value
                             ' Zero is the value that means no choice; the form stays open so the
                             ' user can pick again.

@@ -52,7 +52,11 @@ Public Class frmCompanyCustomerSelect
                         Case "Select"
                             ' Column 0 (hidden in the layout) holds the company ID. gCompanyID is
                             ' assigned before the check, so a zero ID stays set. With no active
-                            ' row this throws, and the catch below reports it.
+                            ' row the user is asked to select one.
+                            If dg.ActiveRow Is Nothing Then
+                                MessageBox.Show("Select a Customer")
+                                Exit Sub
+                            End If
                             gCompanyID = CType(dg.ActiveRow.Cells(0).Value, Long)
                             If gCompanyID = 0 Then
                                 MessageBox.Show("Select a Customer")

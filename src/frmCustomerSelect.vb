@@ -128,7 +128,11 @@ Public Class frmCustomerSelect
                         Case "Select"
                             ' Column 3 is hidden in dg_InitializeLayout but still read here, so it
                             ' must stay in the dataset at that position. With no active row, the
-                            ' error lands in the catch below.
+                            ' user is asked to select one.
+                            If dg.ActiveRow Is Nothing Then
+                                MessageBox.Show("Select a Customer Contact")
+                                Exit Sub
+                            End If
                             ApplicationVariables.gCustomerID = CLng(dg.ActiveRow.Cells(3).Value)
                             ' A zero id keeps the dialog open so the user can pick again.
                             If ApplicationVariables.gCustomerID = 0 Then

@@ -99,7 +99,11 @@ Public Class frmDepartmentSelect
                 Case "Department"
                     Select Case e.Item.Text
                         Case "Select"
-                            ' With no active row this throws, and the catch below reports it.
+                            ' With no active row the user is asked to select one.
+                            If dg.ActiveRow Is Nothing Then
+                                MessageBox.Show("Select a Department")
+                                Exit Sub
+                            End If
                             ApplicationVariables.gDepartmentID = dg.ActiveRow.Cells(0).Value
                             If ApplicationVariables.gDepartmentID = Nothing Then
                                 MessageBox.Show("Select a Department")

@@ -124,10 +124,14 @@ Public Class frmEmployeeEdit
                     Select Case e.Item.Text
                         Case "Select"
                             'WRITE TO GLOBAL ID
+                            If dg.ActiveRow Is Nothing Then
+                                MessageBox.Show("Select an Employee")
+                                Exit Sub
+                            End If
                             ApplicationVariables.gEmployeeID = CType(dg.ActiveRow.Cells(0).Value, Long)
                             ' The ID is stored before this check, so a zero stays in gEmployeeID
-                            ' while the dialog remains open. With no active row, the read above
-                            ' throws and the catch reports it.
+                            ' while the dialog remains open. With no active row, the user is asked
+                            ' to select one before the read above.
                             If ApplicationVariables.gEmployeeID = 0 Then
                                 MessageBox.Show("Select an Employee")
                                 Exit Sub

@@ -110,8 +110,12 @@ Public Class frmEmployeeSelect
                     Select Case strAction
                         Case "Select"
                             ' Column 0 is the column hidden in dg_InitializeLayout. gEmployeeID is
-                            ' set before the zero check. If no row is active, the exception lands
-                            ' in the catch below.
+                            ' set before the zero check. If no row is active, the user is asked to
+                            ' select one.
+                            If dg.ActiveRow Is Nothing Then
+                                MessageBox.Show("Select an Employee")
+                                Exit Sub
+                            End If
                             gEmployeeID = CLng(dg.ActiveRow.Cells(0).Value)
                             If gEmployeeID = 0 Then
                                 MessageBox.Show("Select an Employee")

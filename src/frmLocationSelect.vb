@@ -65,9 +65,12 @@ Public Class frmLocationSelect
                     Dim strMenuText As String = e.Item.Text
                     Select Case strMenuText
                         Case "Select"
-                            ' Column 0 of the active row holds the location ID. An ID of 0 leaves
-                            ' the form open, and if no row is active the exception is caught below
-                            ' and shown.
+                            ' Column 0 of the active row holds the location ID. An ID of 0, or no
+                            ' active row, leaves the form open and asks for a location.
+                            If dg.ActiveRow Is Nothing Then
+                                MessageBox.Show("Select a Location")
+                                Exit Sub
+                            End If
                             ApplicationVariables.gLocationID = CLng(dg.ActiveRow.Cells(0).Value)
                             If ApplicationVariables.gLocationID = 0 Then
                                 MessageBox.Show("Select a Location")

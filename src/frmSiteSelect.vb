@@ -101,8 +101,12 @@ Public Class frmSiteSelect
                 Case "Site"
                     Select Case e.Item.Text
                         Case "Select"
-                            ' With no active row this throws, and the handler below shows the
-                            ' message. An ID of 0 keeps the dialog open.
+                            ' With no active row, or an ID of 0, the user is asked to select a site
+                            ' and the dialog stays open.
+                            If dg.ActiveRow Is Nothing Then
+                                MessageBox.Show("Select a Site")
+                                Exit Sub
+                            End If
                             gSiteID = CLng(dg.ActiveRow.Cells(0).Value)
                             If gSiteID = 0 Then
                                 MessageBox.Show("Select a Site")
