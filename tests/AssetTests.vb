@@ -205,6 +205,16 @@ Public Class AssetTypeTests
         Assert.Equal(New Object() {"Desc TA" & u, cat, man, sup}, shown.ToArray)
         Assert.Equal("Changed", Scalar("SELECT AssetTypeDescription FROM eaAssetType WHERE AssetTypeName = @p0", "TA" & u))
 
+        ' Renaming TB to TA's name is refused.
+        OnDialog("frmAssetTypeEdit") = Sub(f)
+                                           Ctl(f, "txtTypeName").Text = "TA" & u
+                                           Item(f, "Asset Type", "Save")
+                                       End Sub
+        Pick(view, "dg", "AssetTypeName", "TB" & u)
+        DoubleClick(view, "dg")
+        Assert.Contains("Type Already Exists", String.Join("|", Messages))
+        Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM eaAssetType WHERE AssetTypeName = @p0", "TB" & u)))
+
         ' An empty name is refused.
         Dim n As Long = Scalar("SELECT COUNT(*) FROM eaAssetType")
         OnDialog("frmAssetTypeEdit") = Sub(f) Item(f, "Asset Type", "Save")
@@ -400,6 +410,24 @@ Public Class AssetScheduleTests
             Assert.Equal(New Object() {expected(rule), expected(rule), rule, contact}, shown.ToArray)
         Next
         Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM eaAsset a JOIN eaMaintenance m ON m.MaintenanceID = a.MaintenanceID WHERE a.AssetID = @p0 AND a.AssetIsMaintained = 1 AND m.MaintenanceAssignedToID = @p1", id, contact)))
+        ' December 2027 ends on a Friday, its last Friday; February 2028 has a 29th.
+        Dim monthEnds As New List(Of Date)
+        EditAsset(view, "M" & b.u, Sub(f)
+                                       Ctl(f, "tcMaintainancePeriod").Tabs("Monthly").Selected = True
+                                       Ctl(f, "osMonthType1").Value = "2"
+                                       Ctl(f, "calMonthlyStart").Value = #11/10/2027#
+                                       Ctl(f, "cbMonthlyDay2").Value = "Last"
+                                       Ctl(f, "cbMonthlyDay3").Value = "Friday"
+                                       Ctl(f, "cbMonthlyMonth2").Value = 1L
+                                       monthEnds.Add(CDate(Ctl(f, "txtNextDate").Text).Date)
+                                       Ctl(f, "osMonthType1").Value = "1"
+                                       Ctl(f, "calMonthlyStart").Value = #1/10/2028#
+                                       Ctl(f, "cbMonthlyDay1").Value = 31L
+                                       Ctl(f, "cbMonthlyMonth1").Value = 1L
+                                       monthEnds.Add(CDate(Ctl(f, "txtNextDate").Text).Date)
+                                       Item(f, "Asset", "Cancel")
+                                   End Sub)
+        Assert.Equal({#12/31/2027#, #2/29/2028#}, monthEnds)
         Assert.Empty(Messages)
         view.Close()
     End Sub

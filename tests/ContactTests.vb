@@ -176,6 +176,7 @@ Public Class ContactTests
             {GetType(frmContactEdit), Sub(c As Form)
                                           If gContactID <> 0 Then
                                               strLoaded = Ctl(c, "txtEmail").Text
+                                              Ctl(c, "txtCode").Text = strCode & "R"
                                               Ctl(c, "txtPhone2").Text = "555-2"
                                           Else
                                               Ctl(c, "txtCode").Text = strNew
@@ -191,7 +192,9 @@ Public Class ContactTests
         f.Close()
         Assert.Empty(Messages)
         Assert.Equal("old@example.com", strLoaded)
-        Assert.Equal("555-2", Scalar("SELECT ContactPhone2 FROM xContacts WHERE ContactID = @p0", lngID))
+        ' A changed code updates the same contact; no other is made.
+        Assert.Equal(strCode & "R|555-2", Scalar("SELECT CONCAT_WS('|', ContactCode, ContactPhone2) FROM xContacts WHERE ContactID = @p0", lngID))
+        Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM xContacts WHERE CompanyID = @p0", lngCompany)))
         Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM xContacts WHERE ContactID = @p0 AND ContactPicture IS NOT NULL", lngID)))
         Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM xContacts WHERE ContactCode = @p0 AND CompanyID = @p1 AND ContactPicture IS NULL AND ContactIsEmployee = 0", strNew, lngCompany)))
     End Sub

@@ -59,10 +59,15 @@ Public Class ImportExportTests
         Dim u As String = Guid.NewGuid.ToString("N").Substring(0, 8).ToUpper
         Dim strFile As String = WriteFile("assets.csv", Header,
             String.Format("S{0},L{0},D{0},C{0},T{0},A{0},SN{0},Info {0}", u),
-            String.Format("S2{0},L2{0},D{0},C{0},T{0},A{0},SN2{0},Info {0}", u))
+            String.Format("S2{0},L2{0},D{0},C{0},T{0},A{0},SN2{0},Info {0}", u),
+            String.Format(",L{0},D{0},C{0},T{0},B{0},SN3{0},Info {0}", u),
+            String.Format("S{0},L{0},D{0},C{0},T{0},_{0},SN4{0},Info {0}", u))
         AnswerDialogs()
         Dim f As Form = Import(strFile)
         Assert.Equal("File was successfully imported...", Ctl(f, "lblSummary").Text)
+        ' The row with no site is skipped and the row after it imported; "_" is no wildcard.
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM eaAsset WHERE AssetNo = @p0", "B" & u)))
+        Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM eaAsset WHERE AssetNo = @p0", "_" & u)))
         Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM eaAsset a JOIN eaLocation l ON l.LocationID = a.LocationID JOIN eaSite s ON s.SiteID = l.SiteID" &
             " JOIN xDepartment d ON d.DepartmentID = a.DepartmentID JOIN eaAssetType t ON t.AssetTypeID = a.AssetTypeID JOIN eaAssetCategory c ON c.AssetCategoryID = t.AssetCategoryID" &
             " WHERE a.AssetNo = @p0 AND a.AssetSerialNo = @p1 AND l.LocationName = @p2 AND s.SiteName = @p3 AND d.DepartmentName = @p4 AND t.AssetTypeName = @p5 AND c.AssetCategoryDescription = @p6",
