@@ -30,16 +30,16 @@ Public Class frmCompanyTypeEdit
             If intID = 0 Then
                 Return
             End If
-            Dim xCTDA As xCompanyTypesDataAdapter
-            Dim xCTDS As New xCompanyTypesDataSet
-            xCTDA = New xCompanyTypesDataAdapter
+            Dim daCompanyType As xCompanyTypesDataAdapter
+            Dim dsCompanyType As New xCompanyTypesDataSet
+            daCompanyType = New xCompanyTypesDataAdapter
 
-            xCTDA.Fill(xCTDS, intID)
+            daCompanyType.Fill(dsCompanyType, intID)
 
 
             ' Takes the second column of the first returned row. If Fill returns no rows, this
             ' throws and the name stays blank.
-            txtName.Text = xCTDS.Tables(0).Rows(0).Item(1)
+            txtName.Text = dsCompanyType.Tables(0).Rows(0).Item(1)
 
         Catch ex As Exception
             MessageBox.Show("Error Populating Form  " & ex.Message)

@@ -7,8 +7,8 @@ Public Class frmContactEdit
         'populate combo
         Try
 
-            Dim PatientDS As DataSet = clsDatabaseFunctions.DepartmentGetDataset("")
-            cmbDepartment.DataSource = PatientDS
+            Dim dsDepartment As DataSet = clsDatabaseFunctions.DepartmentGetDataset("")
+            cmbDepartment.DataSource = dsDepartment
             cmbDepartment.DisplayMember = "DepartmentName"
             cmbDepartment.ValueMember = "DepartmentID"
             cmbDepartment.DataBind()
@@ -22,8 +22,8 @@ Public Class frmContactEdit
         'populate combo
         Try
 
-            Dim PatientDS As DataSet = clsDatabaseFunctions.SalutationGetDataset("")
-            cmbSalutation.DataSource = PatientDS
+            Dim dsSalutation As DataSet = clsDatabaseFunctions.SalutationGetDataset("")
+            cmbSalutation.DataSource = dsSalutation
             cmbSalutation.DisplayMember = "SalutationName"
             cmbSalutation.ValueMember = "SalutationID"
             cmbSalutation.DataBind()

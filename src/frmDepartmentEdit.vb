@@ -8,13 +8,13 @@ Public Class frmDepartmentEdit
         Try
             ' For a new department the fields stay blank.
             If intID = 0 Then Exit Sub
-            Dim dsCode As New ValtatiaAsset.xDepartmentDataSet
-            Dim dcCode As New ValtatiaAsset.xDepartmentDataAdapter
-            dcCode.Fill(dsCode, intID)
+            Dim dsDepartment As New ValtatiaAsset.xDepartmentDataSet
+            Dim daDepartment As New ValtatiaAsset.xDepartmentDataAdapter
+            daDepartment.Fill(dsDepartment, intID)
             ' Column 1 holds the code and column 2 the name; with no matching row, Rows(0) throws
             ' and the catch reports it.
-            txtDepartmentCode.Text = CStr(dsCode.Tables(0).Rows(0).Item(1))
-            txtDepartmentName.Text = CStr(dsCode.Tables(0).Rows(0).Item(2))
+            txtDepartmentCode.Text = CStr(dsDepartment.Tables(0).Rows(0).Item(1))
+            txtDepartmentName.Text = CStr(dsDepartment.Tables(0).Rows(0).Item(2))
         Catch ex As Exception
             MessageBox.Show("Error Populating Form " & ex.Message)
         End Try

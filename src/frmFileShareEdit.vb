@@ -3,17 +3,17 @@ Public Class frmFileShareEdit
     Private Sub PopulateForm(ByVal strKey As String)
         Try
             If String.IsNullOrEmpty(strKey) Then Exit Sub
-            Dim Q As New ValtatiaAsset.xConfigurationsDataSet
-            Dim QTA As New ValtatiaAsset.xConfigurationsDataAdapter
+            Dim dsConfiguration As New ValtatiaAsset.xConfigurationsDataSet
+            Dim daConfiguration As New ValtatiaAsset.xConfigurationsDataAdapter
 
-            QTA.Fill(Q, strKey)
+            daConfiguration.Fill(dsConfiguration, strKey)
 
             ' Columns are read by position: key, value, PC. If no row matches, the error message
             ' is shown.
-            txtKey.Text = Q.Tables(0).Rows(0).Item(0)
+            txtKey.Text = dsConfiguration.Tables(0).Rows(0).Item(0)
             txtKey.Enabled = False
-            txtValue.Text = Q.Tables(0).Rows(0).Item(1)
-            txtPC.Text = Q.Tables(0).Rows(0).Item(2)
+            txtValue.Text = dsConfiguration.Tables(0).Rows(0).Item(1)
+            txtPC.Text = dsConfiguration.Tables(0).Rows(0).Item(2)
 
         Catch ex As Exception
             MessageBox.Show("Error Populating Form " & ex.Message)
@@ -25,12 +25,12 @@ Public Class frmFileShareEdit
     ''' an empty string.
     ''' </summary>
     Private Function ValidateData(ByVal strKey As String) As String
-        Dim Q As New ValtatiaAsset.xConfigurationsDataSet
-        Dim QTA As New ValtatiaAsset.xConfigurationsDataAdapter
+        Dim dsConfiguration As New ValtatiaAsset.xConfigurationsDataSet
+        Dim daConfiguration As New ValtatiaAsset.xConfigurationsDataAdapter
         Try
-            QTA.Fill(Q, strKey)
-            If Q.Tables(0).Rows.Count = 1 Then
-                Return Q.Tables(0).Rows(0).Item(0)
+            daConfiguration.Fill(dsConfiguration, strKey)
+            If dsConfiguration.Tables(0).Rows.Count = 1 Then
+                Return dsConfiguration.Tables(0).Rows(0).Item(0)
             Else
                 Return ""
             End If

@@ -12,14 +12,14 @@ Public Class frmLocationEdit
          If intID = 0 Then
             Me.txtName.Text = gLocationName
          Else
-            Dim dsProjectEdit As New eaLocationDataSet
-            Dim adpProjectEdit As New eaLocationDataAdapter
-            adpProjectEdit.Fill(dsProjectEdit, intID)
+            Dim dsLocation As New eaLocationDataSet
+            Dim daLocation As New eaLocationDataAdapter
+            daLocation.Fill(dsLocation, intID)
             ' Columns are read by position 2, 3 and 4. No row or a null column throws, which shows
             ' the error box and leaves later fields blank.
-            Me.txtName.Text = dsProjectEdit.Tables(0).Rows(0).Item(2)
-            Me.txtDescription.Text = dsProjectEdit.Tables(0).Rows(0).Item(3)
-            Me.txtNotes.Text = dsProjectEdit.Tables(0).Rows(0).Item(4)
+            Me.txtName.Text = dsLocation.Tables(0).Rows(0).Item(2)
+            Me.txtDescription.Text = dsLocation.Tables(0).Rows(0).Item(3)
+            Me.txtNotes.Text = dsLocation.Tables(0).Rows(0).Item(4)
          End If
       Catch Exception As System.Exception
          MessageBox.Show("Error Populate Form " & Exception.Message)
