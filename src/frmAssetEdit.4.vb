@@ -343,7 +343,6 @@ Partial Public Class frmAssetEdit
         Dim dc As DataColumn
         Dim dr As DataRow
         Dim i As Long
-        Dim girlong As Long = 0
 
         dc = New DataColumn("Week")
 
@@ -351,7 +350,7 @@ Partial Public Class frmAssetEdit
             ' The column is typed Long before it is added to the table. The string from i.ToString
             ' is stored as Long, so values compare as numbers, for example 10 after 9 rather than
             ' after 1.
-            dc.DataType = girlong.GetType
+            dc.DataType = GetType(Long)
             dt.Columns.Add(dc)
 
             For i = 1 To 52
@@ -394,13 +393,12 @@ Partial Public Class frmAssetEdit
         Dim dc As DataColumn
         Dim dr As DataRow
         Dim i As Long
-        Dim girlong As Long = 0
 
         dc = New DataColumn("Day")
 
         Try
             ' Typed Long for the same reason as the Week column: numeric values and ordering.
-            dc.DataType = girlong.GetType
+            dc.DataType = GetType(Long)
             dt.Columns.Add(dc)
 
             For i = 1 To 31
@@ -431,12 +429,11 @@ Partial Public Class frmAssetEdit
         Dim dc As DataColumn
         Dim dr As DataRow
         Dim i As Long
-        Dim girlong As Long = 0
 
         dc = New DataColumn("Month")
 
         Try
-            dc.DataType = girlong.GetType
+            dc.DataType = GetType(Long)
             dt.Columns.Add(dc)
 
             For i = 1 To 12
@@ -469,12 +466,11 @@ Partial Public Class frmAssetEdit
         Dim dc As DataColumn
         Dim dr As DataRow
         Dim i As Long
-        Dim girlong As Long = 0
 
         dc = New DataColumn("Month")
 
         Try
-            dc.DataType = girlong.GetType
+            dc.DataType = GetType(Long)
             dt.Columns.Add(dc)
 
             For i = 1 To 12
