@@ -589,21 +589,17 @@ Public Class frmMove
         Try
             Dim AssetID As Long
             Dim CreatedBy As Long
-            Dim AccountID As Long
             Dim Description As String
-            Dim Quantity As Long
+            Dim ReasonID As Long
             Dim CurrentLocationID As Long
             Dim CurrentSiteID As Long
             Dim SiteID As Long
             Dim LocationID As Long
             AssetID = intCurrentAssetId
             CreatedBy = ApplicationVariables.gUserID
-            Quantity = 1
+            ReasonID = 1
             Description = Me.txtNotes.Text
             CurrentLocationID = 0
-            ' AccountID holds the target location id. Both transactions use it as their account,
-            ' and the "Move To" text takes its location name from it.
-            AccountID = Me.cbLocationTo.Value
             CurrentSiteID = 0
             SiteID = 0
             SiteID = Me.cbSiteTo.Value
@@ -623,10 +619,10 @@ Public Class frmMove
             ' For example, "Move from North at Store 2 -checked by hand" when the notes box holds
             ' "checked by hand".
             Description = "Move from " & clsDatabaseFunctions.getSiteName(CurrentSiteID) & " at " & clsDatabaseFunctions.getLocationName(CurrentLocationID) & " -" & Me.txtNotes.Text
-            clsDatabaseFunctions.TransactionInsert(clsDatabaseFunctions.getTransactionTypeID(2), Date.Now, AccountID, CurrentLocationID, AssetID, CreatedBy, Quantity, Description, 0, 0, "", "", "", gDefaultContactID)
+            clsDatabaseFunctions.TransactionInsert(clsDatabaseFunctions.getTransactionTypeID(2), Date.Now, LocationID, CurrentLocationID, AssetID, CreatedBy, ReasonID, Description, 0, 0, "", "", "", gDefaultContactID)
 
-            Description = "Move To " & clsDatabaseFunctions.getSiteName(SiteID) & " at " & clsDatabaseFunctions.getLocationName(AccountID) & " -" & Me.txtNotes.Text
-            clsDatabaseFunctions.TransactionInsert(clsDatabaseFunctions.getTransactionTypeID(2), Date.Now, AccountID, CurrentLocationID, AssetID, CreatedBy, Quantity, Description, 0, 0, "", "", "", gDefaultContactID)
+            Description = "Move To " & clsDatabaseFunctions.getSiteName(SiteID) & " at " & clsDatabaseFunctions.getLocationName(LocationID) & " -" & Me.txtNotes.Text
+            clsDatabaseFunctions.TransactionInsert(clsDatabaseFunctions.getTransactionTypeID(2), Date.Now, LocationID, CurrentLocationID, AssetID, CreatedBy, ReasonID, Description, 0, 0, "", "", "", gDefaultContactID)
 
             lblStatus.Visible = True
         Catch ex As Exception
