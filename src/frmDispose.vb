@@ -223,7 +223,7 @@ ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWo
 
     Private Sub UltraExplorerBar1_ItemClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinExplorerBar.ItemEventArgs) Handles UltraExplorerBar1.ItemClick
         Try
-            Dim lngAssetNo As Long
+            Dim lngAssetID As Long
             Dim strTranDescription As String
             Dim strReason As String
             ' An empty reason falls back to ReasonNo 1, so GetReasonID always gets a number.
@@ -234,19 +234,19 @@ ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWo
                 Case "Dispose"
                     ' With no active row this line throws, and the Catch below shows the message.
                     If Not dg.ActiveRow.Cells(0).Value Is Nothing Then
-                        lngAssetNo = CLng(dg.ActiveRow.Cells(0).Value)
-                        clsDatabaseFunctions.AssetDispose(lngAssetNo)
+                        lngAssetID = CLng(dg.ActiveRow.Cells(0).Value)
+                        clsDatabaseFunctions.AssetDispose(lngAssetID)
                         ' The reason text goes into the Dispose description. Recall stores only
                         ' the reason ID and the notes.
                         strReason = "Asset Disposed on " & CStr(Date.Now) & " Reason: " & cbReason.Text & " - " & clsGeneralMethods.CleanInput(txtNotes.Text)
-                        clsDatabaseFunctions.TransactionInsert(clsDatabaseFunctions.getTransactionTypeID(6), Date.Now, 0, 0, lngAssetNo, ApplicationVariables.gUserID, clsDatabaseFunctions.GetReasonID(CLng(cbReason.Value)), strReason, 0, 0, "", "", "", ApplicationVariables.gDefaultContactID)
+                        clsDatabaseFunctions.TransactionInsert(clsDatabaseFunctions.getTransactionTypeID(6), Date.Now, 0, 0, lngAssetID, ApplicationVariables.gUserID, clsDatabaseFunctions.GetReasonID(CLng(cbReason.Value)), strReason, 0, 0, "", "", "", ApplicationVariables.gDefaultContactID)
                     End If
                 Case "Recall"
                     If Not dg.ActiveRow.Cells(0).Value Is Nothing Then
-                        lngAssetNo = CLng(dg.ActiveRow.Cells(0).Value)
+                        lngAssetID = CLng(dg.ActiveRow.Cells(0).Value)
                         strTranDescription = "Asset Recalled on " & CStr(Date.Now) & " - " & clsGeneralMethods.CleanInput(txtNotes.Text)
-                        clsDatabaseFunctions.AssetRecall(lngAssetNo)
-                        clsDatabaseFunctions.TransactionInsert(clsDatabaseFunctions.getTransactionTypeID(7), Date.Now, 0, 0, lngAssetNo, ApplicationVariables.gUserID, clsDatabaseFunctions.GetReasonID(CLng(cbReason.Value)), strTranDescription, 0, 0, "", "", "", ApplicationVariables.gDefaultContactID)
+                        clsDatabaseFunctions.AssetRecall(lngAssetID)
+                        clsDatabaseFunctions.TransactionInsert(clsDatabaseFunctions.getTransactionTypeID(7), Date.Now, 0, 0, lngAssetID, ApplicationVariables.gUserID, clsDatabaseFunctions.GetReasonID(CLng(cbReason.Value)), strTranDescription, 0, 0, "", "", "", ApplicationVariables.gDefaultContactID)
                     End If
             End Select
 
