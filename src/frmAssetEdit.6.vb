@@ -517,9 +517,8 @@ Partial Public Class frmAssetEdit
                         Case "Delete"
                             intResult = MsgBox("Are you sure you want to delete Attachment?", MsgBoxStyle.OkCancel, "Deleting Attachment")
                             Select Case intResult
-                                ' MsgBox returns 1 for OK. Cancel falls through and deletes
-                                ' nothing.
-                                Case 1
+                                ' Cancel falls through and deletes nothing.
+                                Case MsgBoxResult.Ok
                                     objDataSet = New eaAssetAttachmentDataSet
                                     objAdapter = New eaAssetAttachmentDataAdapter
                                     ' Cell 0 holds the attachment ID and cell 2 the file path, so

@@ -564,9 +564,8 @@ Public Class frmCheckOut
                 Dim intMsgVariable As Long
                 intMsgVariable = MsgBox("This exceeds the normal Checkout for this Asset. Proceed?", vbOKCancel, "Checking Out Asset")
                 Select Case intMsgVariable
-                    ' 1 is the OK result of a vbOKCancel box. Cancel leaves this asset unchanged,
-                    ' and the caller's loop moves on.
-                    Case 1
+                    ' Cancel leaves this asset unchanged, and the caller's loop moves on.
+                    Case MsgBoxResult.Ok
                         clsGeneralMethods.SaveDateCheckedOut(intAssetID, dateCheckedOutTill)
 
                         clsDatabaseFunctions.TransactionInsert(clsDatabaseFunctions.getTransactionTypeID(3), _

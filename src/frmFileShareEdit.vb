@@ -55,10 +55,10 @@ Public Class frmFileShareEdit
             Else
                 Dim iSaveChange As Long = MsgBox("Warning : Altering this will erase any previous attachments saved. Continue?", MsgBoxStyle.OkCancel, "FileShare Details")
                 Select Case iSaveChange
-                    ' MsgBox returns 1 for OK and 2 for Cancel; any other result saves nothing.
-                    Case 2 'cancel
+                    ' Any result but OK saves nothing.
+                    Case MsgBoxResult.Cancel
                         'do nothing!
-                    Case 1
+                    Case MsgBoxResult.Ok
                         clsDatabaseFunctions.ConfigurationUpdate(txtKey.Text, txtValue.Text, txtPC.Text)
                         ValtatiaAssetBusinessFramework.clsAppconfigSettings.WriteSetting("FileShare", txtValue.Text)
                 End Select
