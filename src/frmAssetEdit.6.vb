@@ -443,7 +443,7 @@ Partial Public Class frmAssetEdit
         End If
         cbAssignedTo.Value = gEmployeeID
     End Sub
-    Private Sub UltraExplorerBar1_ItemClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinExplorerBar.ItemEventArgs) Handles lstbarAction.ItemClick
+    Private Sub lstbarAction_ItemClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinExplorerBar.ItemEventArgs) Handles lstbarAction.ItemClick
         Dim intResult As Long
         Dim lngAttachmentID As Long
 

@@ -436,7 +436,7 @@ Public Class frmAutoCheckInOut
 #End Region
 
 #Region "Form Events"
-    Private Sub frmCheckOut_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmAutoCheckInOut_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         StopThread()
     End Sub
 
@@ -444,7 +444,7 @@ Public Class frmAutoCheckInOut
     ''' The grid is filled before the scanner monitor starts, so the first scan finds the list
     ''' ready.
     ''' </summary>
-    Private Sub frmCheckOut_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmAutoCheckInOut_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         'SET UP FORM
         lblStatus.Visible = False
         txtAsset.Focus()

@@ -611,13 +611,13 @@ Public Class frmCheckOutWarning
     End Sub
 #End Region
 
-    Private Sub frmCheckIn_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub frmCheckOutWarning_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         StopThread()
 
 
     End Sub
 
-    Private Sub frmCheckIn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCheckOutWarning_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Clears any asset ID another screen left in the shared variable. Otherwise btnAsset_Click
         ' could act on a stale choice.
         ApplicationVariables.gAssetID = 0

@@ -102,7 +102,7 @@ Public Class frmEmployeeEdit
 
 #Region "Form Load "
 
-    Private Sub frmEmployeeSelect_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmEmployeeEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             PopulateDG(txtFirstName.Text, txtLastName.Text)
         Catch ex As Exception

@@ -644,7 +644,7 @@ Public Class frmMove
     ''' Target fields are cleared before the combos load, and the grid starts with a fixed
     ''' location-name prefix as its filter.
     ''' </summary>
-    Private Sub frmMaintenanceEntry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmMove_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         gAssetID = 0
         Clearfields()
         PopulateComboBoxes()

@@ -4,7 +4,7 @@ Public Class frmScannerSerialPortConfiguration
     ''' The lists are bound before the stored values are shown, so the saved text is set on combos
     ''' that already hold their rows.
     ''' </summary>
-    Private Sub frmConfig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmScannerSerialPortConfiguration_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PopulateComboBoxes()
         ReadSettings()
     End Sub

@@ -6,7 +6,7 @@ Imports ValtatiaAssetBusinessFramework.clsAppconfigSettings
 ''' is filled.
 ''' </summary>
 Public Class frmSerialPortConfiguration
-    Private Sub frmConfig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSerialPortConfiguration_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The lists are bound first, and then each combo's Text is set from the configuration.
         PopulateComboBoxes()
         ReadSettings()
