@@ -86,10 +86,10 @@ Public Class frmAudit
     ''' is made for each read.
     ''' </summary>
     Public Function WaitForRFiDData(ByVal strRFiDData As String, ByVal Worker As BackgroundWorker, ByVal e As DoWorkEventArgs) As String
-        Dim gReadRFiD As New clsReadRFiD
+        Dim Rfid As New clsReadRFiD
         Dim strTempTag As String
 
-        strTempTag = gReadRFiD.MonitorSerialPort()
+        strTempTag = Rfid.MonitorSerialPort()
 
         Return strTempTag
 

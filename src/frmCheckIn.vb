@@ -46,9 +46,9 @@ Public Class frmCheckIn
     End Sub
 
     Public Function WaitForRFiDData(ByVal strRFiDData As String, ByVal Worker As System.ComponentModel.BackgroundWorker, ByVal e As System.ComponentModel.DoWorkEventArgs) As String
-        Dim barReadCode As New clsReadRFiD
+        Dim Rfid As New clsReadRFiD
         Dim strTagData As String = ""
-        strTagData = barReadCode.MonitorSerialPort
+        strTagData = Rfid.MonitorSerialPort
         Return strTagData
     End Function
     Private Sub PopulateDG(ByVal strLocationName As String, ByVal strSiteName As String, ByVal strSerialNo As String, ByVal strDepartmentName As String, ByVal strCategoryDescription As String, ByVal strAssetNo As String, ByVal strAssetTypeDescription As String, ByVal boolIsChecked As Boolean, ByVal boolSelected As Boolean)
