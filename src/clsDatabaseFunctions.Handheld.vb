@@ -254,7 +254,6 @@ Partial Public Class clsDatabaseFunctions
                 ' Each source row triggers a full scan of the result and, for new assets, a full
                 ' scan of the source. The cost therefore grows with the square of the row count.
                 If checkIfInDataSetAlready(objDataSet, strAssetNo) = False Then
-                    objNewRow = objDataSet.Tables(0).NewRow
                     objNewRow = ReturnLatestRow(dsLargeDataSet, strAssetNo)
                     objDataSet.Tables(0).ImportRow(objNewRow)
                 End If

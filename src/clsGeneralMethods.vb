@@ -179,7 +179,7 @@ Public Class clsGeneralMethods
                 For Each strRow As String In arrRows
                     ' Every double quote is removed before splitting, so a quoted value that
                     ' contains the delimiter becomes two fields.
-                    Dim strLine As String = strRow.ToString.Replace("""", "")
+                    Dim strLine As String = strRow.Replace("""", "")
                     ' This is Exit For, not a skip. The first blank row, or the first row shorter
                     ' than 5 characters after quotes are removed (a leading LF counts), ends the
                     ' import and every later row is ignored. For example, a row "1,2" stops

@@ -64,12 +64,11 @@ Partial Public Class frmRFIDReaderView
         ' The even-length check runs after spaces are removed. "0A1B" yields two bytes, &H0A and
         ' &H1B.
         If msg.Replace(" ", "").Length Mod 2 = 0 Then
-            _msg = msg
             _msg = msg.Replace(" ", "")
             Dim comBuffer(_msg.Length / 2 - 1) As Byte
             For i As Integer = 0 To _msg.Length - 1 Step 2
                 ' i is always even, so i / 2 is a whole index.
-                comBuffer(i / 2) = CByte(Convert.ToByte(_msg.Substring(i, 2), 16))
+                comBuffer(i / 2) = Convert.ToByte(_msg.Substring(i, 2), 16)
             Next i
             ' write records whether the last conversion succeeded.
             write = True
