@@ -47,6 +47,12 @@ Public Module Ui
 
     Private WithEvents DialogTimer As Timer
     Private DialogHandler As Func(Of Form, Boolean)
+    ''' <summary>
+    ''' The modal forms answered. Under Mono a closed modal form keeps its owner, and its finalizer,
+    ''' run when the test domain unloads, lays the owner out after the fonts are gone: that throws
+    ''' and the unload times out. Their finalizers are stopped as the domain unloads.
+    ''' </summary>
+    Private ReadOnly ModalForms As New HashSet(Of Form)
 
     ''' <summary>
     ''' Answers each dialog that opens while the test runs: a message box is recorded in Messages
@@ -58,6 +64,7 @@ Public Module Ui
         DialogHandler = handler
         If DialogTimer Is Nothing Then
             DialogTimer = New Timer With {.Interval = 100}
+            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() ModalForms.ToList().ForEach(AddressOf GC.SuppressFinalize)
         End If
         DialogTimer.Start()
     End Sub
@@ -65,6 +72,7 @@ Public Module Ui
     Private Sub DialogTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles DialogTimer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Modal OrElse Not f.Visible Then Continue For
+            ModalForms.Add(f)
             If f.GetType.Name = "MessageBoxForm" Then
                 Dim fld As FieldInfo = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Messages.Add(f.Text & ": " & If(fld Is Nothing, "", CStr(fld.GetValue(f))))
