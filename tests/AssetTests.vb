@@ -25,7 +25,7 @@ Friend Module AssetSteps
     Private Function Handle(ByVal f As Form) As Boolean
         If Seen.Contains(f) Then Return True
         ' A form's Load may pump messages (DoEvents): act only once it has ended.
-        If New StackTrace().GetFrames().Any(Function(fr) fr.GetMethod.Name = "OnLoad") Then Return True
+        If InLoad() Then Return True
         Dim a As Action(Of Form) = Nothing
         If Not OnDialog.TryGetValue(f.GetType.Name, a) Then Return False
         Seen.Add(f)

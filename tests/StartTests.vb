@@ -78,7 +78,7 @@ Public Class StartTests
         Dim opened As New List(Of String)
         AnswerDialogs(Function(d As Form)
                           ' A screen's Load pumps messages (the tag read): read and close it once Load has ended.
-                          If New StackTrace().GetFrames().Any(Function(fr) fr.GetMethod.Name = "OnLoad") Then Return True
+                          If InLoad() Then Return True
                           ' Column 1 of both screens' lists is the asset number.
                           Dim listed As List(Of String) = ContactUi.GridColumn(d, "dg", 1)
                           listed.Sort()

@@ -84,6 +84,11 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>True while a form's Load runs on this thread: Load may pump messages (DoEvents).</summary>
+    Public Function InLoad() As Boolean
+        Return New StackTrace().GetFrames().Any(Function(fr) fr.GetMethod.Name = "OnLoad")
+    End Function
+
     ''' <summary>A control of the form by its field name.</summary>
     Public Function Ctl(ByVal f As Object, ByVal strName As String) As Object
         Const flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase
