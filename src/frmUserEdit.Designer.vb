@@ -76,6 +76,7 @@ Partial Class frmUserEdit
         '
         Me.txtUserPassword.Location = New System.Drawing.Point(145, 46)
         Me.txtUserPassword.Name = "txtUserPassword"
+        Me.txtUserPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtUserPassword.Size = New System.Drawing.Size(282, 21)
         Me.txtUserPassword.TabIndex = 2
         '

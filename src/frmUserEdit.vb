@@ -123,6 +123,7 @@ Public Class frmUserEdit
             End If
         Catch ex As Exception
             MessageBox.Show("Error on Save/Exit " & ex.Message)
+            Exit Sub
         End Try
 
         Me.Close()

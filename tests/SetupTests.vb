@@ -326,11 +326,17 @@ Public Class UserTests
     End Sub
 
     <Fact>
-    Public Sub BlankPasswordRefused()
+    Public Sub BlankPasswordOrUnknownPrivilegeRefused()
         Dim strName As String = Unique("user")
         AnswerDialogs()
         Dim f As Form = SaveUser(strName, "", 2)
         Assert.Contains("Data Error: Password is empty.", Messages)
+        Assert.True(f.Visible)
+        Assert.Equal("*"c, CType(Ctl(f, "txtUserPassword"), TextBox).PasswordChar)
+        ' A privilege typed that is no privilege: the error is shown and the form keeps what was entered.
+        Ctl(f, "cmbUserPrivilege").Text = "Nosuch"
+        Save("txtUserPassword", "pw")(f)
+        Assert.Contains(Messages, Function(m) m.StartsWith(": Error on Save/Exit"))
         Assert.True(f.Visible)
         f.Close()
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM xUsers WHERE UserName = @p0", strName)))
