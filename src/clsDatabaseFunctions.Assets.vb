@@ -122,6 +122,7 @@ Partial Public Class clsDatabaseFunctions
             ds.eaTransaction(0).TransactionInvoice = strInvoice
             ds.eaTransaction(0).TransactionAssignedType = strAssignedType
             ds.eaTransaction(0).TransactionComments = strComments
+            ds.eaTransaction(0).ContactID = intContactID
             da.Update(ds)
             Transaction.Commit()
             TransactionUpdate = True

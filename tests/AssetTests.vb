@@ -460,6 +460,9 @@ Public Class AssetMaintenanceHistoryTests
                                    End Sub)
         Assert.Equal({"Oiled and greased"}, shown)
         Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM eaTransaction WHERE TransactionID = @p0 AND TransactionComments = 'Oiled and greased' AND TransactionCost = 15 AND AssetID = @p1", tr, id)))
+        ' A contact passed to the update is the one stored.
+        Assert.True(clsDatabaseFunctions.TransactionUpdate(tr, 1, #1/5/2026#, 0, 0, id, 1, 1, "Oiled and greased", 15, 0, "", "", "", 7))
+        Assert.Equal(7L, CLng(Scalar("SELECT ContactID FROM eaTransaction WHERE TransactionID = @p0", tr)))
         Assert.Empty(Messages)
         view.Close()
     End Sub
