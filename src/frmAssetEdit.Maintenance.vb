@@ -123,10 +123,14 @@ Partial Public Class frmAssetEdit
 
             If ofdFile.ShowDialog = Windows.Forms.DialogResult.OK Then
                 strFileName = ofdFile.FileName
-                ' gAssetPicture is replaced before the picture box is set. If building the image
-                ' fails, the stored bytes already hold the newly chosen file.
-                gAssetPicture = clsGeneralMethods.ReadImageToByteArray(strFileName)
-                pbAssetPicture.Image = clsGeneralMethods.GetImageFromByteArray(gAssetPicture)
+                ' gAssetPicture is replaced only once the chosen file makes an image, so a file that
+                ' is no picture leaves the stored bytes and the shown picture as they were.
+                Dim bytePicture() As Byte = clsGeneralMethods.ReadImageToByteArray(strFileName)
+                Dim imgPicture As Image = clsGeneralMethods.GetImageFromByteArray(bytePicture)
+                If imgPicture IsNot Nothing Then
+                    gAssetPicture = bytePicture
+                    pbAssetPicture.Image = imgPicture
+                End If
             End If
         Catch ex As Exception
             MessageBox.Show("Error Saving picture " & ex.Message)

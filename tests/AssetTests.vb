@@ -350,6 +350,17 @@ Public Class AssetEditTests
         ' Opened and saved after an asset with a picture, it still stores none.
         EditAsset(view, "A3" & b.u, Sub(f) Item(f, "Asset", "Save"))
         Assert.Equal(1L, noPicture())
+        ' A file that is no picture, chosen for A1, leaves its stored picture as it was.
+        Dim picture As Func(Of Object) = Function() Scalar("SELECT AssetPicture FROM eaAsset WHERE AssetNo = @p0", "A1" & b.u)
+        Dim stored As Object = picture()
+        Dim strText As String = IO.Path.Combine(IO.Path.GetTempPath(), "asset-" & Uid() & ".txt")
+        IO.File.WriteAllText(strText, "not a picture")
+        OnDialog("DialogForm") = Sub(f) ChooseFile(f, strText)
+        EditAsset(view, "A1" & b.u, Sub(f)
+                                        Item(f, "Picture", "Add")
+                                        Item(f, "Asset", "Save")
+                                    End Sub)
+        Assert.Equal(stored, picture())
 
         ' A second asset with the same number is refused.
         strNo = "A1" & b.u
