@@ -90,9 +90,12 @@ Public Class clsReadRFiD
     End Sub
     Public Function MonitorSerialPort() As String
         Dim sleeptime As Integer = 500
+        Dim maxAttempts As Integer = 20
+        Dim attempts As Integer = 0
         Try
             If (ConnectSerialPort()) Then
                 blnRead = True
+                strRFiDData = ""
                 Do
                     SyncLock objDataLock
                         strData = ""
@@ -115,10 +118,12 @@ Public Class clsReadRFiD
                             strRFiDData = Mid(strData, 3)
                             Exit Do
                         Else
+                            ' Only polls with no answer at all count towards the limit.
+                            attempts += 1
                             blnRead = True
                         End If
                     End SyncLock
-                Loop
+                Loop While attempts < maxAttempts
             End If
 
         Catch ex As Exception

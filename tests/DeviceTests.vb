@@ -78,6 +78,25 @@ Public Class RfidTagReadTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub SilentReaderEndsTheRead()
+        Dim strPort As String = ValtatiaAssetBusinessFramework.clsAppconfigSettings.ReadSetting("RFiDPortName")
+        Dim p As Process = Process.Start("socat", String.Format("pty,raw,echo=0,ignoreeof,link={0} pty,raw,echo=0,link={0}.dev", strPort))
+        Assert.True(WaitUntil(Function() IO.File.Exists(strPort) AndAlso IO.File.Exists(strPort & ".dev")))
+        mdlStartUp.blnRFiDIsEnable = True
+        AnswerDialogs()
+        Dim f As New frmCheckIn
+        Try
+            f.Show()
+            ' Twenty polls of half a second that get no answer end the read the screen starts.
+            Assert.True(WaitUntil(Function() CType(Ctl(f, "btnReadTag"), Button).Text = "Read Tag", 20), "still waiting")
+        Finally
+            f.Close()
+            mdlStartUp.blnRFiDIsEnable = False
+            StopDevices(p)
+        End Try
+    End Sub
+
 End Class
 
 ''' <summary>The RFID reader screen.</summary>
