@@ -141,10 +141,11 @@ Public Class frmAutoCheckInOut
             If String.IsNullOrEmpty(strSearcAssetNo) Then
                 strSearcAssetNo = strAssetNo
             Else
-                ' The match needs the leading "::", so only entries after the first are tested.
+                ' The match needs the leading "::", so only entries after the first are tested, and
+                ' the trailing "::" keeps a code from matching a longer one that it begins.
                 ' Text compare ignores case. On a repeat the method returns without querying
                 ' again.
-                If InStr(strSearcAssetNo, "::" & strAssetNo, CompareMethod.Text) > 0 Then
+                If InStr(strSearcAssetNo & "::", "::" & strAssetNo & "::", CompareMethod.Text) > 0 Then
                     Return
                 Else
                     strSearcAssetNo &= "::" & strAssetNo

@@ -169,7 +169,8 @@ Public Class ScannerKioskTests
     <Fact>
     Public Sub ScanCheckOutAndCheckIn()
         Dim strA As String = Unique("KA")
-        Dim strB As String = "KB" & strA.Substring(2)
+        ' B's number begins with A's: A scanned again after B is still looked up.
+        Dim strB As String = strA & "0"
         Scalar("INSERT INTO eaSite (SiteName, SiteDescription, SiteIsActive) VALUES (@p0, @p0, 1); SET @s = LAST_INSERT_ID();" &
                "INSERT INTO eaLocation (SiteID, LocationName, LocationDescription, LocationIsActive) VALUES (@s, @p0, @p0, 1); SET @l = LAST_INSERT_ID();" &
                "INSERT INTO xDepartment (DepartmentCode, DepartmentName) VALUES (@p0, @p0); SET @d = LAST_INSERT_ID();" &
@@ -212,7 +213,7 @@ Public Class ScannerKioskTests
             scan("check in")
             Assert.True(WaitUntil(Function() f.Text = "Auto Mode : Check In"), "check in")
             scan(strA)
-            Assert.True(WaitUntil(Function() listed(strA)), "checked-out asset")
+            Assert.True(WaitUntil(Function() listed(strA) AndAlso CBool(CType(Ctl(f, "dg").DataSource, DataTable).Select("AssetNo = '" & strA & "'")(0)("AssetIsCheckedOut"))), "checked-out asset")
         Finally
             f.Close()
             StopDevices(p)
