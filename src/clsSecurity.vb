@@ -13,6 +13,8 @@ Public Class clsSecurity
     ''' <summary>The initialization vector is required for DES encryption.
     ''' It is used to randomize the encrypted data.</summary>
     Private mCSPIV As Byte() = ByteConverter.GetBytes("IVPLACE0")
+    ''' <summary>One key pair for this object, made at its first RSA call, so RSADecrypt reads what RSAEncrypt wrote.</summary>
+    Private mRSA As RSACryptoServiceProvider
 #Region "Symmetric"
     ''' <summary>This function uses the Cryptography API to encrypt plain text
     ''' using a symmetric key algorithm.  In this case, we use the DES
@@ -107,7 +109,8 @@ Public Class clsSecurity
             Dim encryptData() As Byte
 
             ' first create the asymmetric algorithm
-            Dim RSA As New RSACryptoServiceProvider
+            If mRSA Is Nothing Then mRSA = New RSACryptoServiceProvider
+            Dim RSA As RSACryptoServiceProvider = mRSA
             ' encrypt our string
             encryptData = RSA.Encrypt(encryptThis, False)
 
@@ -129,7 +132,8 @@ Public Class clsSecurity
             Dim decryptData() As Byte
 
             ' first create the asymmetric algorithm
-            Dim RSA As New RSACryptoServiceProvider
+            If mRSA Is Nothing Then mRSA = New RSACryptoServiceProvider
+            Dim RSA As RSACryptoServiceProvider = mRSA
 
             ' decrypt our string
             decryptData = RSA.Decrypt(DecryptThis, False)

@@ -290,6 +290,17 @@ Public Class EmailTests
 
 End Class
 
+''' <summary>clsSecurity's key pair: what one object encrypts, it decrypts.</summary>
+Public Class SecurityTests
+
+    <Fact>
+    Public Sub RsaDecryptReadsRsaEncrypt()
+        Dim security As New clsSecurity
+        Assert.Equal("secret", security.RSADecrypt(security.RSAEncrypt("secret")))
+    End Sub
+
+End Class
+
 ''' <summary>The error log: the database row and Log.txt.</summary>
 Public Class ErrorLogTests
 
