@@ -931,19 +931,17 @@ Public Class frmMaintenanceEntry
                         intDayDate = CInt(dsTemp.Tables(0).Rows(i).Item("MaintenanceOccursNoOfDays") * 7)
 
                         ' With DayOfTheWeek 0, the result is day NoOfDays of the month NoOfMonths
-                        ' ahead. On the 20th with 1 month and 5 days, the 20th of next month minus
-                        ' 15 days gives the 5th. AddMonths clamps to the month's last day first.
-                        ' From the 31st into a 28-day month with 5 days, the result is the 28th
-                        ' minus 26 days, the 2nd.
+                        ' ahead. The months are added to the first of this month, so on the 20th or
+                        ' the 31st with 1 month and 5 days, the first of next month plus 4 days gives
+                        ' the 5th, even when next month is shorter.
                         If intDay = 0 Then
-                            intDayOfWeek = Now.Day - intNumber
-                            dteTemp = Now.AddMonths(intMonth).AddDays(-intDayOfWeek)
+                            intDayOfWeek = Now.Day - 1
+                            dteTemp = Now.AddDays(-intDayOfWeek).AddMonths(intMonth).AddDays(intNumber - 1)
                         Else
                             ' Otherwise the count starts from the first of the month NoOfMonths
-                            ' ahead. The same clamping applies. From the 31st into a 28-day month,
-                            ' the 28th minus 30 days lands in the month before.
+                            ' ahead, reached the same way.
                             intDayOfWeek = Now.Day - 1
-                            dteTemp = Now.AddMonths(intMonth).AddDays(-intDayOfWeek)
+                            dteTemp = Now.AddDays(-intDayOfWeek).AddMonths(intMonth)
 
                             Select Case dteTemp.DayOfWeek
                                 Case DayOfWeek.Sunday
