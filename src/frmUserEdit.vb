@@ -107,6 +107,10 @@ Public Class frmUserEdit
         Dim id, result As Long
         Try
             If Not String.IsNullOrEmpty(txtUserPassword.Text) Then
+                If String.IsNullOrEmpty(txtUserName.Text) Then
+                    MsgBox("User name is empty.", MsgBoxStyle.OkOnly, "Data Error")
+                    Exit Sub
+                End If
                 id = ValidateData(txtUserName.Text)
                 If id = 0 Then
                     clsDatabaseFunctions.UsersInsert(txtUserName.Text, txtUserPassword.Text, Me.chkIsActive.Checked, CLng(Me.cmbUserPrivilege.Value))

@@ -338,6 +338,9 @@ Public Class UserTests
         Save("txtUserPassword", "pw")(f)
         Assert.Contains(Messages, Function(m) m.StartsWith(": Error on Save/Exit"))
         Assert.True(f.Visible)
+        Save("txtUserName", "")(f)
+        Assert.Contains("Data Error: User name is empty.", Messages)
+        Assert.True(f.Visible)
         f.Close()
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM xUsers WHERE UserName = @p0", strName)))
     End Sub
