@@ -280,7 +280,7 @@ Public Class clsGeneralMethods
 
         Try
 
-            fs = New System.IO.FileStream(strFileName, System.IO.FileMode.Open)
+            fs = New System.IO.FileStream(strFileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
 
             finfo = New System.IO.FileInfo(strFileName)
 
