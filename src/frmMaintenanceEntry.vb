@@ -933,10 +933,12 @@ Public Class frmMaintenanceEntry
                         ' With DayOfTheWeek 0, the result is day NoOfDays of the month NoOfMonths
                         ' ahead. The months are added to the first of this month, so on the 20th or
                         ' the 31st with 1 month and 5 days, the first of next month plus 4 days gives
-                        ' the 5th, even when next month is shorter.
+                        ' the 5th, even when next month is shorter. A day past the month's end gives
+                        ' its last day.
                         If intDay = 0 Then
                             intDayOfWeek = Now.Day - 1
-                            dteTemp = Now.AddDays(-intDayOfWeek).AddMonths(intMonth).AddDays(intNumber - 1)
+                            dteTemp = Now.AddDays(-intDayOfWeek).AddMonths(intMonth)
+                            dteTemp = dteTemp.AddDays(Math.Min(intNumber, Date.DaysInMonth(dteTemp.Year, dteTemp.Month)) - 1)
                         Else
                             ' Otherwise the count starts from the first of the month NoOfMonths
                             ' ahead, reached the same way.
