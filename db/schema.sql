@@ -262,7 +262,7 @@ CREATE TABLE `eaMobileEditAsset` (
   `MobileEditAssetTypeCode` VARCHAR(50) NOT NULL DEFAULT '',
   `MobileEditAssetSiteCode` VARCHAR(50) NOT NULL DEFAULT '',
   `MobileEditAssetLocationCode` VARCHAR(50) NOT NULL DEFAULT '',
-  `MobileEditAssetDescription` VARCHAR(250) NOT NULL DEFAULT '',
+  `MobileEditAssetDescription` VARCHAR(500) NOT NULL DEFAULT '',
   `MobileEditAssetSerialNo` VARCHAR(50) NOT NULL DEFAULT '',
   `MobileEditAssetDepartmentCode` VARCHAR(50) NOT NULL DEFAULT '',
   PRIMARY KEY (`MobileEditAssetID`)

@@ -192,7 +192,8 @@ Public Class DataTransferTests
         Device("INSERT INTO Dispose VALUES (@p0, 2)", "A" & v)
         Device("INSERT INTO NewLocation VALUES (@p0, @p1)", "NL" & u, "S" & u)
         Device("INSERT INTO NewAssetType VALUES (@p0); INSERT INTO AssetType VALUES (0, @p0, 'Drill', 0, 7)", "NT" & u)
-        Device("INSERT INTO EditAsset VALUES (@p0, 1); INSERT INTO Asset VALUES (0, @p0, 'T', 'S', 'L', 'Edited', 'SNX', 'D')", "A" & u)
+        ' The edited asset's Additional Info is over 250 characters: eaAsset holds 500.
+        Device("INSERT INTO EditAsset VALUES (@p0, 1); INSERT INTO Asset VALUES (0, @p0, 'T', 'S', 'L', @p1, 'SNX', 'D')", "A" & u, New String("e"c, 300))
         AnswerDialogs()
         Dim f As Form = OpenWithFilters(u)
         Ui.ClickItem(CType(Ctl(f, "UltraExplorerBar1"), UltraExplorerBar), "Synch")
