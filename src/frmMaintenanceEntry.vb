@@ -930,20 +930,18 @@ Public Class frmMaintenanceEntry
                         intDay = CInt(dsTemp.Tables(0).Rows(i).Item("MaintenanceOccursDayOfTheWeek"))
                         intDayDate = CInt(dsTemp.Tables(0).Rows(i).Item("MaintenanceOccursNoOfDays") * 7)
 
-                        ' With DayOfTheWeek 0, the result is day NoOfDays of the month NoOfMonths
-                        ' ahead. The months are added to the first of this month, so on the 20th or
-                        ' the 31st with 1 month and 5 days, the first of next month plus 4 days gives
-                        ' the 5th, even when next month is shorter. A day past the month's end gives
-                        ' its last day.
+                        ' Both rules start from the first of the month NoOfMonths ahead. The months
+                        ' are added to the first of this month, so a run on the 31st reaches that
+                        ' day even when the month ahead is shorter.
+                        intDayOfWeek = Now.Day - 1
+                        dteTemp = Now.AddDays(-intDayOfWeek).AddMonths(intMonth)
+                        ' With DayOfTheWeek 0, the result is day NoOfDays of that month: on the 20th
+                        ' or the 31st with 1 month and 5 days, the 5th of next month. A day past the
+                        ' month's end gives its last day.
                         If intDay = 0 Then
-                            intDayOfWeek = Now.Day - 1
-                            dteTemp = Now.AddDays(-intDayOfWeek).AddMonths(intMonth)
                             dteTemp = dteTemp.AddDays(Math.Min(intNumber, Date.DaysInMonth(dteTemp.Year, dteTemp.Month)) - 1)
                         Else
-                            ' Otherwise the count starts from the first of the month NoOfMonths
-                            ' ahead, reached the same way.
-                            intDayOfWeek = Now.Day - 1
-                            dteTemp = Now.AddDays(-intDayOfWeek).AddMonths(intMonth)
+                            ' Otherwise the count starts from that first day.
 
                             Select Case dteTemp.DayOfWeek
                                 Case DayOfWeek.Sunday
