@@ -17,6 +17,8 @@ Public Class clsScannerSerialPort
     Private blnRead As Boolean
     Private strData As String
     Public strSerialData As String
+    ''' <summary>Set by Close, so a read that opens the port after it ends at once.</summary>
+    Private blnClosed As Boolean
 #End Region
 
 #Region "DataRecieved Event"
@@ -93,6 +95,7 @@ Public Class clsScannerSerialPort
     End Sub
 
     Public Sub Close()
+        Volatile.Write(blnClosed, True)
         commPort.Close()
     End Sub
 
@@ -108,7 +111,7 @@ Public Class clsScannerSerialPort
                         strSerialData = Volatile.Read(strData)
                         Exit Do
                     End If
-                Loop While commPort.IsOpen
+                Loop While commPort.IsOpen AndAlso Not Volatile.Read(blnClosed)
             Else
                 strSerialData = ""
             End If

@@ -21,6 +21,9 @@ Public Class frmAutoCheckInOut
     Private Sub CallScannerMonitor()
         Try
             Application.DoEvents()
+            ' The port object is made here, on the form's thread, so StopThread always closes
+            ' the one the next read uses.
+            scanner = New clsScannerSerialPort()
             ' Start the asynchronous operation.
             BackgroundWorker1.RunWorkerAsync()
 
@@ -74,11 +77,10 @@ Public Class frmAutoCheckInOut
 
     ''' <summary>
     ''' This runs on the worker thread and must not touch controls. Its return value becomes
-    ''' e.Result. Both parameters are unused, and a new port object is made per call.
+    ''' e.Result. Both parameters are unused; the port object is the one CallScannerMonitor made.
     ''' </summary>
     Public Function WaitForSerialData(ByVal strRFiDData As String, ByVal Worker As System.ComponentModel.BackgroundWorker, ByVal e As System.ComponentModel.DoWorkEventArgs) As String
-        Dim c As New clsScannerSerialPort()
-        scanner = c
+        Dim c As clsScannerSerialPort = scanner
         Dim strValue = c.MonitorSerialPort()
         Return strValue
     End Function
